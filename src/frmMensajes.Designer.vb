@@ -1,0 +1,279 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMensajes
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMensajes))
+        Dim UltraGridBand1 As Infragistics.Win.UltraWinGrid.UltraGridBand = New Infragistics.Win.UltraWinGrid.UltraGridBand("Mensajes", -1)
+        Dim UltraGridColumn1 As Infragistics.Win.UltraWinGrid.UltraGridColumn = New Infragistics.Win.UltraWinGrid.UltraGridColumn("mensaje_id")
+        Dim UltraGridColumn2 As Infragistics.Win.UltraWinGrid.UltraGridColumn = New Infragistics.Win.UltraWinGrid.UltraGridColumn("fecha")
+        Dim UltraGridColumn3 As Infragistics.Win.UltraWinGrid.UltraGridColumn = New Infragistics.Win.UltraWinGrid.UltraGridColumn("mensaje")
+        Dim UltraGridColumn4 As Infragistics.Win.UltraWinGrid.UltraGridColumn = New Infragistics.Win.UltraWinGrid.UltraGridColumn("link")
+        Dim UltraGridColumn5 As Infragistics.Win.UltraWinGrid.UltraGridColumn = New Infragistics.Win.UltraWinGrid.UltraGridColumn("usuario")
+        Me.ConfiguracionGeneralDS = New garsaza.configuracionGeneralDS()
+        Me.MensajesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.MensajesTableAdapter = New garsaza.configuracionGeneralDSTableAdapters.MensajesTableAdapter()
+        Me.TableAdapterManager = New garsaza.configuracionGeneralDSTableAdapters.TableAdapterManager()
+        Me.MensajesBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.MensajesBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
+        Me.MensajesUltraGrid = New Infragistics.Win.UltraWinGrid.UltraGrid()
+        CType(Me.ConfiguracionGeneralDS, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MensajesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MensajesBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.MensajesBindingNavigator.SuspendLayout()
+        CType(Me.MensajesUltraGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ConfiguracionGeneralDS
+        '
+        Me.ConfiguracionGeneralDS.DataSetName = "configuracionGeneralDS"
+        Me.ConfiguracionGeneralDS.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'MensajesBindingSource
+        '
+        Me.MensajesBindingSource.DataMember = "Mensajes"
+        Me.MensajesBindingSource.DataSource = Me.ConfiguracionGeneralDS
+        '
+        'MensajesTableAdapter
+        '
+        Me.MensajesTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.Aspectos_EvaluacionTableAdapter = Nothing
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.Centros_MedicosTableAdapter = Nothing
+        Me.TableAdapterManager.CiclosTableAdapter = Nothing
+        Me.TableAdapterManager.ColegiosTableAdapter = Nothing
+        Me.TableAdapterManager.ConceptosTableAdapter = Nothing
+        Me.TableAdapterManager.Empresas_ResolucionesTableAdapter = Nothing
+        Me.TableAdapterManager.EmpresasTableAdapter = Nothing
+        Me.TableAdapterManager.EnfermedadesTableAdapter = Nothing
+        Me.TableAdapterManager.EstatusTableAdapter = Nothing
+        Me.TableAdapterManager.Grupos_MateriasTableAdapter = Nothing
+        Me.TableAdapterManager.Grupos_Planes_PagoTableAdapter = Nothing
+        Me.TableAdapterManager.GruposTableAdapter = Nothing
+        Me.TableAdapterManager.IdiomasTableAdapter = Nothing
+        Me.TableAdapterManager.MateriasTableAdapter = Nothing
+        Me.TableAdapterManager.MedicamentosTableAdapter = Nothing
+        Me.TableAdapterManager.Medios_PublicitariosTableAdapter = Nothing
+        Me.TableAdapterManager.MensajesTableAdapter = Me.MensajesTableAdapter
+        Me.TableAdapterManager.NacionalidadesTableAdapter = Nothing
+        Me.TableAdapterManager.ProfesionesTableAdapter = Nothing
+        Me.TableAdapterManager.RegionesTableAdapter = Nothing
+        Me.TableAdapterManager.ReligionesTableAdapter = Nothing
+        Me.TableAdapterManager.Servicios_EmergenciasTableAdapter = Nothing
+        Me.TableAdapterManager.Tipo_DocumentosTableAdapter = Nothing
+        Me.TableAdapterManager.Tipo_TransporteTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = garsaza.configuracionGeneralDSTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'MensajesBindingNavigator
+        '
+        Me.MensajesBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.MensajesBindingNavigator.BindingSource = Me.MensajesBindingSource
+        Me.MensajesBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.MensajesBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.MensajesBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.MensajesBindingNavigatorSaveItem})
+        Me.MensajesBindingNavigator.Location = New System.Drawing.Point(0, 0)
+        Me.MensajesBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.MensajesBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.MensajesBindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.MensajesBindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
+        Me.MensajesBindingNavigator.Name = "MensajesBindingNavigator"
+        Me.MensajesBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.MensajesBindingNavigator.Size = New System.Drawing.Size(811, 39)
+        Me.MensajesBindingNavigator.TabIndex = 0
+        Me.MensajesBindingNavigator.Text = "BindingNavigator1"
+        '
+        'BindingNavigatorAddNewItem
+        '
+        Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorAddNewItem.Image = CType(resources.GetObject("BindingNavigatorAddNewItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorAddNewItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
+        Me.BindingNavigatorAddNewItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(36, 36)
+        Me.BindingNavigatorAddNewItem.Text = "Add new"
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(35, 36)
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Total number of items"
+        '
+        'BindingNavigatorDeleteItem
+        '
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorDeleteItem.Image = CType(resources.GetObject("BindingNavigatorDeleteItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorDeleteItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(36, 36)
+        Me.BindingNavigatorDeleteItem.Text = "Delete"
+        '
+        'BindingNavigatorMoveFirstItem
+        '
+        Me.BindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveFirstItem.Image = CType(resources.GetObject("BindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveFirstItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BindingNavigatorMoveFirstItem.Name = "BindingNavigatorMoveFirstItem"
+        Me.BindingNavigatorMoveFirstItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveFirstItem.Size = New System.Drawing.Size(36, 36)
+        Me.BindingNavigatorMoveFirstItem.Text = "Move first"
+        '
+        'BindingNavigatorMovePreviousItem
+        '
+        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMovePreviousItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
+        Me.BindingNavigatorMovePreviousItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMovePreviousItem.Size = New System.Drawing.Size(36, 36)
+        Me.BindingNavigatorMovePreviousItem.Text = "Move previous"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 39)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 23)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 39)
+        '
+        'BindingNavigatorMoveNextItem
+        '
+        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveNextItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
+        Me.BindingNavigatorMoveNextItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveNextItem.Size = New System.Drawing.Size(36, 36)
+        Me.BindingNavigatorMoveNextItem.Text = "Move next"
+        '
+        'BindingNavigatorMoveLastItem
+        '
+        Me.BindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveLastItem.Image = CType(resources.GetObject("BindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveLastItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.BindingNavigatorMoveLastItem.Name = "BindingNavigatorMoveLastItem"
+        Me.BindingNavigatorMoveLastItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveLastItem.Size = New System.Drawing.Size(36, 36)
+        Me.BindingNavigatorMoveLastItem.Text = "Move last"
+        '
+        'BindingNavigatorSeparator2
+        '
+        Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
+        Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 39)
+        '
+        'MensajesBindingNavigatorSaveItem
+        '
+        Me.MensajesBindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.MensajesBindingNavigatorSaveItem.Image = CType(resources.GetObject("MensajesBindingNavigatorSaveItem.Image"), System.Drawing.Image)
+        Me.MensajesBindingNavigatorSaveItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.MensajesBindingNavigatorSaveItem.Name = "MensajesBindingNavigatorSaveItem"
+        Me.MensajesBindingNavigatorSaveItem.Size = New System.Drawing.Size(36, 36)
+        Me.MensajesBindingNavigatorSaveItem.Text = "Save Data"
+        '
+        'MensajesUltraGrid
+        '
+        Me.MensajesUltraGrid.DataSource = Me.MensajesBindingSource
+        UltraGridColumn1.Header.VisiblePosition = 0
+        UltraGridColumn1.Hidden = True
+        UltraGridColumn2.Header.Caption = "Fecha"
+        UltraGridColumn2.Header.VisiblePosition = 1
+        UltraGridColumn3.Header.Caption = "Mensaje"
+        UltraGridColumn3.Header.VisiblePosition = 2
+        UltraGridColumn4.Header.Caption = "url"
+        UltraGridColumn4.Header.VisiblePosition = 3
+        UltraGridColumn5.Header.Caption = "Usuario"
+        UltraGridColumn5.Header.VisiblePosition = 4
+        UltraGridColumn5.Hidden = True
+        UltraGridBand1.Columns.AddRange(New Object() {UltraGridColumn1, UltraGridColumn2, UltraGridColumn3, UltraGridColumn4, UltraGridColumn5})
+        Me.MensajesUltraGrid.DisplayLayout.BandsSerializer.Add(UltraGridBand1)
+        Me.MensajesUltraGrid.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MensajesUltraGrid.Location = New System.Drawing.Point(0, 39)
+        Me.MensajesUltraGrid.Name = "MensajesUltraGrid"
+        Me.MensajesUltraGrid.Size = New System.Drawing.Size(811, 413)
+        Me.MensajesUltraGrid.TabIndex = 1
+        Me.MensajesUltraGrid.UpdateMode = Infragistics.Win.UltraWinGrid.UpdateMode.OnCellChangeOrLostFocus
+        '
+        'frmMensajes
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(811, 452)
+        Me.Controls.Add(Me.MensajesUltraGrid)
+        Me.Controls.Add(Me.MensajesBindingNavigator)
+        Me.Name = "frmMensajes"
+        Me.Text = "MENSAJES"
+        CType(Me.ConfiguracionGeneralDS, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MensajesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MensajesBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.MensajesBindingNavigator.ResumeLayout(False)
+        Me.MensajesBindingNavigator.PerformLayout()
+        CType(Me.MensajesUltraGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ConfiguracionGeneralDS As garsaza.configuracionGeneralDS
+    Friend WithEvents MensajesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents MensajesTableAdapter As garsaza.configuracionGeneralDSTableAdapters.MensajesTableAdapter
+    Friend WithEvents TableAdapterManager As garsaza.configuracionGeneralDSTableAdapters.TableAdapterManager
+    Friend WithEvents MensajesBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MensajesBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MensajesUltraGrid As Infragistics.Win.UltraWinGrid.UltraGrid
+End Class

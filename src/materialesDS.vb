@@ -1,0 +1,2 @@
+Partial Class materialesDS
+End Class

@@ -1,0 +1,2 @@
+Partial Class transporteAlumnosDS
+End Class
