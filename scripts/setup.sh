@@ -1,0 +1,18 @@
+#!/usr/bin/env bash
+# Prepares this machine to build and run the program: installs what it lacks (Mono, Xvfb,
+# PostgreSQL), starts PostgreSQL, loads database/, and starts the SQL Server stand-in.
+set -euo pipefail
+top=$(cd "$(dirname "$0")/.." && pwd)
+
+need=()
+command -v mono >/dev/null 2>&1 || need+=(mono-complete)
+command -v xvfb-run >/dev/null 2>&1 || need+=(xvfb xauth)
+command -v pg_ctlcluster >/dev/null 2>&1 || need+=(postgresql)
+if [ ${#need[@]} -gt 0 ]; then
+  export DEBIAN_FRONTEND=noninteractive
+  apt-get update -q
+  apt-get install -y -q "${need[@]}"
+fi
+
+bash "$top/database/load.sh"
+bash "$top/stubs/SqlServer/start.sh"

@@ -1,0 +1,23 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, prepares the machine (scripts/setup.sh) and runs the tests
+# under Mono in Xvfb. Its last line is "N passed, N failed".
+set -uo pipefail
+top=$(cd "$(dirname "$0")/.." && pwd)
+cd "$top"
+bash scripts/setup.sh || { echo "setup failed"; echo "0 passed, 1 failed"; exit 1; }
+dotnet build tests/garsaza.Tests/garsaza.Tests.vbproj -v q -nologo || { echo "build failed"; echo "0 passed, 1 failed"; exit 1; }
+out=tests/garsaza.Tests/bin/Debug/net48
+runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+mkdir -p tests/results
+cd "$out"
+MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" garsaza.Tests.dll -parallel none -xml "$top/tests/results/results.xml" "$@"
+code=$?
+cd "$top"
+total=$(grep -o 'total="[0-9]*"' tests/results/results.xml | head -1 | grep -o '[0-9]*')
+failed=$(grep -o 'failed="[0-9]*"' tests/results/results.xml | head -1 | grep -o '[0-9]*')
+errors=$(grep -o 'errors="[0-9]*"' tests/results/results.xml | head -1 | grep -o '[0-9]*')
+skipped=$(grep -o 'skipped="[0-9]*"' tests/results/results.xml | head -1 | grep -o '[0-9]*')
+failed=$(( ${failed:-0} + ${errors:-0} ))
+if [ -z "${total:-}" ]; then echo "0 passed, 1 failed"; exit 1; fi
+echo "$(( total - failed - ${skipped:-0} )) passed, $failed failed"
+[ "$code" -eq 0 ] && [ "$failed" -eq 0 ]
