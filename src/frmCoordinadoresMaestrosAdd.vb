@@ -34,6 +34,12 @@ Public Class frmCoordinadoresMaestrosAdd
         Me.Close()
     End Sub
 
+    ' KeyPreview is on and the buttons read "Guardar (F2)" and "Salir (ESC)".
+    Private Sub frmCoordinadoresMaestrosAdd_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F2 Then btnGuardar.PerformClick()
+        If e.KeyCode = Keys.Escape Then Me.Close()
+    End Sub
+
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
 
         Dim respuesta As Integer

@@ -101,4 +101,35 @@ Partial Public Class frmFamilasAddShort
             MsgBox(ex.Message)
         End Try
     End Sub
+
+    Private Sub frmFamilasAddShort_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            ' The lists are filled before CargaDatos so the stored values find their items.
+            Soporte_Estados_CivilesTableAdapter.Fill(SoporteDS.Soporte_Estados_Civiles)
+            Soporte_ResponsablesTableAdapter.Fill(SoporteDS.Soporte_Responsables)
+            ProfesionesTableAdapter.Fill(ConfiguracionGeneralDS.Profesiones)
+            If lblAccion.Text = "MODIFICAR" Then
+                CargaDatos()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub frmFamilasAddShort_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        Try
+            If e.KeyCode = Keys.F2 Then btnGuardar.PerformClick()
+            If e.KeyCode = Keys.Escape Then Me.Close()
+            If e.KeyCode = Keys.Enter Then
+                e.Handled = True
+                SendKeys.SendWait("{TAB}")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnSalir_Click(sender As Object, e As EventArgs) Handles btnSalir.Click
+        Me.Close()
+    End Sub
 End Class
