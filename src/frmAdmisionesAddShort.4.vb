@@ -244,7 +244,7 @@ Partial Public Class frmAdmisionesAddShort
                 objComando.Parameters("@paso_3_fotografia").Value = checkFotografiaReciente.Checked
                 objComando.Parameters("@paso_3_informe_conducta").Value = checkInformeConductaColegioAnterior.Checked
                 objComando.Parameters("@paso_3_observaciones").Value = txtNotasPaso3.Text
-                objComando.Parameters("@paso_3_observaciones").Value = txtNotasPaso3.Text
+                objComando.Parameters("@paso_4_observaciones").Value = txtNotasPaso4.Text
                 ' The value assignments are by name as well, so assigning the acceptance letter
                 ' last has no effect on the call.
                 objComando.Parameters("@paso_4_aceptado").Value = checkAceptado.Checked

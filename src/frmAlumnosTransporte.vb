@@ -46,6 +46,7 @@ Public Class frmAlumnosTransporte
     Private Sub frmAlumnosTransporte_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.Vw_Consulta_Alumnos_TransporteTableAdapter.Fill(Me.TransporteAlumnosDS.Vw_Consulta_Alumnos_Transporte)
+            ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

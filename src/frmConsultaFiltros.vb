@@ -51,7 +51,7 @@ Public Class frmConsultaFiltros
             g_codigo_concepto_reporte = 0
             g_codigo_ciclo_reporte = 0
             g_Filtro_Fecha_Inicial = Nothing
-            g_Filtro_Fecha_Inicial = Nothing
+            g_Filtro_Fecha_Final = Nothing
             Me.Tag = Nothing
             Me.Close()
 
@@ -113,7 +113,7 @@ Public Class frmConsultaFiltros
             g_codigo_concepto_reporte = 0
             g_codigo_ciclo_reporte = 0
             g_Filtro_Fecha_Inicial = Nothing
-            g_Filtro_Fecha_Inicial = Nothing
+            g_Filtro_Fecha_Final = Nothing
 
             ' Both lists are filled before the concept is cleared. Filling moves the binding to a
             ' row, and clearing afterwards leaves no concept chosen.

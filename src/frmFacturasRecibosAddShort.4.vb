@@ -111,9 +111,9 @@ Partial Public Class frmFacturasRecibosAddShort
 
                         Dim familia_id As Integer = 0
 
-                        ' With no family in the tag, the bill goes to the student. The family is
-                        ' found in two steps: first from the inscription to the student, then from
-                        ' the student to the family.
+                        ' With no family in the tag, the bill goes to the student. The student's
+                        ' tag holds the alumno_id the student search returned, and the family is
+                        ' found from the student.
                         If IsNothing(txtFamiliaId.Tag) Then
                             Dim cmds As New SqlClient.SqlCommand
                             Dim alumno_id As Integer = 0
@@ -121,9 +121,7 @@ Partial Public Class frmFacturasRecibosAddShort
                             cmds.Parameters.AddWithValue("@inscripcion_id", txtAlumnoId.Tag)
                             cmds.Connection = sqlConnection1
                             cmds.CommandType = CommandType.Text
-                            ' IIf evaluates both branches, so ExecuteScalar runs twice here. The
-                            ' string result is converted to Integer on assignment.
-                            alumno_id = IIf(IsDBNull(cmds.ExecuteScalar.ToString), Nothing, cmds.ExecuteScalar.ToString)
+                            alumno_id = txtAlumnoId.Tag
 
                             Dim cmd As New SqlClient.SqlCommand
                             cmd.CommandText = "SELECT familia_id FROM Alumnos WHERE alumno_id = @alumno_id"

@@ -10,10 +10,10 @@ Public Class frmGruposMateriasAspectosAddShortPct
 #Region "PROCEDIMIENTOS"
 
     Private Sub btnSalir_Click(sender As System.Object, e As System.EventArgs) Handles btnSalir.Click
-        g_pct1 = 0
-        g_pct2 = 0
-        g_pct3 = 0
-        g_pct4 = 0
+        g_pct1 = Nothing
+        g_pct2 = Nothing
+        g_pct3 = Nothing
+        g_pct4 = Nothing
         Close()
     End Sub
 

@@ -48,6 +48,7 @@ Public Class frmNotasCredito
     Private Sub frmNotasCredito_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Me.Vw_Consulta_Notas_CreditoTableAdapter.Fill(Me.CobrosDS.Vw_Consulta_Notas_Credito)
+            ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -39,8 +39,8 @@ Public Class frmNotasCreditoAddShort
                     Exit Sub
                 End If
 
-                ' Closing first also closes any reader left open on this connection by an earlier
-                ' click. Otherwise a new command here would fail.
+                ' Closing first resets a connection left open by an earlier click that stopped
+                ' before the end.
                 If sqlConnection1.State = ConnectionState.Open Then
                     sqlConnection1.Close()
                 End If
@@ -60,6 +60,7 @@ Public Class frmNotasCreditoAddShort
                 While readerSC2.Read
                     ExisteFactura = readerSC2(0)
                 End While
+                readerSC2.Close()
                 If ExisteFactura = 0 Then
                     MsgBox("Esa factura no existe en esa empresa", vbInformation, "Verifique")
                     Me.Cursor = Cursors.Default

@@ -67,7 +67,16 @@ Public Class frmNotasTareas
     End Sub
 
     Private Sub Vw_Consulta_Alumnos_TareasUltraGrid_DoubleClickRow(sender As Object, e As Infragistics.Win.UltraWinGrid.DoubleClickRowEventArgs) Handles Vw_Consulta_Alumnos_TareasUltraGrid.DoubleClickRow
-
+        Try
+            ' The edit dialog loads the task named by lblId and saves it with ACTUALIZAR.
+            Dim FA As New frmNotasTareasAddShort
+            FA.lblAccion.Text = "ACTUALIZAR"
+            FA.lblId.Text = e.Row.Cells("tarea_id").Value
+            FA.ShowDialog()
+            Me.Vw_Consulta_Alumnos_TareasTableAdapter.FillByGrupoSeccion(Me.TareasAlumnosDS.Vw_Consulta_Alumnos_Tareas, Val(Me.Tag), g_seccion, g_grupo_dsc)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub Vw_Consulta_Alumnos_TareasUltraGrid_InitializeLayout(sender As Object, e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles Vw_Consulta_Alumnos_TareasUltraGrid.InitializeLayout

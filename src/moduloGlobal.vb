@@ -25,7 +25,7 @@ Public Module moduloGlobal
     'Filtros y reportes
     Public g_codigo_alumno_reporte As Integer
     Public g_codigo_familia_reporte As Integer
-    Public g_codigo_ciclo_reporte As Integer
+    Public g_codigo_ciclo_reporte As Object
     Public g_codigo_grupo_reporte As Integer
     Public g_codigo_concepto_reporte As Integer
     Public g_grupo_reporte As String
@@ -33,8 +33,8 @@ Public Module moduloGlobal
     Public g_documento_reporte As Integer
     Public g_fecha_inicio_reporte As Date
     Public g_fecha_vencimiento_reporte As Date
-    Public g_Filtro_Fecha_Inicial As Date
-    Public g_Filtro_Fecha_Final As Date
+    Public g_Filtro_Fecha_Inicial As Date?
+    Public g_Filtro_Fecha_Final As Date?
     Public g_numero_factura As Integer
     Public g_numero_recibo As Integer
     Public g_tipo_boleta As String
