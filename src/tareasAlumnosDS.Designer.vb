@@ -512,3 +512,1026 @@ Partial Public Class tareasAlumnosDS
     End Class
     
 End Class
+
+Partial Public Class tareasAlumnosDS
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class Vw_Consulta_Alumnos_Tareas_EntregadasRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property P4_N4() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N4Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'P4_N4' in table 'Vw_Consulta_Alumnos_Tareas_Entregadas' is "& _ 
+                            "DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property P4_N5() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N5Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'P4_N5' in table 'Vw_Consulta_Alumnos_Tareas_Entregadas' is "& _ 
+                            "DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property P4_N6() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N6Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'P4_N6' in table 'Vw_Consulta_Alumnos_Tareas_Entregadas' is "& _ 
+                            "DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N6Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property P4_N7() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N7Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'P4_N7' in table 'Vw_Consulta_Alumnos_Tareas_Entregadas' is "& _ 
+                            "DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N7Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property P4_N8() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N8Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'P4_N8' in table 'Vw_Consulta_Alumnos_Tareas_Entregadas' is "& _ 
+                            "DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N8Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property P4_N9() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N9Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'P4_N9' in table 'Vw_Consulta_Alumnos_Tareas_Entregadas' is "& _ 
+                            "DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N9Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property P4_N10() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N10Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'P4_N10' in table 'Vw_Consulta_Alumnos_Tareas_Entregadas' is"& _ 
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N10Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Nombre_Alumno() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.Nombre_AlumnoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_Alumno' in table 'Vw_Consulta_Alumnos_Tareas_Entrega"& _ 
+                            "das' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.Nombre_AlumnoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property grupo_id() As Integer
+            Get
+                Return CType(Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.grupo_idColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.grupo_idColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property seccion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.seccionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'seccion' in table 'Vw_Consulta_Alumnos_Tareas_Entregadas' i"& _ 
+                            "s DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.seccionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property grupo_dsc() As String
+            Get
+                Return CType(Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.grupo_dscColumn),String)
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.grupo_dscColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isaspecto_mat_idNull() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.aspecto_mat_idColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setaspecto_mat_idNull()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.aspecto_mat_idColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isinscripcion_idNull() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.inscripcion_idColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setinscripcion_idNull()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.inscripcion_idColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP1_N1Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP1_N1Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP1_N2Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP1_N2Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP1_N3Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP1_N3Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP1_N4Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP1_N4Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP1_N5Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP1_N5Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP1_N6Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N6Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP1_N6Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N6Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP1_N7Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N7Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP1_N7Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N7Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP1_N8Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N8Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP1_N8Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N8Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP1_N9Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N9Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP1_N9Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N9Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP1_N10Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N10Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP1_N10Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P1_N10Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP2_N1Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP2_N1Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP2_N2Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP2_N2Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP2_N3Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP2_N3Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP2_N4Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP2_N4Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP2_N5Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP2_N5Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP2_N6Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N6Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP2_N6Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N6Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP2_N7Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N7Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP2_N7Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N7Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP2_N8Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N8Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP2_N8Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N8Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP2_N9Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N9Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP2_N9Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N9Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP2_N10Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N10Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP2_N10Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P2_N10Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP3_N1Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP3_N1Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP3_N2Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP3_N2Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP3_N3Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP3_N3Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP3_N4Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP3_N4Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP3_N5Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP3_N5Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP3_N6Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N6Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP3_N6Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N6Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP3_N7Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N7Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP3_N7Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N7Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP3_N8Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N8Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP3_N8Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N8Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP3_N9Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N9Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP3_N9Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N9Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP3_N10Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N10Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP3_N10Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P3_N10Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP4_N1Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N1Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP4_N1Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N1Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP4_N2Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N2Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP4_N2Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N2Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP4_N3Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N3Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP4_N3Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N3Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP4_N4Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N4Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP4_N4Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N4Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP4_N5Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N5Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP4_N5Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N5Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP4_N6Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N6Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP4_N6Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N6Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP4_N7Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N7Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP4_N7Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N7Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP4_N8Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N8Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP4_N8Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N8Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP4_N9Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N9Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP4_N9Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N9Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsP4_N10Null() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N10Column)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetP4_N10Null()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.P4_N10Column) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsNombre_AlumnoNull() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.Nombre_AlumnoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetNombre_AlumnoNull()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.Nombre_AlumnoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsseccionNull() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.seccionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetseccionNull()
+            Me(Me.tableVw_Consulta_Alumnos_Tareas_Entregadas.seccionColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    Partial Public Class Vw_Consulta_Maestros_Coordinadores_TareasRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableVw_Consulta_Maestros_Coordinadores_Tareas = CType(Me.Table,Vw_Consulta_Maestros_Coordinadores_TareasDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property materia_id() As Integer
+            Get
+                Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.materia_idColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.materia_idColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property materia_dsc() As String
+            Get
+                Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.materia_dscColumn),String)
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.materia_dscColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property tarea_id() As Decimal
+            Get
+                Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.tarea_idColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.tarea_idColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property descripcion() As String
+            Get
+                Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.descripcionColumn),String)
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.descripcionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property archivo() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.archivoColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'archivo' in table 'Vw_Consulta_Maestros_Coordinadores_Tarea"& _ 
+                            "s' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.archivoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property archivo_dsc() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.archivo_dscColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'archivo_dsc' in table 'Vw_Consulta_Maestros_Coordinadores_T"& _ 
+                            "areas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.archivo_dscColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property url() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.urlColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'url' in table 'Vw_Consulta_Maestros_Coordinadores_Tareas' i"& _ 
+                            "s DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.urlColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property aspecto_mat_id() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.aspecto_mat_idColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'aspecto_mat_id' in table 'Vw_Consulta_Maestros_Coordinadore"& _ 
+                            "s_Tareas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.aspecto_mat_idColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property fecha_entrega() As Date
+            Get
+                Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.fecha_entregaColumn),Date)
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.fecha_entregaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property maestro_id() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.maestro_idColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'maestro_id' in table 'Vw_Consulta_Maestros_Coordinadores_Ta"& _ 
+                            "reas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.maestro_idColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property seccion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.seccionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'seccion' in table 'Vw_Consulta_Maestros_Coordinadores_Tarea"& _ 
+                            "s' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.seccionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property maestro_nombre() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.maestro_nombreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'maestro_nombre' in table 'Vw_Consulta_Maestros_Coordinadore"& _ 
+                            "s_Tareas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.maestro_nombreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property coordinador_id() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.coordinador_idColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'coordinador_id' in table 'Vw_Consulta_Maestros_Coordinadore"& _ 
+                            "s_Tareas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.coordinador_idColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property coordinador_nombre() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.coordinador_nombreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'coordinador_nombre' in table 'Vw_Consulta_Maestros_Coordina"& _ 
+                            "dores_Tareas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.coordinador_nombreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property coordinador_usuario() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.coordinador_usuarioColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'coordinador_usuario' in table 'Vw_Consulta_Maestros_Coordin"& _ 
+                            "adores_Tareas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.coordinador_usuarioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property grupo_dsc() As String
+            Get
+                Return CType(Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.grupo_dscColumn),String)
+            End Get
+            Set
+                Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.grupo_dscColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsarchivoNull() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.archivoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetarchivoNull()
+            Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.archivoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isarchivo_dscNull() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.archivo_dscColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setarchivo_dscNull()
+            Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.archivo_dscColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsurlNull() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.urlColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SeturlNull()
+            Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.urlColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Isaspecto_mat_idNull() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.aspecto_mat_idColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setaspecto_mat_idNull()
+            Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.aspecto_mat_idColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Ismaestro_idNull() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.maestro_idColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setmaestro_idNull()
+            Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.maestro_idColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsseccionNull() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.seccionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetseccionNull()
+            Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.seccionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function Ismaestro_nombreNull() As Boolean
+            Return Me.IsNull(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.maestro_nombreColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Setmaestro_nombreNull()
+            Me(Me.tableVw_Consulta_Maestros_Coordinadores_Tareas.maestro_nombreColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+End Class

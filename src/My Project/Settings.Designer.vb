@@ -20,7 +20,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString), _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=garsaza;User ID=garsaza;Password=garsaza")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=garsaza;User ID=garsaza;Password=garsaza;Persist Security Info=True")> _
         Public ReadOnly Property garsazaCS() As String
             Get
                 Return CType(Me("garsazaCS"), String)
