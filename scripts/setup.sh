@@ -14,5 +14,6 @@ if [ ${#need[@]} -gt 0 ]; then
   apt-get install -y -q "${need[@]}"
 fi
 
+# GARSAZA_DB and GARSAZA_PORT pick another database and stand-in port (default garsaza, 1433).
 bash "$top/database/load.sh"
-bash "$top/stubs/SqlServer/start.sh"
+bash "$top/stubs/SqlServer/start.sh" port="${GARSAZA_PORT:-1433}"

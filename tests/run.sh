@@ -7,6 +7,9 @@ cd "$top"
 bash scripts/setup.sh || { echo "setup failed"; echo "0 passed, 1 failed"; exit 1; }
 dotnet build tests/garsaza.Tests/garsaza.Tests.vbproj -v q -nologo || { echo "build failed"; echo "0 passed, 1 failed"; exit 1; }
 out=tests/garsaza.Tests/bin/Debug/net48
+if [ -n "${GARSAZA_DB:-}${GARSAZA_PORT:-}" ]; then
+  sed -i "s/127.0.0.1,1433;Initial Catalog=garsaza;/127.0.0.1,${GARSAZA_PORT:-1433};Initial Catalog=${GARSAZA_DB:-garsaza};/" "$out/garsaza.Tests.dll.config"
+fi
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 mkdir -p tests/results
 cd "$out"
