@@ -520,6 +520,9 @@ Namespace Infragistics.Win.UltraWinGrid
                     Dim c = If(keepColumn >= 0 AndAlso keepColumn < Columns.Count AndAlso Columns(keepColumn).Visible, Columns(keepColumn), FirstVisibleColumn())
                     If c IsNot Nothing Then CurrentCell = target.Cells(c.Index)
                 End If
+                ' The rows come in with none selected, as the grid's own rows do: a DataGridView
+                ' selecting full rows selects its current row.
+                ClearSelection()
             Finally
                 _quiet -= 1
             End Try
