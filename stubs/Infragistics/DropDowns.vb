@@ -36,9 +36,14 @@ Namespace Infragistics.Win.UltraWinGrid
             End Set
         End Property
 
-        ''' <summary>The rows behind the drop-down, without its binding's position.</summary>
+        ''' <summary>
+        ''' The rows behind the drop-down, without its binding's position. A binding source over a
+        ''' DataSet gives its table's rows: while the form still initializes (the grid binds before
+        ''' the binding source's EndInit) its own List is an empty stand-in list.
+        ''' </summary>
         Friend Function GetList() As Object
             Dim bs = TryCast(_dataSource, BindingSource)
+            If bs IsNot Nothing AndAlso TypeOf bs.DataSource Is System.Data.DataSet AndAlso bs.DataMember <> "" Then Return ListHelper.GetList(bs.DataSource, bs.DataMember)
             If bs IsNot Nothing Then Return bs.List
             Return ListHelper.GetList(_dataSource)
         End Function

@@ -28,6 +28,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _dirtyRow As DataGridViewRow
         Private _lastRow As DataGridViewRow
         Private _templateRow As DataGridViewRow
+        Private _addRowEdited As Boolean
         Private _editorOverride As Object
         Private _hasEditorOverride As Boolean
         Private ReadOnly _filterBoxes As New Dictionary(Of DataGridViewColumn, TextBox)
@@ -591,7 +592,15 @@ Namespace Infragistics.Win.UltraWinGrid
             MyBase.OnCurrentCellChanged(e)
             Dim previous = _lastRow
             _lastRow = CurrentRow
-            If _quiet = 0 AndAlso previous IsNot Nothing AndAlso previous IsNot CurrentRow Then LeaveRow(previous)
+            ' Mono's EndEdit in the add row makes it a row and moves the current cell down to the next
+            ' add row: the row being typed is not left, so it stays pending and keeps the current cell.
+            Dim bounced = _addRowEdited AndAlso previous IsNot Nothing AndAlso previous.Tag Is Nothing AndAlso CurrentRow IsNot Nothing AndAlso CurrentRow.IsNewRow
+            _addRowEdited = False
+            If _quiet = 0 AndAlso previous IsNot Nothing AndAlso previous IsNot CurrentRow AndAlso Not bounced Then LeaveRow(previous)
+            If bounced AndAlso IsHandleCreated Then
+                Dim column = CurrentCell.ColumnIndex
+                BeginInvoke(New MethodInvoker(Sub() If previous.DataGridView Is Me AndAlso previous.Index >= 0 Then CurrentCell = previous.Cells(column)))
+            End If
             If CurrentRow IsNot Nothing AndAlso CurrentRow.IsNewRow Then InitializeAddRow(CurrentRow)
             If _quiet > 0 OrElse _cm Is Nothing OrElse CurrentRow Is Nothing OrElse CurrentRow.Tag Is Nothing Then Return
             Dim idx = IndexOfItem(CurrentRow.Tag)
@@ -825,6 +834,7 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
 
         Protected Overrides Sub OnCellEndEdit(e As DataGridViewCellEventArgs)
+            _addRowEdited = e.RowIndex >= 0 AndAlso MyBase.Rows(e.RowIndex).IsNewRow
             MyBase.OnCellEndEdit(e)
             If _hasEditorOverride Then
                 _hasEditorOverride = False
