@@ -8,6 +8,7 @@ Public Module App
     ''' <summary>Shows frmMain and presses Validar with the user and password given.</summary>
     Public Function Validate(user As String, password As String) As garsaza.frmMain
         Dialogs.Start()
+        UseTestConnection()
         Dim main As New garsaza.frmMain()
         main.Show()
         Pump()
@@ -17,6 +18,16 @@ Public Module App
         Pump()
         Return main
     End Function
+
+    ''' <summary>
+    ''' Under Mono the program's My.Settings reads the runner's own .exe.config, not this test
+    ''' assembly's, and so falls back to its default connection string; give it the one this
+    ''' run's configuration names (tests/run.sh writes the database and port chosen).
+    ''' </summary>
+    Private Sub UseTestConnection()
+        Dim settings = CType(GetType(garsaza.frmMain).Assembly.GetType("garsaza.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+        settings("garsazaCS") = System.Configuration.ConfigurationManager.ConnectionStrings("garsaza.My.MySettings.garsazaCS").ConnectionString
+    End Sub
 
     ''' <summary>Validates, picks the first school and presses Ingresar.</summary>
     Public Function Login(Optional user As String = Admin, Optional password As String = AdminPassword) As garsaza.frmMain
