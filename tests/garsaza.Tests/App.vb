@@ -8,6 +8,7 @@ Public Module App
     ''' <summary>Shows frmMain and presses Validar with the user and password given.</summary>
     Public Function Validate(user As String, password As String) As garsaza.frmMain
         Dialogs.Start()
+        UseTestConnection()
         Dim main As New garsaza.frmMain()
         main.Show()
         Pump()
@@ -17,6 +18,17 @@ Public Module App
         Pump()
         Return main
     End Function
+
+    ''' <summary>
+    ''' Points the program's My.Settings.garsazaCS at the test config's connection string (the one
+    ''' tests/run.sh sets to GARSAZA_DB and GARSAZA_PORT): in the test's AppDomain Mono's settings
+    ''' provider finds no entry assembly and would keep the compiled-in default.
+    ''' </summary>
+    Private Sub UseTestConnection()
+        Dim kind = GetType(garsaza.frmMain).Assembly.GetType("garsaza.My.MySettings")
+        Dim settings = CType(kind.GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+        settings("garsazaCS") = System.Configuration.ConfigurationManager.ConnectionStrings("garsaza.My.MySettings.garsazaCS").ConnectionString
+    End Sub
 
     ''' <summary>Validates, picks the first school and presses Ingresar.</summary>
     Public Function Login(Optional user As String = Admin, Optional password As String = AdminPassword) As garsaza.frmMain
