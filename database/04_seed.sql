@@ -109,7 +109,7 @@ INSERT INTO Soporte_Opciones (opcion_dsc, llave, modulo, formulario) VALUES
     ('Consulta Avance',          'grpCoordinacionConsultaNotasAvance',       'COORDINACION', 'frmConsultaNotasAvance'),
     ('Consulta Maestros',        'grpCoordinacionConsultaMaestros',          'COORDINACION', 'frmCoordinadoresMaestros'),
     ('Consulta Tareas',          'grpCoordinacionConsultaTareas',            'COORDINACION', 'frmCoordinadoresMaestrosTareas'),
-    ('Tareas Entregadas',        'grpCoordinacionTareasEntregadas',          'COORDINACION', 'frmNotasTareasEntregadas'),
+    ('Tareas Entregadas',        'grpCoordinacionTareasEntregadas',          'COORDINACION', 'frmNotasTareasEstadistica'),
     ('Conceptos',                'grpPagosYCobrosConceptos',                 'PAGOS Y COBROS', 'frmConceptos'),
     ('Documentos Válidos',       'grpPagosYCobrosDocumentosValidos',         'PAGOS Y COBROS', 'frmDocumentosValidos'),
     ('Planes de Pago',           'grpPagosYCobrosPlanesdePago',              'PAGOS Y COBROS', 'frmGruposPlanesPago'),

@@ -89,8 +89,10 @@ Public Class frmMain
             Dim t As Type = Type.GetType("garsaza." & Formulario)
             Dim myNewForm As Object = Activator.CreateInstance(t)
 
-            t.InvokeMember("Show", BindingFlags.InvokeMethod, Nothing, myNewForm, Nothing)
+            ' The parent is set before Show: under Mono a form shown first and parented after
+            ' runs its Load twice, and a tool-window form then fails with an invalid cast.
             CType(myNewForm, Form).MdiParent = Padre
+            t.InvokeMember("Show", BindingFlags.InvokeMethod, Nothing, myNewForm, Nothing)
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
