@@ -132,7 +132,7 @@ Public Class SecurityTests
     ''' <summary>
     ''' An option added to a profile (frmPerfiles, frmPerfilesOpciones, frmPerfilesOpcionesAddShort)
     ''' shows its tool at the next login of a new user of that profile, and is gone again once
-    ''' removed.
+    ''' removed. A profile takes an option once.
     ''' </summary>
     <Fact>
     Public Sub ProfileOptionAddedAndRemovedShowsAtTheNextLogin()
@@ -140,7 +140,11 @@ Public Class SecurityTests
         Dim main = Login()
         AddUser(Tool(main, "grpSeguridadUsuarios"), "DIRECTOR " & user, user, "clave", "DIRECTOR ACADEMICO")
         Dim perfiles = Tool(main, "grpSeguridadPerfiles")
-        OpenProfileOptions(perfiles, "DIRECTOR ACADEMICO", Sub(o) AddOption(o, "DIRECTOR ACADEMICO", "Regiones", True, True, True))
+        OpenProfileOptions(perfiles, "DIRECTOR ACADEMICO", Sub(o)
+                                                               AddOption(o, "DIRECTOR ACADEMICO", "Regiones", True, True, True)
+                                                               AddOption(o, "DIRECTOR ACADEMICO", "Regiones", True, True, True)
+                                                               Assert.Equal("Esta ingresando un registro que ya existe", Dialogs.Last)
+                                                           End Sub)
         main.Close()
 
         main = Login(user, "clave")
@@ -310,7 +314,7 @@ Public Class SecurityTests
     ''' <summary>
     ''' frmUsuarios' teachers of a coordinator (frmCoordinadoresMaestros,
     ''' frmCoordinadoresMaestrosAdd): the teacher is stored and listed; a user of another profile
-    ''' gets the program's message.
+    ''' gets the program's message; a teacher a coordinator has is kept, with the reference message.
     ''' </summary>
     <Fact>
     Public Sub TeachersAreAssignedToACoordinator()
@@ -343,10 +347,13 @@ Public Class SecurityTests
         Assert.Contains("Se ha realizado el proceso de asignación", Dialogs.Messages)
         Assert.Equal({"ENSENA " & teacher}, listed)
 
-        ' Only a coordinator can get teachers.
+        ' Only a coordinator can get teachers; a teacher assigned to one is not deleted.
         SelectRow(users, RowWith(users, "usuario", teacher))
         ToolButton(f, "btnAsignarMaestros").PerformClick()
         Assert.Equal("El perfil del usuario al que le quiere asignar maestros debe ser Coordinador", Dialogs.Last)
+        ToolButton(f, "btnEliminar").PerformClick()
+        Assert.Equal("Ese registro tiene algúna restricción por referencia", Dialogs.Last)
+        RowWith(users, "usuario", teacher)
         Done(main)
     End Sub
 
@@ -483,7 +490,10 @@ Public Class SecurityTests
                                                Find(Of CheckBox)(d, "checkAgregar").Checked = agregar
                                                Find(Of CheckBox)(d, "checkActualizar").Checked = actualizar
                                                Find(Of CheckBox)(d, "checkEliminar").Checked = eliminar
-                                               Later(d, Sub() Find(Of Button)(d, "btnGuardar").PerformClick())
+                                               Later(d, Sub()
+                                                            Find(Of Button)(d, "btnGuardar").PerformClick()
+                                                            If d.Visible Then d.Close()
+                                                        End Sub)
                                            End Sub))
         ToolButton(opciones, "btnAgregarOpcion").PerformClick()
         Dim grid = Find(Of UltraGrid)(opciones, "Vw_Consulta_Perfiles_OpcionesUltraGrid")
