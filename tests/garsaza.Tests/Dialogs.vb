@@ -65,7 +65,16 @@ Public NotInheritable Class Dialogs
                     f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                 End If
             ElseIf Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) AndAlso Seen.Add(f) Then
-                CType(Answers.Dequeue(), Action(Of Form))(f)
+                ' Mono does not run a timer's Tick again while it is running, so the dialogs the
+                ' action opens (its messages, look-ups) are answered by a timer of their own.
+                Dim inner As New Timer With {.Interval = 50}
+                AddHandler inner.Tick, AddressOf Tick
+                inner.Start()
+                Try
+                    CType(Answers.Dequeue(), Action(Of Form))(f)
+                Finally
+                    inner.Dispose()
+                End Try
             End If
         Next
     End Sub
