@@ -460,18 +460,45 @@ Namespace Infragistics.Win.UltraWinSchedule
             End Set
         End Property
 
+        ''' <summary>Nothing (or DBNull) empties the box, and Value is Nothing until a date is chosen.</summary>
         Public Shadows Property Value As Object
             Get
+                If _empty Then Return Nothing
                 Return MyBase.Value
             End Get
             Set(value As Object)
-                If value Is Nothing OrElse TypeOf value Is DBNull OrElse Not IsDate(value) Then Return
+                If value Is Nothing OrElse TypeOf value Is DBNull Then
+                    _empty = True
+                    Format = DateTimePickerFormat.Custom
+                    CustomFormat = " "
+                    Return
+                End If
+                If Not IsDate(value) Then Return
                 Dim d = CDate(value)
                 If d < MinDate Then d = MinDate
                 If d > MaxDate Then d = MaxDate
+                Shown()
                 MyBase.Value = d
             End Set
         End Property
+
+        Private _empty As Boolean
+
+        Private Sub Shown()
+            If Not _empty Then Return
+            _empty = False
+            Format = DateTimePickerFormat.Short
+        End Sub
+
+        Protected Overrides Sub OnValueChanged(e As EventArgs)
+            Shown()
+            MyBase.OnValueChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnCloseUp(e As EventArgs)
+            Shown()
+            MyBase.OnCloseUp(e)
+        End Sub
 
         Protected Overrides Sub OnDropDown(e As EventArgs)
             RaiseEvent BeforeDropDown(Me, New CancelEventArgs())
