@@ -111,14 +111,15 @@ Public Class StudentTests
         Plan(grupo, Concept(Unique("COLEGIATURA")), 350.25D, Date.Today.AddDays(-40))
         Plan(grupo, Concept(Unique("COLEGIATURA")), 410.5D, Date.Today.AddDays(200))
         EnrolmentTests.Enrol(main, alumno, grupo, "A", True)
+        Dialogs.Messages.Clear()
 
         Dim f = Tool(main, "grpControlAlumnosFamilias")
         Dim grid = Find(Of UltraGrid)(f, "FamiliasUltraGrid")
         Pick(grid, "familia_id", familia)
         Dim statement = Report(Sub() ClickItem(f, "ImprimirEstadodeCuenta"), "ESTADO DE CUENTA FAMILIA")
         Assert.Contains(name, statement)
-        Assert.Contains("350.25", statement)
-        Assert.DoesNotContain("410.5", statement)
+        Assert.Contains(350.25D.ToString(), statement)
+        Assert.DoesNotContain(410.5D.ToString(), statement)
 
         Dim sheet = Report(Sub() ClickItem(f, "btnImprimir"), "FICHA DE FAMILIAS LLENA")
         Assert.Contains(name, sheet)
@@ -127,7 +128,7 @@ Public Class StudentTests
         Assert.DoesNotContain(name, blank)
         Dim all = Report(Sub() ClickItem(f, "btnImprimirTodas"), "FICHA DE FAMILIAS TODAS")
         Assert.Contains(name, all)
-        Assert.DoesNotContain(Dialogs.Messages, Function(m) m.Contains("Could not find") OrElse m.Contains("no se"))
+        Assert.All(Dialogs.Messages, Sub(m) Assert.StartsWith("Desea imprimir", m))
         main.Close()
     End Sub
 
