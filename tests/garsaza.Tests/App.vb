@@ -5,16 +5,6 @@ Public Module App
     Public Const Admin As String = "admin"
     Public Const AdminPassword As String = "admin"
 
-    ''' <summary>
-    ''' Inside the test domain Mono's settings provider finds no configuration file for the program
-    ''' and falls back to the compiled default connection string; the program gets this run's one.
-    ''' </summary>
-    Sub New()
-        Dim settings = GetType(garsaza.frmMain).Assembly.GetType("garsaza.My.MySettings").GetProperty("Default").GetValue(Nothing)
-        CType(settings, Configuration.ApplicationSettingsBase)("garsazaCS") =
-            Configuration.ConfigurationManager.ConnectionStrings("garsaza.My.MySettings.garsazaCS").ConnectionString
-    End Sub
-
     ''' <summary>Shows frmMain and presses Validar with the user and password given.</summary>
     Public Function Validate(user As String, password As String) As garsaza.frmMain
         Dialogs.Start()
