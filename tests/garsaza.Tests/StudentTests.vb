@@ -6,7 +6,6 @@ Imports System.Reflection
 Imports Infragistics.Win.UltraWinEditors
 Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win.UltraWinListView
-Imports Infragistics.Win.UltraWinTabControl
 
 ''' <summary>
 ''' Students and families, each through its ribbon tool and the forms it opens. Rows that belong to
