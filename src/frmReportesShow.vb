@@ -85,6 +85,14 @@ Public Class frmReportesShow
                     Me.Report1.Dictionary.Connections(0).ConnectionString = My.Settings.garsazaCS
                     Me.Report1.Show()
 
+                Case "ESTADO DE CUENTA TODOS"
+
+                    Me.Report1.Preview = Me.Reporte
+                    Me.Report1.Load(vnombrereporte + "EstadodeCuentaTodos.frx")
+                    Me.Report1.SetParameterValue("pFechaVencimiento", g_fecha_vencimiento_reporte)
+                    Me.Report1.Dictionary.Connections(0).ConnectionString = My.Settings.garsazaCS
+                    Me.Report1.Show()
+
                 Case "ESTADO DE CUENTA"
 
                     ' Any value other than "Familia" selects the per-student statement. Both

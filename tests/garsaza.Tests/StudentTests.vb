@@ -119,6 +119,9 @@ Public Class StudentTests
         Assert.Contains(name, statement)
         Assert.Contains(350.25D.ToString(), statement)
         Assert.DoesNotContain(410.5D.ToString(), statement)
+        Dim everyFamily = Report(Sub() ClickItem(f, "ImprimirEstadodeCuentaTodos"), "ESTADO DE CUENTA TODOS")
+        Assert.Contains("Familia " & familia.ToString(), everyFamily)
+        Assert.Contains(350.25D.ToString(), everyFamily)
 
         Dim sheet = Report(Sub() ClickItem(f, "btnImprimir"), "FICHA DE FAMILIAS LLENA")
         Assert.Contains(name, sheet)
