@@ -341,16 +341,16 @@ INNER JOIN Grupos g ON g.grupo_id = i.grupo_id
 INNER JOIN Ciclos c ON c.ciclo_id = g.ciclo_id;
 
 -- The grade of a subject in each period: the sum of its aspects included in the average;
--- the year's grade weighs the periods with the subject's percentages (p1..p4), or averages
--- them when no percentage is set.
+-- the year's grade weighs the periods with the subject's weights (p1..p4, fractions), or
+-- averages them when no weight is set.
 CREATE VIEW Vw_Consulta_Alumnos_Notas_Materia AS
 SELECT x.ciclo_id, x.grupo_dsc, x.seccion, x.nombre_alumno, x.materia_dsc,
        x.p1_nota, x.p2_nota, x.p3_nota, x.p4_nota,
        CASE
            WHEN COALESCE(x.p1, x.p2, x.p3, x.p4) IS NULL
                THEN nota_promedio(x.p1_nota, x.p2_nota, x.p3_nota, x.p4_nota)
-           ELSE round(COALESCE(x.p1_nota * x.p1, 0) / 100 + COALESCE(x.p2_nota * x.p2, 0) / 100
-                    + COALESCE(x.p3_nota * x.p3, 0) / 100 + COALESCE(x.p4_nota * x.p4, 0) / 100, 2)
+           ELSE round(COALESCE(x.p1_nota * x.p1, 0) + COALESCE(x.p2_nota * x.p2, 0)
+                    + COALESCE(x.p3_nota * x.p3, 0) + COALESCE(x.p4_nota * x.p4, 0), 2)
        END AS Nota_Anual
 FROM (
     SELECT c.ciclo_dsc AS ciclo_id, g.grupo_dsc, i.seccion,

@@ -1458,7 +1458,8 @@ BEGIN
 END;
 $$;
 
--- The weight of each period in the subject's year grade.
+-- The weight of each period in the subject's year grade: the forms send percentages as typed
+-- (25), the table keeps fractions (0.25).
 CREATE FUNCTION sp_grupo_materia_actualiza(
     asignacion_id integer DEFAULT NULL,
     p1 numeric DEFAULT NULL,
@@ -1472,8 +1473,8 @@ DECLARE
     p ALIAS FOR $1;
 BEGIN
     UPDATE Grupos_Materias gm
-       SET p1 = sp_grupo_materia_actualiza.p1, p2 = sp_grupo_materia_actualiza.p2,
-           p3 = sp_grupo_materia_actualiza.p3, p4 = sp_grupo_materia_actualiza.p4
+       SET p1 = sp_grupo_materia_actualiza.p1 / 100, p2 = sp_grupo_materia_actualiza.p2 / 100,
+           p3 = sp_grupo_materia_actualiza.p3 / 100, p4 = sp_grupo_materia_actualiza.p4 / 100
      WHERE gm.asignacion_id = p;
 END;
 $$;
@@ -1761,8 +1762,8 @@ LANGUAGE sql STABLE AS $$
     SELECT x.codigo_alterno, x.alumno, x.materia_dsc, x.n1, x.n2, x.n3, x.n4,
            CASE
                WHEN COALESCE(x.p1, x.p2, x.p3, x.p4) IS NULL THEN nota_promedio(x.n1, x.n2, x.n3, x.n4)
-               ELSE round(COALESCE(x.n1 * x.p1, 0) / 100 + COALESCE(x.n2 * x.p2, 0) / 100
-                        + COALESCE(x.n3 * x.p3, 0) / 100 + COALESCE(x.n4 * x.p4, 0) / 100, 2)
+               ELSE round(COALESCE(x.n1 * x.p1, 0) + COALESCE(x.n2 * x.p2, 0)
+                        + COALESCE(x.n3 * x.p3, 0) + COALESCE(x.n4 * x.p4, 0), 2)
            END
     FROM (
         SELECT a.codigo_alterno,

@@ -73,7 +73,9 @@ INSERT INTO Soporte_Periodos_Academicos (periodo_id, periodo_dsc, estatus_id) VA
     ('4', 'CUARTO BIMESTRE', 'IN');
 
 -- ---------------------------------------------------------------- options of the ribbon
--- llave = the ribbon tool's key in frmMain, formulario = the form it opens.
+-- llave = the ribbon tool's key in frmMain, formulario = the form it opens. Notas opens the
+-- aspects screen (frmGruposMateriasAspectosMaestros, every row for the administrator): frmNotas
+-- takes its aspect (Tag) and section (lblSeccion2) from that screen's double click.
 INSERT INTO Soporte_Opciones (opcion_dsc, llave, modulo, formulario) VALUES
     ('Colegios',                 'grpGeneralesColegios',                     'GENERALES', 'frmColegios'),
     ('Ciclos Escolares',         'grpGeneralesCiclosEscolares',              'GENERALES', 'frmCiclos'),
@@ -100,7 +102,7 @@ INSERT INTO Soporte_Opciones (opcion_dsc, llave, modulo, formulario) VALUES
     ('Grupos/Materias',          'grpControlAcademicoGruposMaterias',        'CONTROL ACADEMICO', 'frmGruposMaterias'),
     ('Materias/Aspectos',        'grpControlAcademicoMateriasAspectos',      'CONTROL ACADEMICO', 'frmGruposMateriasAspectos'),
     ('Materias/Maestros',        'grpControlAcademicoMateriasMaestros',      'CONTROL ACADEMICO', 'frmGruposMateriasMaestros'),
-    ('Notas',                    'grpControlAcademicoNotas',                 'CONTROL ACADEMICO', 'frmNotas'),
+    ('Notas',                    'grpControlAcademicoNotas',                 'CONTROL ACADEMICO', 'frmGruposMateriasAspectosMaestros'),
     ('Boletas',                  'grpControlAcademicoBoletas',               'CONTROL ACADEMICO', 'frmConsultaFiltrosBoletas'),
     ('Solicitudes de Material',  'grpControlAcademicoSolicitudesdeMaterial', 'CONTROL ACADEMICO', 'frmMaterialesSolicitudes'),
     ('Notas Coordinación',       'grpCoordinacionNotas',                     'COORDINACION', 'frmConsultaInscripciones'),
