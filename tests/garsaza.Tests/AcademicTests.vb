@@ -1,0 +1,430 @@
+Imports System.Configuration
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports Infragistics.Win.UltraWinEditors
+Imports Infragistics.Win.UltraWinGrid
+
+''' <summary>
+''' Groups and subjects, subjects and aspects, grade entry, report cards and material requests,
+''' run from the ribbon of Control académico as the administrator.
+''' </summary>
+Public Class AcademicTests
+
+    ''' <summary>A group of the active cycle with a subject and an aspect in the catalogues and one student in section A.</summary>
+    Private Class Klass
+        Public Group, Subject, Aspect, Student As String
+        Public GroupId, SubjectId, FamilyId As Integer
+        Public AspectId, EnrolmentId As Long
+    End Class
+
+    ' ------------------------------------------------------------ data
+
+    Private Shared Function Db(sql As String, ParamArray args() As Object) As Object
+        Using con As New SqlConnection(ConfigurationManager.ConnectionStrings("garsaza.My.MySettings.garsazaCS").ConnectionString)
+            con.Open()
+            Dim cmd As New SqlCommand(sql, con)
+            For i = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, If(args(i), DBNull.Value))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function NewClass(Optional tipoBoleta As String = Nothing) As Klass
+        Dim k As New Klass
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        k.Group = "GRUPO " & tag
+        k.Subject = "MATERIA " & tag
+        k.Aspect = "ASPECTO " & tag
+        k.Student = "ALUMNO" & tag
+        k.GroupId = CInt(Db("INSERT INTO Grupos (grupo_dsc, ciclo_id, colegio_id, tipo_boleta) VALUES (@p0, (SELECT ciclo_id FROM Ciclos WHERE estatus_id = 'AC'), (SELECT min(colegio_id) FROM Colegios), @p1); SELECT SCOPE_IDENTITY()", k.Group, tipoBoleta))
+        k.SubjectId = CInt(Db("INSERT INTO Materias (materia_dsc) VALUES (@p0); SELECT SCOPE_IDENTITY()", k.Subject))
+        k.AspectId = CLng(Db("INSERT INTO Aspectos_Evaluacion (aspecto_dsc) VALUES (@p0); SELECT SCOPE_IDENTITY()", k.Aspect))
+        k.FamilyId = CInt(Db("INSERT INTO Familias (codigo_alterno) VALUES (@p0); SELECT SCOPE_IDENTITY()", "F" & tag))
+        k.EnrolmentId = Enrol(k, "A" & tag, k.Student)
+        Return k
+    End Function
+
+    Private Shared Function Enrol(k As Klass, code As String, surname As String, Optional family As Integer = 0) As Long
+        Dim student = CInt(Db("INSERT INTO Alumnos (familia_id, codigo_alterno, alumno_nombres, alumno_apellidos) VALUES (@p0, @p1, 'ANA', @p2); SELECT SCOPE_IDENTITY()", If(family = 0, k.FamilyId, family), code, surname))
+        Return CLng(Db("INSERT INTO Alumnos_Inscripciones (alumno_id, grupo_id, seccion, estatus_id) VALUES (@p0, @p1, 'A', 'AC'); SELECT SCOPE_IDENTITY()", student, k.GroupId))
+    End Function
+
+    Private Shared Function Assignment(k As Klass) As Integer
+        Return CInt(Db("SELECT asignacion_id FROM Grupos_Materias WHERE grupo_id = @p0 AND materia_id = @p1", k.GroupId, k.SubjectId))
+    End Function
+
+    ' ------------------------------------------------------------ driving the program
+
+    ''' <summary>Clicks a toolbar button of the form, found by name.</summary>
+    Private Shared Sub Press(f As Form, name As String)
+        For Each strip In AllControls(f).OfType(Of ToolStrip)()
+            For Each item As ToolStripItem In strip.Items
+                If item.Name = name Then
+                    item.PerformClick()
+                    Pump()
+                    Return
+                End If
+            Next
+        Next
+        Assert.Fail("no button " & name & " on " & f.Name)
+    End Sub
+
+    Private Shared Sub Click(f As Form, name As String)
+        Find(Of Button)(f, name).PerformClick()
+        Pump()
+    End Sub
+
+    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Dim found As New List(Of Control)
+        For Each c As Control In parent.Controls
+            found.Add(c)
+            found.AddRange(AllControls(c))
+        Next
+        Return found
+    End Function
+
+    Private Shared Function GridOf(f As Form) As UltraGrid
+        Return AllControls(f).OfType(Of UltraGrid)().First()
+    End Function
+
+    ''' <summary>The index of the grid's row whose cell holds the value.</summary>
+    Private Shared Function RowOf(grid As UltraGrid, key As String, value As Object) As Integer
+        For i = 0 To grid.Rows.Count - 1
+            If Equals(CStr(grid.Rows(i).Cells(key).Value), CStr(value)) Then Return i
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>Selects and activates the rows, as clicks on them do.</summary>
+    Private Shared Sub Pick(grid As UltraGrid, ParamArray indexes() As Integer)
+        Dim view As DataGridView = grid
+        view.ClearSelection()
+        grid.ActiveRow = grid.Rows(indexes(0))
+        For Each i In indexes
+            view.Rows(i).Selected = True
+        Next
+    End Sub
+
+    Private Shared Sub DoubleClick(grid As UltraGrid, index As Integer)
+        Dim view As DataGridView = grid
+        Dim column = view.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, index)})
+        Pump()
+    End Sub
+
+    Private failure As Exception
+
+    ''' <summary>
+    ''' An answer for the next modal form of the program: the body runs from that form's own message
+    ''' loop (the dialog helper's timer does not fire again while its handler runs, so the message
+    ''' boxes the body raises would stay unanswered); a failure inside it is rethrown by Check, and the form is closed if the body left it open.
+    ''' </summary>
+    Private Function Modal(body As Action(Of Form)) As Action(Of Form)
+        Return Sub(f)
+                   opened.Add(f)
+                   f.BeginInvoke(New MethodInvoker(
+                       Sub()
+                           Try
+                               body(f)
+                           Catch ex As Exception
+                               If failure Is Nothing Then failure = ex
+                           Finally
+                               If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                           End Try
+                       End Sub))
+               End Sub
+    End Function
+
+    Private Sub Check()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Private ReadOnly opened As New List(Of Form)
+
+    ''' <summary>
+    ''' Closes the program and disposes the modal forms it showed (the program leaves them to the
+    ''' finalizer, where Mono fails laying out their navigators once the domain unloads).
+    ''' </summary>
+    Private Sub Finish(main As Form)
+        main.Close()
+        For Each f In opened
+            f.Dispose()
+        Next
+        Pump()
+    End Sub
+
+    Private Shared Sub SetPct(f As Form, p1 As Object, p2 As Object, p3 As Object, p4 As Object)
+        Find(Of UltraNumericEditor)(f, "txtPctP1").Value = p1
+        Find(Of UltraNumericEditor)(f, "txtPctP2").Value = p2
+        Find(Of UltraNumericEditor)(f, "txtPctP3").Value = p3
+        Find(Of UltraNumericEditor)(f, "txtPctP4").Value = p4
+    End Sub
+
+    Private Shared Function Pcts(f As Form) As Object()
+        Return {Find(Of UltraNumericEditor)(f, "txtPctP1").Value, Find(Of UltraNumericEditor)(f, "txtPctP2").Value,
+                Find(Of UltraNumericEditor)(f, "txtPctP3").Value, Find(Of UltraNumericEditor)(f, "txtPctP4").Value}
+    End Function
+
+    Private Shared Function StoredPcts(asignacion As Integer) As Decimal?()
+        Return {"p1", "p2", "p3", "p4"}.Select(
+            Function(c)
+                Dim v = Db("SELECT " & c & " FROM Grupos_Materias WHERE asignacion_id = @p0", asignacion)
+                Return If(IsDBNull(v), CType(Nothing, Decimal?), CDec(v))
+            End Function).ToArray()
+    End Function
+
+    ''' <summary>Adds the class's subject to its group through frmGruposMaterias' Agregar button.</summary>
+    Private Sub AddSubject(screen As Form, k As Klass, p1 As Object, p2 As Object, p3 As Object, p4 As Object)
+        Dialogs.Answer(Modal(Sub(f)
+                                 Assert.IsType(Of garsaza.frmGruposMateriasAddShort)(f)
+                                 Find(Of UltraComboEditor)(f, "ListaGrupos").Value = k.GroupId
+                                 Find(Of UltraComboEditor)(f, "ListaMaterias").Value = k.SubjectId
+                                 SetPct(f, p1, p2, p3, p4)
+                                 Click(f, "btnGuardar")
+                             End Sub))
+        Press(screen, "btnAgregar")
+        Check()
+    End Sub
+
+    ' ------------------------------------------------------------ groups and subjects
+
+    <Fact>
+    Public Sub SubjectAddedToGroupKeepsItsPeriodPercentages()
+        Dim k = NewClass()
+        Dim main = Login()
+        Dim screen = Tool(main, "grpControlAcademicoGruposMaterias")
+        Assert.IsType(Of garsaza.frmGruposMaterias)(screen)
+        AddSubject(screen, k, 25, 25, 30, 20)
+        Assert.Equal("Se ha realizado el proceso de asignación", Dialogs.Last)
+        Dim grid = GridOf(screen)
+        Dim row = RowOf(grid, "grupo_dsc", k.Group)
+        Assert.True(row >= 0)
+        Assert.Equal(1D, CDec(grid.Rows(row).Cells("Pct_Final").Value))
+        Assert.Equal(New Decimal?() {0.25D, 0.25D, 0.3D, 0.2D}, StoredPcts(Assignment(k)))
+
+        ' The edit form shows the percentages as they were typed and saves them back unchanged.
+        Dim shown As Object() = Nothing
+        Dialogs.Answer(Modal(Sub(f)
+                                 shown = Pcts(f)
+                                 Find(Of UltraNumericEditor)(f, "txtPctP4").Value = 15
+                                 Assert.Equal(95D, CDec(Find(Of UltraNumericEditor)(f, "txtPctFinal").Value))
+                                 Click(f, "btnGuardar")
+                             End Sub))
+        DoubleClick(grid, row)
+        Check()
+        Assert.Equal({25D, 25D, 30D, 20D}, shown.Select(Function(v) CDec(v)).ToArray())
+        Assert.Equal(New Decimal?() {0.25D, 0.25D, 0.3D, 0.15D}, StoredPcts(Assignment(k)))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub SubjectTwiceInAGroupIsRefused()
+        Dim k = NewClass()
+        Dim main = Login()
+        Dim screen = Tool(main, "grpControlAcademicoGruposMaterias")
+        AddSubject(screen, k, 50, 50, Nothing, Nothing)
+        AddSubject(screen, k, 10, 10, 10, 10)
+        Assert.Equal("Esta ingresando un registro que ya existe", Dialogs.Last)
+        Assert.Equal(1, CInt(Db("SELECT count(*) FROM Grupos_Materias WHERE grupo_id = @p0", k.GroupId)))
+        Assert.Equal(New Decimal?() {0.5D, 0.5D, Nothing, Nothing}, StoredPcts(Assignment(k)))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub PeriodPercentagesGoToEverySelectedSubjectOnlyWhenAllFourAreGiven()
+        Dim k = NewClass()
+        Dim other = NewClass()
+        Dim main = Login()
+        Dim screen = Tool(main, "grpControlAcademicoGruposMaterias")
+        AddSubject(screen, k, 25, 25, 25, 25)
+        AddSubject(screen, other, 25, 25, 25, 25)
+        Dim grid = GridOf(screen)
+        Pick(grid, RowOf(grid, "grupo_dsc", k.Group), RowOf(grid, "grupo_dsc", other.Group))
+
+        ' A period left empty assigns nothing.
+        Dialogs.Answer(DialogResult.Yes, Modal(Sub(f)
+                                                   SetPct(f, 40, 40, 20, Nothing)
+                                                   Click(f, "btnGuardar")
+                                               End Sub))
+        Press(screen, "btnAsignarPeriodos")
+        Check()
+        Assert.Equal(New Decimal?() {0.25D, 0.25D, 0.25D, 0.25D}, StoredPcts(Assignment(k)))
+
+        Dim total As Object = Nothing
+        Dialogs.Answer(DialogResult.Yes, Modal(Sub(f)
+                                                   SetPct(f, 10, 20, 30, 40)
+                                                   total = Find(Of UltraNumericEditor)(f, "txtPctFinal").Value
+                                                   Click(f, "btnGuardar")
+                                               End Sub))
+        Press(screen, "btnAsignarPeriodos")
+        Check()
+        Assert.Equal(100D, CDec(total))
+        Assert.Equal("Se ha realizado el proceso de asignación", Dialogs.Last)
+        Assert.Equal(New Decimal?() {0.1D, 0.2D, 0.3D, 0.4D}, StoredPcts(Assignment(k)))
+        Assert.Equal(New Decimal?() {0.1D, 0.2D, 0.3D, 0.4D}, StoredPcts(Assignment(other)))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub TeachersOfASubjectAreShownAndListedWithExport()
+        Dim k = NewClass()
+        Dim main = Login()
+        Dim screen = Tool(main, "grpControlAcademicoGruposMaterias")
+        AddSubject(screen, k, 25, 25, 25, 25)
+        Dim teacher = CInt(Db("SELECT min(maestro_id) FROM Maestros"))
+        Db("INSERT INTO Grupos_Materias_Maestros (asignacion_id, maestro_id, seccion) VALUES (@p0, @p1, 'A')", Assignment(k), teacher)
+        Dim grid = GridOf(screen)
+
+        CType(grid, DataGridView).ClearSelection()
+        Press(screen, "btnAsignarMaestros")
+        Assert.Equal("Debe seleccionar un registro", Dialogs.Last)
+
+        Pick(grid, RowOf(grid, "grupo_dsc", k.Group))
+        Dim teachers As New List(Of String)
+        Dialogs.Answer(Modal(Sub(f)
+                                 Assert.IsType(Of garsaza.frmConsultaUsuariosMaterias)(f)
+                                 Dim g = GridOf(f)
+                                 For i = 0 To g.Rows.Count - 1
+                                     teachers.Add(CStr(g.Rows(i).Cells("seccion").Value) & " " & CStr(g.Rows(i).Cells("materia_dsc").Value))
+                                 Next
+                                 f.Close()
+                             End Sub))
+        Press(screen, "btnAsignarMaestros")
+        Check()
+        Assert.Equal({"A " & k.Subject}, teachers)
+
+        Dim list = Tool(main, "grpControlAcademicoMateriasMaestros")
+        Assert.IsType(Of garsaza.frmGruposMateriasMaestros)(list)
+        Assert.True(RowOf(GridOf(list), "grupo_dsc", k.Group) >= 0)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "aca-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dialogs.Answer(file)
+        Press(list, "btnExportarExcel")
+        Assert.True(IO.File.Exists(file))
+        IO.File.Delete(file)
+        Finish(main)
+    End Sub
+
+    ' ------------------------------------------------------------ subjects and aspects
+
+    ''' <summary>Adds the class's aspect to its subject through frmGruposMateriasAspectos' Agregar button.</summary>
+    Private Sub AddAspect(screen As Form, k As Klass, aspect As Long, p1 As Object, p2 As Object, p3 As Object, p4 As Object, Optional average As Boolean = True)
+        Dialogs.Answer(Modal(Sub(f)
+                                 Assert.IsType(Of garsaza.frmGruposMateriasAspectosAddShort)(f)
+                                 Find(Of UltraComboEditor)(f, "ListaGrupos").Value = k.GroupId
+                                 Find(Of UltraComboEditor)(f, "ListaMaterias").Value = k.SubjectId
+                                 Find(Of UltraComboEditor)(f, "ListaAspectos").Value = aspect
+                                 SetPct(f, p1, p2, p3, p4)
+                                 Find(Of CheckBox)(f, "checkIncluirPromedio").Checked = average
+                                 Click(f, "btnGuardar")
+                             End Sub))
+        Press(screen, "btnAgregar")
+        Check()
+    End Sub
+
+    Private Shared Function AspectRow(aspect As Long, k As Klass) As DataRow
+        Using con As New SqlConnection(ConfigurationManager.ConnectionStrings("garsaza.My.MySettings.garsazaCS").ConnectionString)
+            Dim t As New DataTable
+            Dim da As New SqlDataAdapter("SELECT gma.* FROM Grupos_Materias_Aspectos gma INNER JOIN Grupos_Materias gm ON gm.asignacion_id = gma.asignacion_id WHERE gm.grupo_id = @g AND gma.aspecto_id = @a", con)
+            da.SelectCommand.Parameters.AddWithValue("@g", k.GroupId)
+            da.SelectCommand.Parameters.AddWithValue("@a", aspect)
+            da.Fill(t)
+            Return If(t.Rows.Count = 0, Nothing, t.Rows(0))
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub AspectAddedToASubjectIsUpdatedWithStatusAndAverage()
+        Dim k = NewClass()
+        Dim main = Login()
+        Dim subjects = Tool(main, "grpControlAcademicoGruposMaterias")
+        AddSubject(subjects, k, 25, 25, 25, 25)
+        Dim screen = Tool(main, "grpControlAcademicoMateriasAspectos")
+        Assert.IsType(Of garsaza.frmGruposMateriasAspectos)(screen)
+        AddAspect(screen, k, k.AspectId, 40, 40, 40, 40)
+        Dim stored = AspectRow(k.AspectId, k)
+        Assert.Equal(40D, CDec(stored("valor_zona_p1")))
+        Assert.Equal("AC", CStr(stored("estatus_id")))
+        Assert.Equal(1, CInt(stored("incluir_promedio")))
+
+        Dim grid = GridOf(screen)
+        Dim row = RowOf(grid, "aspecto_mat_id", stored("aspecto_mat_id"))
+        Dim shown As Object() = Nothing
+        Dialogs.Answer(Modal(Sub(f)
+                                 shown = Pcts(f)
+                                 Assert.True(Find(Of CheckBox)(f, "checkIncluirPromedio").Checked)
+                                 SetPct(f, 30, 35, 40, 45)
+                                 Find(Of UltraComboEditor)(f, "ListaEstatus").Value = "IN"
+                                 Find(Of CheckBox)(f, "checkIncluirPromedio").Checked = False
+                                 Click(f, "btnGuardar")
+                             End Sub))
+        DoubleClick(grid, row)
+        Check()
+        Assert.Equal({40D, 40D, 40D, 40D}, shown.Select(Function(v) CDec(v)).ToArray())
+        stored = AspectRow(k.AspectId, k)
+        Assert.Equal({30D, 35D, 40D, 45D}, {CDec(stored("valor_zona_p1")), CDec(stored("valor_zona_p2")), CDec(stored("valor_zona_p3")), CDec(stored("valor_zona_p4"))})
+        Assert.Equal("IN", CStr(stored("estatus_id")))
+        Assert.Equal(0, CInt(stored("incluir_promedio")))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub AspectNeedsItsSubjectInTheGroup()
+        Dim k = NewClass()
+        Dim main = Login()
+        Dim screen = Tool(main, "grpControlAcademicoMateriasAspectos")
+        AddAspect(screen, k, k.AspectId, 50, 50, 50, 50)
+        Assert.Equal("La materia no está asignada al grupo", Dialogs.Last)
+        Assert.Null(AspectRow(k.AspectId, k))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub SelectedAspectsAreDeactivatedLeftOutOfTheAverageAndGivenZones()
+        Dim k = NewClass()
+        Dim second = CLng(Db("INSERT INTO Aspectos_Evaluacion (aspecto_dsc) VALUES (@p0); SELECT SCOPE_IDENTITY()", k.Aspect & " B"))
+        Dim main = Login()
+        AddSubject(Tool(main, "grpControlAcademicoGruposMaterias"), k, 25, 25, 25, 25)
+        Dim screen = Tool(main, "grpControlAcademicoMateriasAspectos")
+        AddAspect(screen, k, k.AspectId, 60, 60, 60, 60)
+        AddAspect(screen, k, second, 40, 40, 40, 40)
+        Dim grid = GridOf(screen)
+        Dim rows = {RowOf(grid, "aspecto_dsc", k.Aspect), RowOf(grid, "aspecto_dsc", k.Aspect & " B")}
+
+        CType(grid, DataGridView).ClearSelection()
+        Press(screen, "btnDesactivar")
+        Assert.Equal("Debe seleccionar un registro", Dialogs.Last)
+
+        Pick(grid, rows)
+        Press(screen, "btnDesactivar")
+        Pick(grid, rows)
+        Press(screen, "btnNoIncluirPromedio")
+        Assert.Equal("IN", CStr(AspectRow(second, k)("estatus_id")))
+        Assert.Equal(0, CInt(AspectRow(second, k)("incluir_promedio")))
+        Assert.Equal("INACTIVO(A)", CStr(grid.Rows(RowOf(grid, "aspecto_dsc", k.Aspect)).Cells("estatus_dsc").Value))
+
+        ' Zones given to the selection keep each aspect's status and average flag.
+        Pick(grid, RowOf(grid, "aspecto_dsc", k.Aspect))
+        Dialogs.Answer(DialogResult.Yes, Modal(Sub(f)
+                                                   SetPct(f, 70, 70, 70, 70)
+                                                   Click(f, "btnGuardar")
+                                               End Sub))
+        Press(screen, "btnAsignarPeriodos")
+        Check()
+        Dim first = AspectRow(k.AspectId, k)
+        Assert.Equal(70D, CDec(first("valor_zona_p4")))
+        Assert.Equal("IN", CStr(first("estatus_id")))
+        Assert.Equal(0, CInt(first("incluir_promedio")))
+        Assert.Equal(40D, CDec(AspectRow(second, k)("valor_zona_p4")))
+
+        Pick(grid, RowOf(grid, "aspecto_dsc", k.Aspect))
+        Press(screen, "btnActivarAspecto")
+        Pick(grid, RowOf(grid, "aspecto_dsc", k.Aspect))
+        Press(screen, "btnIncluirPromedio")
+        Assert.Equal("AC", CStr(AspectRow(k.AspectId, k)("estatus_id")))
+        Assert.Equal(1, CInt(AspectRow(k.AspectId, k)("incluir_promedio")))
+        Assert.Equal("IN", CStr(AspectRow(second, k)("estatus_id")))
+        Finish(main)
+    End Sub
+
+End Class
