@@ -31,6 +31,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _addRowEdited As Boolean
         Private _editorOverride As Object
         Private _hasEditorOverride As Boolean
+        ' The cell's text when its edit began: Mono never sets IsCurrentCellDirty for typed text.
+        Private _editStart As String
         Private ReadOnly _filterBoxes As New Dictionary(Of DataGridViewColumn, TextBox)
         Private _filterColumn As UltraGridColumn
         Private ReadOnly _hookedEditors As New List(Of Control)
@@ -321,7 +323,7 @@ Namespace Infragistics.Win.UltraWinGrid
                     .TrueValue = Convert.ChangeType(1, col.DataType),
                     .FalseValue = Convert.ChangeType(0, col.DataType)}
             ElseIf col.Style = ColumnStyle.EditButton Then
-                dc = New DataGridViewButtonColumn()
+                dc = New DataGridViewTextBoxColumn() With {.CellTemplate = New EditButtonCell()}
             Else
                 dc = New DataGridViewTextBoxColumn()
             End If
@@ -621,6 +623,9 @@ Namespace Infragistics.Win.UltraWinGrid
             _quiet += 1
             Try
                 pd.SetValue(r.Tag, FromCell(value))
+                ' The value is the row's own at once: the forms drop the binding's pending edit
+                ' (BindingSource.CancelEdit) before they push the grid's edits and save.
+                If TypeOf r.Tag Is IEditableObject Then DirectCast(r.Tag, IEditableObject).EndEdit()
             Catch ex As Exception
                 MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Try
@@ -776,6 +781,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
             _filterColumn = Nothing
             _hasEditorOverride = False
+            _editStart = If(e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0, Convert.ToString(MyBase.Rows(e.RowIndex).Cells(e.ColumnIndex).FormattedValue), Nothing)
             If e.RowIndex >= 0 AndAlso MyBase.Rows(e.RowIndex).Tag IsNot Nothing AndAlso Not AllowUpdateResolved() Then e.Cancel = True
             MyBase.OnCellBeginEdit(e)
         End Sub
@@ -810,7 +816,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 e.Cancel = True
                 Return
             End If
-            If IsCurrentCellDirty OrElse _hasEditorOverride Then
+            If IsCurrentCellDirty OrElse _hasEditorOverride OrElse Convert.ToString(e.FormattedValue) <> _editStart Then
                 Dim cell = ActiveCell
                 Dim text = GetEditorValue(cell)
                 Dim newValue As Object = DBNull.Value
@@ -999,7 +1005,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
             MyBase.OnCellContentClick(e)
-            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf Columns(e.ColumnIndex) Is DataGridViewButtonColumn Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf Columns(e.ColumnIndex).CellTemplate Is EditButtonCell Then
                 RaiseEvent ClickCellButton(Me, New CellEventArgs(New UltraGridCell(WrapRow(MyBase.Rows(e.RowIndex)), ColumnOf(Columns(e.ColumnIndex)))))
             End If
         End Sub
@@ -1238,6 +1244,34 @@ Namespace Infragistics.Win.UltraWinGrid
     End Class
 
     ' ---------------------------------------------------------------- rows and cells
+
+    ''' <summary>
+    ''' A cell of an EditButton column: its text is edited as any text cell's, and a small button at
+    ''' its right is its content, so a click on that button (the grid's content click) raises
+    ''' ClickCellButton.
+    ''' </summary>
+    Friend Class EditButtonCell
+        Inherits DataGridViewTextBoxCell
+
+        Private Const ButtonWidth As Integer = 16
+
+        Protected Overrides Function GetContentBounds(graphics As Graphics, cellStyle As DataGridViewCellStyle, rowIndex As Integer) As Rectangle
+            If DataGridView Is Nothing OrElse rowIndex < 0 OrElse OwningColumn Is Nothing Then Return Rectangle.Empty
+            Dim height = DataGridView.Rows.SharedRow(rowIndex).Height
+            Return New Rectangle(Math.Max(0, OwningColumn.Width - ButtonWidth - 1), 1, ButtonWidth, Math.Max(0, height - 3))
+        End Function
+
+        Protected Overrides Sub Paint(graphics As Graphics, clipBounds As Rectangle, cellBounds As Rectangle, rowIndex As Integer, cellState As DataGridViewElementStates,
+                                      value As Object, formattedValue As Object, errorText As String, cellStyle As DataGridViewCellStyle,
+                                      advancedBorderStyle As DataGridViewAdvancedBorderStyle, paintParts As DataGridViewPaintParts)
+            MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, cellState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts)
+            Dim button = GetContentBounds(graphics, cellStyle, rowIndex)
+            If button.Width > 0 AndAlso button.Height > 0 Then
+                button.Offset(cellBounds.Location)
+                ControlPaint.DrawButton(graphics, button, ButtonState.Normal)
+            End If
+        End Sub
+    End Class
 
     Public Class RowsCollection
         Implements IEnumerable

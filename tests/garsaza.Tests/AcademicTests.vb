@@ -427,4 +427,168 @@ Public Class AcademicTests
         Finish(main)
     End Sub
 
+    ' ------------------------------------------------------------ grade entry
+
+    ''' <summary>
+    ''' The class's subject in its group with period weights (fractions, as the database keeps
+    ''' them), an aspect of zone 60 in the average and one of zone 40 left out, and the
+    ''' administrator as the teacher of section A. Returns the aspects' ids (aspecto_mat_id).
+    ''' </summary>
+    Private Shared Function Graded(k As Klass, Optional first As String = Nothing) As Long()
+        Dim asignacion = CInt(Db("INSERT INTO Grupos_Materias (materia_id, grupo_id, p1, p2, p3, p4) VALUES (@p0, @p1, 0.4, 0.6, 0, 0); SELECT SCOPE_IDENTITY()", k.SubjectId, k.GroupId))
+        If first IsNot Nothing Then k.AspectId = CLng(Db("INSERT INTO Aspectos_Evaluacion (aspecto_dsc) VALUES (@p0); SELECT SCOPE_IDENTITY()", first))
+        Dim other = CLng(Db("INSERT INTO Aspectos_Evaluacion (aspecto_dsc) VALUES (@p0); SELECT SCOPE_IDENTITY()", k.Aspect & " B"))
+        Dim a = CLng(Db("INSERT INTO Grupos_Materias_Aspectos (asignacion_id, aspecto_id, valor_zona_p1, valor_zona_p2, valor_zona_p3, valor_zona_p4, estatus_id, incluir_promedio) VALUES (@p0, @p1, 60, 60, 60, 60, 'AC', 1); SELECT SCOPE_IDENTITY()", asignacion, k.AspectId))
+        Dim b = CLng(Db("INSERT INTO Grupos_Materias_Aspectos (asignacion_id, aspecto_id, valor_zona_p1, valor_zona_p2, valor_zona_p3, valor_zona_p4, estatus_id, incluir_promedio) VALUES (@p0, @p1, 40, 40, 40, 40, 'AC', 0); SELECT SCOPE_IDENTITY()", asignacion, other))
+        Db("INSERT INTO Grupos_Materias_Maestros (asignacion_id, maestro_id, seccion) VALUES (@p0, (SELECT maestro_id FROM Maestros WHERE usuario = 'admin'), 'A')", asignacion)
+        Return {a, b}
+    End Function
+
+    ''' <summary>
+    ''' Opens grade entry as the program joins it: the Notas tool shows the subjects' aspects and a
+    ''' double click on one opens frmNotas for its section; body runs on frmNotas.
+    ''' </summary>
+    Private Function Grades(aspectoMat As Long, body As Action(Of Form)) As Form
+        Dim main = Login()
+        Dim screen = Tool(main, "grpControlAcademicoNotas")
+        Assert.IsType(Of garsaza.frmGruposMateriasAspectosMaestros)(screen)
+        Dim grid = GridOf(screen)
+        Dialogs.Answer(Modal(Sub(f)
+                                 Assert.IsType(Of garsaza.frmNotas)(f)
+                                 body(f)
+                             End Sub))
+        DoubleClick(grid, RowOf(grid, "aspecto_mat_id", aspectoMat))
+        Check()
+        Return main
+    End Function
+
+    ''' <summary>Types a value into a cell of the grid's row as a person does; False when the cell takes no input.</summary>
+    Private Shared Function TypeInto(grid As UltraGrid, row As Integer, column As String, text As String) As Boolean
+        Dim view As DataGridView = grid
+        view.CurrentCell = view.Rows(row).Cells(column)
+        If Not view.BeginEdit(True) Then Return False
+        view.EditingControl.Text = text
+        view.NotifyCurrentCellDirty(True)
+        If Not view.EndEdit() Then
+            view.CancelEdit()
+            view.EndEdit()
+        End If
+        Pump()
+        Return True
+    End Function
+
+    Private Shared Function Grade(k As Klass, aspectoMat As Long, column As String) As Object
+        Return Db("SELECT " & column & " FROM Alumnos_Notas WHERE aspecto_mat_id = @p0 AND inscripcion_id = @p1", aspectoMat, k.EnrolmentId)
+    End Function
+
+    <Fact>
+    Public Sub GradesEnteredInTheGridAreSavedAndShownInTheConsultations()
+        Dim k = NewClass()
+        Dim aspects = Graded(k)
+        Dim saved As String = Nothing, detail As String = Nothing, annual As String = Nothing
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "aca-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim main = Grades(aspects(0),
+            Sub(f)
+                Dim grid = Find(Of UltraGrid)(f, "Alumnos_NotasUltraGrid")
+                Dim row = RowOf(grid, "inscripcion_id", k.EnrolmentId)
+                Assert.Equal(1, grid.Rows.Count)
+                Assert.True(TypeInto(grid, row, "P1_N1", "80"))
+                Assert.True(TypeInto(grid, row, "P1_N2", "90"))
+                Press(f, "Alumnos_NotasBindingNavigatorSaveItem")
+                saved = Dialogs.Last
+                Dialogs.Answer(Modal(Sub(d)
+                                         Dim g = GridOf(d)
+                                         detail = String.Join(";", Enumerable.Range(0, g.Rows.Count).Select(Function(i) CStr(g.Rows(i).Cells("aspecto_dsc").Value) & "=" & CDec(g.Rows(i).Cells("P1_Nota").Value).ToString("0.00")))
+                                     End Sub))
+                Press(f, "btnConsultaNotasAspectos")
+                Dialogs.Answer(Modal(Sub(d)
+                                         Dim g = GridOf(d)
+                                         annual = CStr(g.Rows(0).Cells("materia_dsc").Value) & " " & CDec(g.Rows(0).Cells("P1_Nota").Value).ToString("0.00") & " " & CDec(g.Rows(0).Cells("Nota_Anual").Value).ToString("0.00")
+                                     End Sub))
+                Press(f, "btnConsultaNotaAnual")
+                Dialogs.Answer(file)
+                Press(f, "btnExportar")
+            End Sub)
+        Assert.Equal("¡Datos Guardados!", saved)
+        Assert.Equal(80D, CDec(Grade(k, aspects(0), "P1_N1")))
+        Assert.Equal(90D, CDec(Grade(k, aspects(0), "P1_N2")))
+        ' The aspect's grade is the average of its grades scaled to its zone: 85 of 60 points.
+        Assert.Equal(k.Aspect & "=51.00", detail)
+        ' The year's grade weighs the period by the subject's 40 %.
+        Assert.Equal(k.Subject & " 51.00 20.40", annual)
+        Assert.True(IO.File.Exists(file))
+        IO.File.Delete(file)
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub GradeAboveAHundredIsRefused()
+        Dim k = NewClass()
+        Dim aspects = Graded(k)
+        Dim shown As String = Nothing
+        Dim main = Grades(aspects(0),
+            Sub(f)
+                Dim grid = Find(Of UltraGrid)(f, "Alumnos_NotasUltraGrid")
+                Dim row = RowOf(grid, "inscripcion_id", k.EnrolmentId)
+                TypeInto(grid, row, "P1_N1", "105")
+                shown = Dialogs.Last
+                TypeInto(grid, row, "P1_N2", "100")
+                Press(f, "Alumnos_NotasBindingNavigatorSaveItem")
+            End Sub)
+        Assert.Equal("Dato Invalido", shown)
+        Assert.True(IsDBNull(Grade(k, aspects(0), "P1_N1")))
+        Assert.Equal(100D, CDec(Grade(k, aspects(0), "P1_N2")))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub ClosedPeriodIsReadOnlyAndConductTakesOneGradeWithRemarks()
+        Dim k = NewClass()
+        Dim aspects = Graded(k, "CONDUCTA")
+        Dim shownOpen As String() = Nothing, shownClosed As String() = Nothing
+        Dim editClosed As Boolean = True
+        Dim main = Grades(aspects(0),
+            Sub(f)
+                Dim grid = Find(Of UltraGrid)(f, "Alumnos_NotasUltraGrid")
+                Dim visible = Function() CType(grid, DataGridView).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible AndAlso c.Name.StartsWith("P")).Select(Function(c) c.Name).ToArray()
+                Find(Of UltraComboEditor)(f, "ListaPeriodos").Value = 1
+                shownOpen = visible()
+                Assert.True(TypeInto(grid, RowOf(grid, "inscripcion_id", k.EnrolmentId), "P1_N1", "75"))
+                Find(Of UltraComboEditor)(f, "ListaPeriodos").Value = 2
+                shownClosed = visible()
+                editClosed = TypeInto(grid, RowOf(grid, "inscripcion_id", k.EnrolmentId), "P2_N1", "60")
+                Press(f, "Alumnos_NotasBindingNavigatorSaveItem")
+            End Sub)
+        Assert.Equal({"P1_N1", "P1_Observaciones"}, shownOpen)
+        Assert.Equal({"P2_N1", "P2_Observaciones"}, shownClosed)
+        Assert.False(editClosed)
+        Assert.Equal(75D, CDec(Grade(k, aspects(0), "P1_N1")))
+        Assert.True(IsDBNull(Grade(k, aspects(0), "P2_N1")))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub SubjectGradeSumsItsAveragedAspectsAndTheYearWeighsThePeriods()
+        Dim k = NewClass()
+        Dim aspects = Graded(k)
+        Db("INSERT INTO Alumnos_Notas (aspecto_mat_id, inscripcion_id, P1_N1, P2_N1, P2_N2) VALUES (@p0, @p1, 100, 40, 60)", aspects(0), k.EnrolmentId)
+        Db("INSERT INTO Alumnos_Notas (aspecto_mat_id, inscripcion_id, P1_N1, P2_N1) VALUES (@p0, @p1, 100, 100)", aspects(1), k.EnrolmentId)
+        Dim shown As Object() = Nothing
+        Dim main = Grades(aspects(0),
+            Sub(f)
+                Dialogs.Answer(Modal(Sub(d)
+                                         Dim r = GridOf(d).Rows(0)
+                                         shown = {"P1_Nota", "P2_Nota", "P3_Nota", "Nota_Anual"}.Select(Function(c) r.Cells(c).Value).ToArray()
+                                     End Sub))
+                Press(f, "btnConsultaNotaAnual")
+            End Sub)
+        ' Period 1: 100 of the zone of 60; the aspect of 40 is left out of the average. Period 2:
+        ' 50 of 60. The year: 60 x 40 % + 30 x 60 %.
+        Assert.Equal(60D, CDec(shown(0)))
+        Assert.Equal(30D, CDec(shown(1)))
+        Assert.True(shown(2) Is Nothing OrElse IsDBNull(shown(2)))
+        Assert.Equal(42D, CDec(shown(3)))
+        Finish(main)
+    End Sub
+
 End Class
