@@ -520,6 +520,9 @@ Namespace Infragistics.Win.UltraWinGrid
                     Dim c = If(keepColumn >= 0 AndAlso keepColumn < Columns.Count AndAlso Columns(keepColumn).Visible, Columns(keepColumn), FirstVisibleColumn())
                     If c IsNot Nothing Then CurrentCell = target.Cells(c.Index)
                 End If
+                ' The rows come in with none selected, as the grid's own rows do: a DataGridView
+                ' selecting full rows selects its current row.
+                ClearSelection()
             Finally
                 _quiet -= 1
             End Try
@@ -896,6 +899,16 @@ Namespace Infragistics.Win.UltraWinGrid
                 ok = CommitNewRow(r)
             ElseIf ok Then
                 _dirtyRow = Nothing
+                ' The row's changes go to its item, as the grid commits an updated row: a row the
+                ' navigator added stays in the list when the form later cancels its current edit.
+                _quiet += 1
+                Try
+                    Dim index = _list.IndexOf(r.Tag)
+                    If TypeOf r.Tag Is IEditableObject Then DirectCast(r.Tag, IEditableObject).EndEdit()
+                    If TypeOf _list Is ICancelAddNew AndAlso index >= 0 Then DirectCast(_list, ICancelAddNew).EndNew(index)
+                Finally
+                    _quiet -= 1
+                End Try
                 RaiseEvent AfterRowUpdate(Me, New RowEventArgs(WrapRow(r)))
             End If
             If Not ok AndAlso IsHandleCreated Then
