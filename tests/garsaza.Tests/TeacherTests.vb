@@ -77,16 +77,35 @@ Public Class TeacherTests
     ''' failure the form is closed and the failure kept for the test.
     ''' </summary>
     Private Shared Function Later(body As Action(Of Form)) As Action(Of Form)
-        Return Sub(f) f.BeginInvoke(New MethodInvoker(
-            Sub()
-                Try
-                    body(f)
-                Catch ex As Exception
-                    If failure Is Nothing Then failure = ex
-                    If Not f.IsDisposed Then f.Close()
-                End Try
-            End Sub))
+        Return Sub(f)
+                   answered.Add(f)
+                   f.BeginInvoke(New MethodInvoker(
+                       Sub()
+                           Try
+                               body(f)
+                           Catch ex As Exception
+                               If failure Is Nothing Then failure = ex
+                               If Not f.IsDisposed Then f.Close()
+                           End Try
+                       End Sub))
+               End Sub
     End Function
+
+    ''' <summary>The modal forms answered; the program never disposes them.</summary>
+    Private Shared ReadOnly answered As New List(Of Form)
+
+    ''' <summary>
+    ''' Disposes the modal forms the test answered (left to the finalizer, a form shown modally
+    ''' over another lays its owner out again on the finalizer thread and Mono aborts the run)
+    ''' and closes the main form.
+    ''' </summary>
+    Private Shared Sub Finish(main As Form)
+        For Each f In answered
+            If Not f.IsDisposed Then f.Dispose()
+        Next
+        answered.Clear()
+        main.Close()
+    End Sub
 
     ''' <summary>
     ''' Logs in as the teacher; the program shows the teacher's screen modally, and body runs on
@@ -122,6 +141,12 @@ Public Class TeacherTests
 
     ''' <summary>Clicks a toolbar button of the form, found by name.</summary>
     Private Shared Sub Press(f As Form, name As String)
+        Dim button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Name = name)
+        If button IsNot Nothing Then
+            button.PerformClick()
+            Pump()
+            Return
+        End If
         For Each strip In AllControls(f).OfType(Of ToolStrip)()
             For Each item As ToolStripItem In strip.Items
                 If item.Name = name Then
@@ -162,6 +187,10 @@ Public Class TeacherTests
         Pump()
     End Sub
 
+    Private Shared Function Text(f As Form, name As String) As Control
+        Return Find(Of Control)(f, name)
+    End Function
+
     Private Shared Function Cell(grid As UltraGrid, index As Integer, key As String) As Object
         Return grid.Rows(index).Cells(key).Value
     End Function
@@ -191,7 +220,117 @@ Public Class TeacherTests
         Assert.Equal({k.Aspect}, seen)
         Assert.Equal(1, gradeRows)
         Assert.Equal(1, CInt(Db("SELECT count(*) FROM Alumnos_Notas WHERE aspecto_mat_id = @p0 AND inscripcion_id = @p1", k.AspectMatId, k.EnrolmentId)))
-        main.Close()
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub TeacherChangesOwnPassword()
+        Dim k = NewClass()
+        Dim main = AsTeacher(k,
+            Sub(screen)
+                Dialogs.Answer(Later(
+                    Sub(user)
+                        Assert.Equal(k.User, Text(user, "txtUsuario").Text)
+                        Assert.False(Text(user, "txtNombre").Enabled)
+                        Text(user, "txtClave").Text = "nueva"
+                        Press(user, "btnGuardar")
+                    End Sub))
+                Press(screen, "btnCambioClave")
+            End Sub)
+        Finish(main)
+        main = Validate(k.User, "nueva")
+        Assert.DoesNotContain("Las credenciales para accesar el sistema son incorrectas", Dialogs.Messages)
+        Assert.True(Find(Of Control)(main, "btnIngresar").Enabled)
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub TeacherRequestsMaterialUnderOwnName()
+        Dim k = NewClass()
+        Dim material = CInt(Db("INSERT INTO Materiales (material_dsc) VALUES (@p0); SELECT SCOPE_IDENTITY()", "YESO " & k.User))
+        Dim main = AsTeacher(k,
+            Sub(screen)
+                Dialogs.Answer(Later(
+                    Sub(requests)
+                        Press(requests, "BindingNavigatorAddNewItem")
+                        Dim grid = GridOf(requests)
+                        grid.ActiveRow.Cells("material_id").Value = material
+                        grid.ActiveRow.Cells("cantidad").Value = 3
+                        grid.ActiveRow.Cells("observaciones").Value = "PARA LA CLASE"
+                        grid.UpdateData()
+                        Press(requests, "Maestros_Solicitudes_MaterialBindingNavigatorSaveItem")
+                        requests.Close()
+                    End Sub))
+                Press(screen, "btnSolicitudMaterial")
+            End Sub)
+        Assert.Contains("¡Datos Guardados!", Dialogs.Messages)
+        Assert.Equal("SO", Db("SELECT estatus_id FROM Maestros_Solicitudes_Material WHERE material_id = @p0 AND maestro_id = @p1 AND cantidad = 3", material, k.TeacherId))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub TeacherAddsChangesAndDeletesAPlan()
+        Dim k = NewClass()
+        Dim rows As New List(Of Integer)
+        Dim main = AsTeacher(k,
+            Sub(screen)
+                Press(screen, "btnPlanificacion")
+                Assert.Equal("Debe seleccionar un registro", Dialogs.Last)
+                Pick(GridOf(screen), 0)
+                Dialogs.Answer(Later(
+                    Sub(plans)
+                        Dim grid = GridOf(plans)
+                        ' An entry without a description is refused; then one is added.
+                        Dialogs.Answer(Later(
+                            Sub(entry)
+                                Assert.Equal(Date.Today, CDate(CType(Text(entry, "txtFechaInicio"), Object).Value))
+                                Dialogs.Answer(DialogResult.OK)
+                                Press(entry, "btnGuardar")
+                                Assert.Equal("Debe ingresar una descripción", Dialogs.Last)
+                                Text(entry, "txtObservaciones").Text = "UNIDAD 1"
+                                Dialogs.Answer(DialogResult.OK)
+                                Press(entry, "btnGuardar")
+                            End Sub))
+                        Press(plans, "ToolStripButton1")
+                        rows.Add(grid.Rows.Count)
+                        Assert.Equal("UNIDAD 1", Cell(grid, 0, "planificacion_dsc"))
+                        ' A double click opens the entry to change it.
+                        Dialogs.Answer(Later(
+                            Sub(entry)
+                                Assert.Equal("UNIDAD 1", Text(entry, "txtObservaciones").Text)
+                                Text(entry, "txtObservaciones").Text = "UNIDAD 1 Y 2"
+                                Dialogs.Answer(DialogResult.OK)
+                                Press(entry, "btnGuardar")
+                            End Sub))
+                        DoubleClick(grid, 0)
+                        Assert.Equal("UNIDAD 1 Y 2", Cell(grid, 0, "planificacion_dsc"))
+                        Pick(grid, 0)
+                        Dialogs.Answer(DialogResult.Yes)
+                        Press(plans, "btnEliminar")
+                        rows.Add(grid.Rows.Count)
+                        plans.Close()
+                    End Sub))
+                Press(screen, "btnPlanificacion")
+            End Sub)
+        Assert.Equal({1, 0}, rows)
+        Assert.Contains("Se ha cargado la planificación", Dialogs.Messages)
+        Assert.Contains("Se ha actualizado la planificación", Dialogs.Messages)
+        Assert.Equal(0, CInt(Db("SELECT count(*) FROM Grupos_Materias_Planificacion WHERE asignacion_id = @p0", k.AssignmentId)))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub TeacherExportsOwnSubjects()
+        Dim k = NewClass()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
+        Dim main = AsTeacher(k,
+            Sub(screen)
+                Dialogs.Answer(file)
+                Press(screen, "btnExportarExcel")
+            End Sub)
+        Assert.True(IO.File.Exists(file))
+        IO.File.Delete(file)
+        Finish(main)
     End Sub
 
 End Class
