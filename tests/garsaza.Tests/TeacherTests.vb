@@ -333,4 +333,214 @@ Public Class TeacherTests
         Finish(main)
     End Sub
 
+    ' ------------------------------------------------------------ tasks
+
+    ''' <summary>Logs in as the teacher and runs body on grade entry, opened by a double click on the subject.</summary>
+    Private Shared Function OnGrades(k As Klass, body As Action(Of Form)) As garsaza.frmMain
+        Return AsTeacher(k,
+            Sub(screen)
+                Dialogs.Answer(Later(
+                    Sub(notas)
+                        Try
+                            body(notas)
+                        Finally
+                            notas.Close()
+                        End Try
+                    End Sub))
+                DoubleClick(GridOf(screen), 0)
+            End Sub)
+    End Function
+
+    ''' <summary>Runs body on the tasks of the subject, opened from grade entry.</summary>
+    Private Shared Function OnTasks(k As Klass, body As Action(Of Form)) As garsaza.frmMain
+        Return OnGrades(k,
+            Sub(notas)
+                Dialogs.Answer(Later(
+                    Sub(tasks)
+                        Try
+                            body(tasks)
+                        Finally
+                            tasks.Close()
+                        End Try
+                    End Sub))
+                Press(notas, "btnTareas")
+            End Sub)
+    End Function
+
+    ''' <summary>Fills the task form (key, description, section A) and saves it, confirming.</summary>
+    Private Shared Sub FillTask(entry As Form, key As String, description As String)
+        If key IsNot Nothing Then CObj(Find(Of Control)(entry, "ListaClaves")).Value = key
+        Text(entry, "txtObservaciones").Text = description
+        CObj(Find(Of Control)(entry, "checkA")).Checked = True
+        Dialogs.Answer(DialogResult.OK)
+        Press(entry, "btnGuardar")
+        If entry.Visible Then
+            entry.Close()
+            Throw New Exception("the task form stayed open: " & Dialogs.Last)
+        End If
+    End Sub
+
+    Private Shared Sub AddTask(tasks As Form, key As String, description As String)
+        Dialogs.Answer(Later(Sub(entry) FillTask(entry, key, description)))
+        Press(tasks, "btnAgregar")
+    End Sub
+
+    <Fact>
+    Public Sub TeacherAddsATaskToASectionAndChangesIt()
+        Dim k = NewClass()
+        Dim listed As Object() = Nothing, changed As Object() = Nothing
+        Dim main = OnTasks(k,
+            Sub(tasks)
+                Dim grid = GridOf(tasks)
+                AddTask(tasks, "P1_N1", "LEER EL CAPITULO 1")
+                listed = {grid.Rows.Count, Cell(grid, 0, "descripcion"), Cell(grid, 0, "clave"), Cell(grid, 0, "seccion"), Cell(grid, 0, "estatus_dsc")}
+                Dialogs.Answer(Later(
+                    Sub(entry)
+                        Assert.Equal("LEER EL CAPITULO 1", Text(entry, "txtObservaciones").Text)
+                        FillTask(entry, Nothing, "LEER LOS CAPITULOS 1 Y 2")
+                    End Sub))
+                DoubleClick(grid, 0)
+                changed = {grid.Rows.Count, Cell(grid, 0, "descripcion")}
+            End Sub)
+        Assert.Contains("Se ha cargado la tarea para las secciones seleccionadas", Dialogs.Messages)
+        Assert.Equal(New Object() {1, "LEER EL CAPITULO 1", "P1_N1", "A", "ACTIVO(A)"}, listed)
+        Assert.Equal(New Object() {1, "LEER LOS CAPITULOS 1 Y 2"}, changed)
+        ' The student of section A got the task.
+        Assert.Equal(1, CInt(Db("SELECT count(*) FROM Alumnos_Tareas_Tracking tr JOIN Alumnos_Tareas t ON t.tarea_id = tr.tarea_id WHERE t.aspecto_mat_id = @p0 AND tr.inscripcion_id = @p1", k.AspectMatId, k.EnrolmentId)))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub TaskFormRefusesATaskWithoutKeyOrDescription()
+        Dim k = NewClass()
+        Dim main = OnTasks(k,
+            Sub(tasks)
+                Dialogs.Answer(Later(
+                    Sub(entry)
+                        Text(entry, "txtObservaciones").Text = "SIN CLAVE"
+                        Dialogs.Answer(DialogResult.OK)
+                        Press(entry, "btnGuardar")
+                        Assert.Equal("Debe seleccionar una clave de asignación", Dialogs.Last)
+                        CObj(Find(Of Control)(entry, "ListaClaves")).Value = "P1_N2"
+                        Text(entry, "txtObservaciones").Text = ""
+                        Dialogs.Answer(DialogResult.OK)
+                        Press(entry, "btnGuardar")
+                        Assert.Equal("Debe ingresar una descripción", Dialogs.Last)
+                        entry.Close()
+                    End Sub))
+                Press(tasks, "btnAgregar")
+                Assert.Equal(0, GridOf(tasks).Rows.Count)
+            End Sub)
+        Assert.Equal(0, CInt(Db("SELECT count(*) FROM Alumnos_Tareas WHERE aspecto_mat_id = @p0", k.AspectMatId)))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub TeacherDeactivatesActivatesAndDeletesATask()
+        Dim k = NewClass()
+        Dim states As New List(Of Object)
+        Dim main = OnTasks(k,
+            Sub(tasks)
+                Dim grid = GridOf(tasks)
+                AddTask(tasks, "P1_N3", "EJERCICIOS")
+                Press(tasks, "btnDesactivar")
+                states.Add(Dialogs.Last)
+                Pick(grid, 0)
+                Dialogs.Answer(DialogResult.Yes)
+                Press(tasks, "btnDesactivar")
+                states.Add(Cell(grid, 0, "estatus_dsc"))
+                Pick(grid, 0)
+                Dialogs.Answer(DialogResult.Yes)
+                Press(tasks, "btnActivar")
+                states.Add(Cell(grid, 0, "estatus_dsc"))
+                Pick(grid, 0)
+                Dialogs.Answer(DialogResult.No)
+                Press(tasks, "btnEliminar")
+                states.Add(grid.Rows.Count)
+                Pick(grid, 0)
+                Dialogs.Answer(DialogResult.Yes)
+                Press(tasks, "btnEliminar")
+                states.Add(grid.Rows.Count)
+            End Sub)
+        Assert.Equal(New Object() {"Debe seleccionar un registro", "INACTIVO(A)", "ACTIVO(A)", 1, 0}, states)
+        Assert.Equal(0, CInt(Db("SELECT count(*) FROM Alumnos_Tareas WHERE aspecto_mat_id = @p0", k.AspectMatId)))
+        Finish(main)
+    End Sub
+
+    ''' <summary>Clicks the button of the cell, as the grade grid's task buttons are clicked.</summary>
+    Private Shared Sub ClickButton(grid As UltraGrid, index As Integer, key As String)
+        Dim view As DataGridView = grid
+        Dim column = view.Columns.Cast(Of DataGridViewColumn)().First(Function(c) CType(c.Tag, UltraGridColumn).Key = key).Index
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, index)})
+        Pump()
+    End Sub
+
+    ''' <summary>Gives the subject a task for section A through the tasks form and returns its id.</summary>
+    Private Shared Function GiveTask(notas As Form, key As String, description As String) As Long
+        Dialogs.Answer(Later(
+            Sub(tasks)
+                AddTask(tasks, key, description)
+                tasks.Close()
+            End Sub))
+        Press(notas, "btnTareas")
+        Return CLng(Db("SELECT max(tarea_id) FROM Alumnos_Tareas WHERE descripcion = @p0", description))
+    End Function
+
+    ''' <summary>The student hands the task in (the students' own web pages write these columns).</summary>
+    Private Shared Sub HandIn(task As Long, k As Klass, comment As String, file As Byte())
+        Db("UPDATE Alumnos_Tareas_Tracking SET comentario = @p0, archivo = @p1, archivo_dsc = 'respuesta.pdf', url = 'http://aula/respuesta', fecha_tracking = @p2, entregada = @p3 WHERE tarea_id = @p4 AND inscripcion_id = @p5",
+           comment, file, Date.Now, True, task, k.EnrolmentId)
+    End Sub
+
+    <Fact>
+    Public Sub TeacherOpensAStudentsAnswerFromTheGradeColumnAndDownloadsIt()
+        Dim k = NewClass()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".pdf")
+        Dim shown As Object() = Nothing
+        Dim main = OnGrades(k,
+            Sub(notas)
+                Dim task = GiveTask(notas, "P1_N2", "RESUMEN")
+                HandIn(task, k, "AQUI ESTA MI RESUMEN", {1, 2, 3})
+                Dialogs.Answer(Later(
+                    Sub(answer)
+                        shown = {Text(answer, "txtObservaciones").Text, Text(answer, "lblCargado").Text, Text(answer, "txtLink").Text}
+                        Dialogs.Answer(file)
+                        Press(answer, "btnPreview")
+                        answer.Close()
+                    End Sub))
+                ClickButton(Find(Of UltraGrid)(notas, "Alumnos_NotasUltraGrid"), 0, "P1_N2")
+            End Sub)
+        Assert.Equal(New Object() {"AQUI ESTA MI RESUMEN", "respuesta.pdf", "http://aula/respuesta"}, shown)
+        Assert.Equal(New Byte() {1, 2, 3}, IO.File.ReadAllBytes(file))
+        Assert.Contains("Descarga Realizada", Dialogs.Messages)
+        IO.File.Delete(file)
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub TeacherSeesTheDeliveredTasksOfThePeriodAndExportsThem()
+        Dim k = NewClass()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
+        Dim delivered As Object() = Nothing
+        Dim main = OnGrades(k,
+            Sub(notas)
+                HandIn(GiveTask(notas, "P1_N4", "MAQUETA"), k, "LISTO", Nothing)
+                GiveTask(notas, "P1_N5", "EXPOSICION")
+                Dialogs.Answer(Later(
+                    Sub(list)
+                        Dim grid = GridOf(list)
+                        delivered = {grid.Rows.Count, Cell(grid, 0, "Nombre_Alumno"), Cell(grid, 0, "P1_N4"), Cell(grid, 0, "P1_N5"),
+                                     grid.DisplayLayout.Bands(0).Columns("P1_N4").Hidden, grid.DisplayLayout.Bands(0).Columns("P2_N4").Hidden}
+                        Dialogs.Answer(file)
+                        Press(list, "btnExportarExcel")
+                        list.Close()
+                    End Sub))
+                Press(notas, "btnTareasEntregadas")
+            End Sub)
+        Assert.Equal(New Object() {1, k.Student & " ANA", 1, 0, False, True}, delivered)
+        Assert.True(IO.File.Exists(file))
+        IO.File.Delete(file)
+        Finish(main)
+    End Sub
+
 End Class
