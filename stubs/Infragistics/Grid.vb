@@ -1007,6 +1007,12 @@ Namespace Infragistics.Win.UltraWinGrid
             End If
         End Sub
 
+        ''' <summary>A grid on the screen for the first time has no row selected: the DataGridView selects its current row there.</summary>
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            ClearSelection()
+        End Sub
+
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             _filterColumn = Nothing
             MyBase.OnGotFocus(e)
