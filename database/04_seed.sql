@@ -109,7 +109,7 @@ INSERT INTO Soporte_Opciones (opcion_dsc, llave, modulo, formulario) VALUES
     ('Consulta Avance',          'grpCoordinacionConsultaNotasAvance',       'COORDINACION', 'frmConsultaNotasAvance'),
     ('Consulta Maestros',        'grpCoordinacionConsultaMaestros',          'COORDINACION', 'frmCoordinadoresMaestros'),
     ('Consulta Tareas',          'grpCoordinacionConsultaTareas',            'COORDINACION', 'frmCoordinadoresMaestrosTareas'),
-    ('Tareas Entregadas',        'grpCoordinacionTareasEntregadas',          'COORDINACION', 'frmNotasTareasEntregadas'),
+    ('Tareas Entregadas',        'grpCoordinacionTareasEntregadas',          'COORDINACION', 'frmNotasTareasEstadistica'),
     ('Conceptos',                'grpPagosYCobrosConceptos',                 'PAGOS Y COBROS', 'frmConceptos'),
     ('Documentos Válidos',       'grpPagosYCobrosDocumentosValidos',         'PAGOS Y COBROS', 'frmDocumentosValidos'),
     ('Planes de Pago',           'grpPagosYCobrosPlanesdePago',              'PAGOS Y COBROS', 'frmGruposPlanesPago'),
@@ -165,6 +165,15 @@ CROSS JOIN Soporte_Opciones o
 WHERE p.perfil_dsc = 'MAESTRO'
   AND o.formulario IN ('frmGruposMateriasAspectosMaestros', 'frmGruposMateriasAspectosMaestrosPlanificaciones',
                        'frmNotasTareas', 'frmMaterialesSolicitudes')
+ORDER BY o.opcion_id;
+
+-- The coordinator profile: the coordination consultations, without add, modify or delete.
+INSERT INTO Seguridad_Perfiles_Opciones (perfil_id, opcion_id, agregar, actualizar, eliminar)
+SELECT p.perfil_id, o.opcion_id, false, false, false
+FROM Seguridad_Perfiles p
+CROSS JOIN Soporte_Opciones o
+WHERE p.perfil_dsc = 'COORDINADOR'
+  AND o.modulo = 'COORDINACION'
 ORDER BY o.opcion_id;
 
 -- usuario admin, password admin (stored by sp_seguridad_usuarios_insert as it stores every
