@@ -543,4 +543,222 @@ Public Class TeacherTests
         Finish(main)
     End Sub
 
+    ' ------------------------------------------------------------ coordination
+
+    ''' <summary>A coordinator (COORDINADOR profile) who follows the class's teacher; returns the login.</summary>
+    Private Shared Function NewCoordinator(k As Klass) As String
+        Dim name = "c" & k.User.Substring(1)
+        Dim id = NewUser(name, "COORDINADOR")
+        Db("INSERT INTO Maestros_Coordinadores (coordinador_id, maestro_id) VALUES (@p0, @p1)", id, k.TeacherId)
+        Return name
+    End Function
+
+    ''' <summary>The teacher's grades of the student in period 1: 80 and 90 (85 on the aspect's 100).</summary>
+    Private Shared Sub Grade(k As Klass)
+        Db("INSERT INTO Alumnos_Notas (aspecto_mat_id, inscripcion_id, P1_N1, P1_N2) VALUES (@p0, @p1, 80, 90)", k.AspectMatId, k.EnrolmentId)
+    End Sub
+
+    ''' <summary>A task the teacher gave section A, with a file, as the tasks form stores it.</summary>
+    Private Shared Function NewTask(k As Klass, description As String, file As Byte()) As Long
+        Db("SELECT sp_alumno_tareas_inserta(@p0, 'P1_N6', @p1, @p2, @p3, 'guia.pdf', NULL)", k.AspectMatId, description, Date.Now, file)
+        Dim task = CLng(Db("SELECT max(tarea_id) FROM Alumnos_Tareas WHERE aspecto_mat_id = @p0", k.AspectMatId))
+        Db("SELECT sp_alumno_tareas_inserta_tracking(@p0, 'A', @p1, @p2)", task, k.Group, k.AspectMatId)
+        Return task
+    End Function
+
+    Private Shared Function RowOf(grid As UltraGrid, key As String, value As Object) As Integer
+        For i = 0 To grid.Rows.Count - 1
+            If Equals(CStr(Cell(grid, i, key)), CStr(value)) Then Return i
+        Next
+        Return -1
+    End Function
+
+    Private Shared Function Values(grid As UltraGrid, key As String) As List(Of String)
+        Dim list As New List(Of String)
+        For i = 0 To grid.Rows.Count - 1
+            list.Add(CStr(Cell(grid, i, key)))
+        Next
+        Return list
+    End Function
+
+    <Fact>
+    Public Sub CoordinationOpensTheGradesOfAnEnrolmentAndExportsThem()
+        Dim k = NewClass()
+        Grade(k)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
+        Dim grades As Object() = Nothing
+        Dim main = Login()
+        Dim f = Tool(main, "grpCoordinacionNotas")
+        Assert.IsType(Of garsaza.frmConsultaInscripciones)(f)
+        Press(f, "btnConsultaNotas")
+        Assert.Equal("Debe seleccionar una registro", Dialogs.Last)
+        Dim grid = GridOf(f)
+        Pick(grid, RowOf(grid, "inscripcion_id", k.EnrolmentId))
+        Dialogs.Answer(Later(
+            Sub(notes)
+                Dim g = GridOf(notes)
+                grades = {g.Rows.Count, Cell(g, 0, "materia_dsc"), Cell(g, 0, "aspecto_dsc"), CDec(Cell(g, 0, "P1_Nota"))}
+                Dialogs.Answer(file)
+                Press(notes, "btnExportarExcel")
+                notes.Close()
+            End Sub))
+        Press(f, "btnConsultaNotas")
+        Rethrow()
+        Assert.Equal(New Object() {1, k.Subject, k.Aspect, 85D}, grades)
+        Assert.True(IO.File.Exists(file))
+        IO.File.Delete(file)
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub CoordinationGeneratesTheGradesOfASectionForThePeriodAndTheYear()
+        Dim k = NewClass()
+        Grade(k)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
+        Dim main = Login()
+        Dim f = Tool(main, "grpCoordinacionConsultaNotasAlumno")
+        Assert.IsType(Of garsaza.frmConsultaNotas)(f)
+        CObj(Find(Of Control)(f, "ListaCiclos")).Value = CInt(Db("SELECT ciclo_id FROM Ciclos WHERE estatus_id = 'AC'"))
+        CObj(Find(Of Control)(f, "ListaGrupos")).Value = k.GroupId
+        CObj(Find(Of Control)(f, "ListaSecciones")).Value = "A"
+        Press(f, "btnGenerar")
+        Dim grid = Find(Of UltraGrid)(f, "gdatos")
+        Assert.Equal(New Object() {1, k.Student & " ANA", k.Subject, 85D}, New Object() {grid.Rows.Count, Cell(grid, 0, "Alumno"), Cell(grid, 0, "Materia"), CDec(Cell(grid, 0, "Nota"))})
+        CObj(Find(Of Control)(f, "checkPromedioAnual")).Checked = True
+        Press(f, "btnGenerar")
+        grid = Find(Of UltraGrid)(f, "gdatos")
+        Assert.Equal(New Object() {1, 85D, True, 85D}, New Object() {grid.Rows.Count, CDec(Cell(grid, 0, "Nota_P1")), IsDBNull(Cell(grid, 0, "Nota_P2")), CDec(Cell(grid, 0, "Nota_Anual"))})
+        Dialogs.Answer(file)
+        Press(f, "btnExportar")
+        Assert.True(IO.File.Exists(file))
+        IO.File.Delete(file)
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub CoordinatorSeesOnlyTheCoordinationToolsAndTheirTeachersSubjectsReadOnly()
+        Dim k = NewClass()
+        Dim other = NewClass()
+        Grade(k)
+        Dim main = Login(NewCoordinator(k), "clave")
+        Assert.Equal({"grpCoordinacionConsultaMaestros", "grpCoordinacionConsultaNotas", "grpCoordinacionConsultaNotasAlumno", "grpCoordinacionConsultaNotasAvance",
+                      "grpCoordinacionConsultaTareas", "grpCoordinacionNotas", "grpCoordinacionTareasEntregadas"}, VisibleTools(main).OrderBy(Function(t) t).ToArray())
+        Dim f = Tool(main, "grpCoordinacionConsultaNotas")
+        Assert.IsType(Of garsaza.frmGruposMateriasAspectosMaestrosCoordinadores)(f)
+        Dim grid = GridOf(f)
+        Assert.Equal({k.Aspect}, Values(grid, "aspecto_dsc"))
+        Dim entry As Object() = Nothing
+        Dialogs.Answer(Later(
+            Sub(notas)
+                Dim g = Find(Of UltraGrid)(notas, "Alumnos_NotasUltraGrid")
+                entry = {g.Rows.Count, CDec(Cell(g, 0, "P1_N1")), g.DisplayLayout.Bands(0).Override.AllowUpdate}
+                notas.Close()
+            End Sub))
+        DoubleClick(grid, 0)
+        Rethrow()
+        Assert.Equal(New Object() {1, 80D, Infragistics.Win.DefaultableBoolean.False}, entry)
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub CoordinatorSeesTheGradeEntryProgressOfTheirTeachers()
+        Dim k = NewClass()
+        Dim other = NewClass()
+        Grade(k)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
+        Dim main = Login(NewCoordinator(k), "clave")
+        Dim f = Tool(main, "grpCoordinacionConsultaNotasAvance")
+        Assert.IsType(Of garsaza.frmConsultaNotasAvance)(f)
+        Dim grid = GridOf(f)
+        Assert.Equal({k.Subject}, Values(grid, "materia_dsc"))
+        Assert.Equal(New Object() {k.Teacher, 100D, 0D}, New Object() {Cell(grid, 0, "maestro_nombre"), CDec(Cell(grid, 0, "PctAvanceP1")), CDec(Cell(grid, 0, "PctAvanceP2"))})
+        Dialogs.Answer(file)
+        Press(f, "btnExportarExcel")
+        Assert.True(IO.File.Exists(file))
+        IO.File.Delete(file)
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub CoordinatorSeesTheTasksOfTheirTeachersDownloadsOneAndExports()
+        Dim k = NewClass()
+        Dim other = NewClass()
+        NewTask(k, "GUIA DE ESTUDIO", {7, 8, 9})
+        NewTask(other, "OTRA GUIA", {1})
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".pdf")
+        Dim sheet = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
+        Dim main = Login(NewCoordinator(k), "clave")
+        Dim f = Tool(main, "grpCoordinacionConsultaTareas")
+        Assert.IsType(Of garsaza.frmCoordinadoresMaestrosTareas)(f)
+        Dim grid = GridOf(f)
+        Assert.Equal({"GUIA DE ESTUDIO"}, Values(grid, "descripcion"))
+        Assert.Equal(New Object() {k.Teacher, "A", k.Group}, New Object() {Cell(grid, 0, "maestro_nombre"), Cell(grid, 0, "seccion"), Cell(grid, 0, "grupo_dsc")})
+        Press(f, "btnDescargar")
+        Assert.Equal("Debe seleccionar un registro", Dialogs.Last)
+        Pick(grid, 0)
+        Dialogs.Answer(DialogResult.Yes, file)
+        Press(f, "btnDescargar")
+        Assert.Equal("Descarga Realizada", Dialogs.Last)
+        Assert.Equal(New Byte() {7, 8, 9}, IO.File.ReadAllBytes(file))
+        Dialogs.Answer(sheet)
+        Press(f, "btnExportar")
+        Assert.True(IO.File.Exists(sheet))
+        IO.File.Delete(file)
+        IO.File.Delete(sheet)
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub CoordinatorSeesTheTeachersAssignedToThemWithoutChangingThem()
+        Dim k = NewClass()
+        Dim main = Login(NewCoordinator(k), "clave")
+        Dim f = Tool(main, "grpCoordinacionConsultaMaestros")
+        Assert.IsType(Of garsaza.frmCoordinadoresMaestros)(f)
+        Assert.Equal({k.Teacher}, Values(GridOf(f), "maestro_nombre"))
+        Dim strip = AllControls(f).OfType(Of ToolStrip)().First()
+        Assert.False(strip.Items("btnAgregar").Enabled)
+        Assert.False(strip.Items("btnEliminar").Enabled)
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub SubjectsOfAGroupShowTheTeacherOfEachSection()
+        Dim k = NewClass()
+        Dim teachers As Object() = Nothing
+        Dim main = Login()
+        Dim f = Tool(main, "grpControlAcademicoGruposMaterias")
+        Dim grid = GridOf(f)
+        Pick(grid, RowOf(grid, "asignacion_id", k.AssignmentId))
+        Dialogs.Answer(Later(
+            Sub(list)
+                Dim g = GridOf(list)
+                teachers = {g.Rows.Count, Cell(g, 0, "maestro_nombre"), Cell(g, 0, "seccion"), Cell(g, 0, "materia_dsc")}
+                list.Close()
+            End Sub))
+        Press(f, "btnAsignarMaestros")
+        Rethrow()
+        Assert.Equal(New Object() {1, k.Teacher, "A", k.Subject}, teachers)
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub CoordinationSeesTheDeliveryOfTasksAndExportsIt()
+        Dim k = NewClass()
+        Dim task = NewTask(k, "ENSAYO", Nothing)
+        HandIn(task, k, "MI ENSAYO", {4, 5})
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
+        Dim main = Login(NewCoordinator(k), "clave")
+        Dim f = Tool(main, "grpCoordinacionTareasEntregadas")
+        Assert.IsType(Of garsaza.frmNotasTareasEstadistica)(f)
+        Dim grid = GridOf(f)
+        Dim i = RowOf(grid, "tarea_id", task)
+        Assert.Equal(New Object() {k.Student & " ANA", "TIENE ARCHIVO", "TIENE URL", "MI ENSAYO", True},
+                     New Object() {Cell(grid, i, "Nombre_Alumno"), Cell(grid, i, "archivo"), Cell(grid, i, "url"), Cell(grid, i, "comentario"), Cell(grid, i, "entregada")})
+        Dialogs.Answer(file)
+        Press(f, "btnExportarExcel")
+        Assert.True(IO.File.Exists(file))
+        IO.File.Delete(file)
+        Finish(main)
+    End Sub
+
 End Class
