@@ -7,9 +7,10 @@ Imports Infragistics.Win.UltraWinGrid
 ''' The teacher's screen (a MAESTRO user's login), tasks, and the coordination consultations.
 ''' </summary>
 Public Class TeacherTests
+    Implements IDisposable
 
     ''' <summary>A teacher with one subject of a group, one aspect of it and one student in section A.</summary>
-    Private Class Klass
+    Private Class Course
         Public User, Password, Teacher, Group, Subject, Aspect, Student As String
         Public TeacherId, GroupId, AssignmentId As Integer
         Public AspectMatId, EnrolmentId As Long
@@ -43,8 +44,8 @@ Public Class TeacherTests
         Return CInt(Db("SELECT maestro_id FROM Maestros WHERE usuario = @p0", name))
     End Function
 
-    Private Shared Function NewClass() As Klass
-        Dim k As New Klass
+    Private Shared Function NewCourse() As Course
+        Dim k As New Course
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
         k.User = "m" & tag
         k.Password = "clave"
@@ -95,16 +96,16 @@ Public Class TeacherTests
     Private Shared ReadOnly answered As New List(Of Form)
 
     ''' <summary>
-    ''' Disposes the modal forms the test answered (left to the finalizer, a form shown modally
-    ''' over another lays its owner out again on the finalizer thread and Mono aborts the run)
-    ''' and closes the main form.
+    ''' After each test, disposes the modal forms it answered: left to the finalizer, a form shown
+    ''' modally over another lays its owner out again on the finalizer thread and Mono aborts the
+    ''' run.
     ''' </summary>
-    Private Shared Sub Finish(main As Form)
+    Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In answered
             If Not f.IsDisposed Then f.Dispose()
         Next
         answered.Clear()
-        main.Close()
+        failure = Nothing
     End Sub
 
     ''' <summary>
@@ -112,7 +113,7 @@ Public Class TeacherTests
     ''' it. Closing that screen as MAESTRO ends the program (its FormClosing calls End), so the
     ''' profile is cleared before the test closes it.
     ''' </summary>
-    Private Shared Function AsTeacher(k As Klass, body As Action(Of Form)) As garsaza.frmMain
+    Private Shared Function AsTeacher(k As Course, body As Action(Of Form)) As garsaza.frmMain
         failure = Nothing
         Dim main = Validate(k.User, k.Password)
         Dialogs.Answer(Later(
@@ -139,7 +140,7 @@ Public Class TeacherTests
         End If
     End Sub
 
-    ''' <summary>Clicks a toolbar button of the form, found by name.</summary>
+    ''' <summary>Clicks a button or a toolbar button of the form, found by name.</summary>
     Private Shared Sub Press(f As Form, name As String)
         Dim button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Name = name)
         If button IsNot Nothing Then
@@ -187,7 +188,8 @@ Public Class TeacherTests
         Pump()
     End Sub
 
-    Private Shared Function Text(f As Form, name As String) As Control
+    ''' <summary>A control of the form, late bound (text boxes, combos' Value, check boxes' Checked).</summary>
+    Private Shared Function Field(f As Form, name As String) As Object
         Return Find(Of Control)(f, name)
     End Function
 
@@ -199,8 +201,8 @@ Public Class TeacherTests
 
     <Fact>
     Public Sub TeacherLoginShowsOwnSubjectsAndOpensGradeEntry()
-        Dim k = NewClass()
-        Dim other = NewClass()
+        Dim k = NewCourse()
+        NewCourse() ' another teacher's subject, which the list leaves out
         Dim seen As New List(Of String)
         Dim gradeRows As Integer = -1
         Dim main = AsTeacher(k,
@@ -220,33 +222,33 @@ Public Class TeacherTests
         Assert.Equal({k.Aspect}, seen)
         Assert.Equal(1, gradeRows)
         Assert.Equal(1, CInt(Db("SELECT count(*) FROM Alumnos_Notas WHERE aspecto_mat_id = @p0 AND inscripcion_id = @p1", k.AspectMatId, k.EnrolmentId)))
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub TeacherChangesOwnPassword()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim main = AsTeacher(k,
             Sub(screen)
                 Dialogs.Answer(Later(
                     Sub(user)
-                        Assert.Equal(k.User, Text(user, "txtUsuario").Text)
-                        Assert.False(Text(user, "txtNombre").Enabled)
-                        Text(user, "txtClave").Text = "nueva"
+                        Assert.Equal(k.User, Field(user, "txtUsuario").Text)
+                        Assert.False(Field(user, "txtNombre").Enabled)
+                        Field(user, "txtClave").Text = "nueva"
                         Press(user, "btnGuardar")
                     End Sub))
                 Press(screen, "btnCambioClave")
             End Sub)
-        Finish(main)
+        main.Close()
         main = Validate(k.User, "nueva")
         Assert.DoesNotContain("Las credenciales para accesar el sistema son incorrectas", Dialogs.Messages)
         Assert.True(Find(Of Control)(main, "btnIngresar").Enabled)
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub TeacherRequestsMaterialUnderOwnName()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim material = CInt(Db("INSERT INTO Materiales (material_dsc) VALUES (@p0); SELECT SCOPE_IDENTITY()", "YESO " & k.User))
         Dim main = AsTeacher(k,
             Sub(screen)
@@ -265,12 +267,12 @@ Public Class TeacherTests
             End Sub)
         Assert.Contains("¡Datos Guardados!", Dialogs.Messages)
         Assert.Equal("SO", Db("SELECT estatus_id FROM Maestros_Solicitudes_Material WHERE material_id = @p0 AND maestro_id = @p1 AND cantidad = 3", material, k.TeacherId))
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub TeacherAddsChangesAndDeletesAPlan()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim rows As New List(Of Integer)
         Dim main = AsTeacher(k,
             Sub(screen)
@@ -283,11 +285,11 @@ Public Class TeacherTests
                         ' An entry without a description is refused; then one is added.
                         Dialogs.Answer(Later(
                             Sub(entry)
-                                Assert.Equal(Date.Today, CDate(CType(Text(entry, "txtFechaInicio"), Object).Value))
+                                Assert.Equal(Date.Today, CDate(Field(entry, "txtFechaInicio").Value))
                                 Dialogs.Answer(DialogResult.OK)
                                 Press(entry, "btnGuardar")
                                 Assert.Equal("Debe ingresar una descripción", Dialogs.Last)
-                                Text(entry, "txtObservaciones").Text = "UNIDAD 1"
+                                Field(entry, "txtObservaciones").Text = "UNIDAD 1"
                                 Dialogs.Answer(DialogResult.OK)
                                 Press(entry, "btnGuardar")
                             End Sub))
@@ -297,8 +299,8 @@ Public Class TeacherTests
                         ' A double click opens the entry to change it.
                         Dialogs.Answer(Later(
                             Sub(entry)
-                                Assert.Equal("UNIDAD 1", Text(entry, "txtObservaciones").Text)
-                                Text(entry, "txtObservaciones").Text = "UNIDAD 1 Y 2"
+                                Assert.Equal("UNIDAD 1", Field(entry, "txtObservaciones").Text)
+                                Field(entry, "txtObservaciones").Text = "UNIDAD 1 Y 2"
                                 Dialogs.Answer(DialogResult.OK)
                                 Press(entry, "btnGuardar")
                             End Sub))
@@ -316,12 +318,12 @@ Public Class TeacherTests
         Assert.Contains("Se ha cargado la planificación", Dialogs.Messages)
         Assert.Contains("Se ha actualizado la planificación", Dialogs.Messages)
         Assert.Equal(0, CInt(Db("SELECT count(*) FROM Grupos_Materias_Planificacion WHERE asignacion_id = @p0", k.AssignmentId)))
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub TeacherExportsOwnSubjects()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
         Dim main = AsTeacher(k,
             Sub(screen)
@@ -330,13 +332,13 @@ Public Class TeacherTests
             End Sub)
         Assert.True(IO.File.Exists(file))
         IO.File.Delete(file)
-        Finish(main)
+        main.Close()
     End Sub
 
     ' ------------------------------------------------------------ tasks
 
     ''' <summary>Logs in as the teacher and runs body on grade entry, opened by a double click on the subject.</summary>
-    Private Shared Function OnGrades(k As Klass, body As Action(Of Form)) As garsaza.frmMain
+    Private Shared Function OnGrades(k As Course, body As Action(Of Form)) As garsaza.frmMain
         Return AsTeacher(k,
             Sub(screen)
                 Dialogs.Answer(Later(
@@ -352,7 +354,7 @@ Public Class TeacherTests
     End Function
 
     ''' <summary>Runs body on the tasks of the subject, opened from grade entry.</summary>
-    Private Shared Function OnTasks(k As Klass, body As Action(Of Form)) As garsaza.frmMain
+    Private Shared Function OnTasks(k As Course, body As Action(Of Form)) As garsaza.frmMain
         Return OnGrades(k,
             Sub(notas)
                 Dialogs.Answer(Later(
@@ -369,9 +371,9 @@ Public Class TeacherTests
 
     ''' <summary>Fills the task form (key, description, section A) and saves it, confirming.</summary>
     Private Shared Sub FillTask(entry As Form, key As String, description As String)
-        If key IsNot Nothing Then CObj(Find(Of Control)(entry, "ListaClaves")).Value = key
-        Text(entry, "txtObservaciones").Text = description
-        CObj(Find(Of Control)(entry, "checkA")).Checked = True
+        If key IsNot Nothing Then Field(entry, "ListaClaves").Value = key
+        Field(entry, "txtObservaciones").Text = description
+        Field(entry, "checkA").Checked = True
         Dialogs.Answer(DialogResult.OK)
         Press(entry, "btnGuardar")
         If entry.Visible Then
@@ -387,7 +389,7 @@ Public Class TeacherTests
 
     <Fact>
     Public Sub TeacherAddsATaskToASectionAndChangesIt()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim listed As Object() = Nothing, changed As Object() = Nothing
         Dim main = OnTasks(k,
             Sub(tasks)
@@ -396,7 +398,7 @@ Public Class TeacherTests
                 listed = {grid.Rows.Count, Cell(grid, 0, "descripcion"), Cell(grid, 0, "clave"), Cell(grid, 0, "seccion"), Cell(grid, 0, "estatus_dsc")}
                 Dialogs.Answer(Later(
                     Sub(entry)
-                        Assert.Equal("LEER EL CAPITULO 1", Text(entry, "txtObservaciones").Text)
+                        Assert.Equal("LEER EL CAPITULO 1", Field(entry, "txtObservaciones").Text)
                         FillTask(entry, Nothing, "LEER LOS CAPITULOS 1 Y 2")
                     End Sub))
                 DoubleClick(grid, 0)
@@ -407,22 +409,22 @@ Public Class TeacherTests
         Assert.Equal(New Object() {1, "LEER LOS CAPITULOS 1 Y 2"}, changed)
         ' The student of section A got the task.
         Assert.Equal(1, CInt(Db("SELECT count(*) FROM Alumnos_Tareas_Tracking tr JOIN Alumnos_Tareas t ON t.tarea_id = tr.tarea_id WHERE t.aspecto_mat_id = @p0 AND tr.inscripcion_id = @p1", k.AspectMatId, k.EnrolmentId)))
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub TaskFormRefusesATaskWithoutKeyOrDescription()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim main = OnTasks(k,
             Sub(tasks)
                 Dialogs.Answer(Later(
                     Sub(entry)
-                        Text(entry, "txtObservaciones").Text = "SIN CLAVE"
+                        Field(entry, "txtObservaciones").Text = "SIN CLAVE"
                         Dialogs.Answer(DialogResult.OK)
                         Press(entry, "btnGuardar")
                         Assert.Equal("Debe seleccionar una clave de asignación", Dialogs.Last)
-                        CObj(Find(Of Control)(entry, "ListaClaves")).Value = "P1_N2"
-                        Text(entry, "txtObservaciones").Text = ""
+                        Field(entry, "ListaClaves").Value = "P1_N2"
+                        Field(entry, "txtObservaciones").Text = ""
                         Dialogs.Answer(DialogResult.OK)
                         Press(entry, "btnGuardar")
                         Assert.Equal("Debe ingresar una descripción", Dialogs.Last)
@@ -432,12 +434,12 @@ Public Class TeacherTests
                 Assert.Equal(0, GridOf(tasks).Rows.Count)
             End Sub)
         Assert.Equal(0, CInt(Db("SELECT count(*) FROM Alumnos_Tareas WHERE aspecto_mat_id = @p0", k.AspectMatId)))
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub TeacherDeactivatesActivatesAndDeletesATask()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim states As New List(Of Object)
         Dim main = OnTasks(k,
             Sub(tasks)
@@ -464,7 +466,7 @@ Public Class TeacherTests
             End Sub)
         Assert.Equal(New Object() {"Debe seleccionar un registro", "INACTIVO(A)", "ACTIVO(A)", 1, 0}, states)
         Assert.Equal(0, CInt(Db("SELECT count(*) FROM Alumnos_Tareas WHERE aspecto_mat_id = @p0", k.AspectMatId)))
-        Finish(main)
+        main.Close()
     End Sub
 
     ''' <summary>Clicks the button of the cell, as the grade grid's task buttons are clicked.</summary>
@@ -487,14 +489,14 @@ Public Class TeacherTests
     End Function
 
     ''' <summary>The student hands the task in (the students' own web pages write these columns).</summary>
-    Private Shared Sub HandIn(task As Long, k As Klass, comment As String, file As Byte())
+    Private Shared Sub HandIn(task As Long, k As Course, comment As String, file As Byte())
         Db("UPDATE Alumnos_Tareas_Tracking SET comentario = @p0, archivo = @p1, archivo_dsc = 'respuesta.pdf', url = 'http://aula/respuesta', fecha_tracking = @p2, entregada = @p3 WHERE tarea_id = @p4 AND inscripcion_id = @p5",
            comment, file, Date.Now, True, task, k.EnrolmentId)
     End Sub
 
     <Fact>
     Public Sub TeacherOpensAStudentsAnswerFromTheGradeColumnAndDownloadsIt()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".pdf")
         Dim shown As Object() = Nothing
         Dim main = OnGrades(k,
@@ -503,7 +505,7 @@ Public Class TeacherTests
                 HandIn(task, k, "AQUI ESTA MI RESUMEN", {1, 2, 3})
                 Dialogs.Answer(Later(
                     Sub(answer)
-                        shown = {Text(answer, "txtObservaciones").Text, Text(answer, "lblCargado").Text, Text(answer, "txtLink").Text}
+                        shown = {Field(answer, "txtObservaciones").Text, Field(answer, "lblCargado").Text, Field(answer, "txtLink").Text}
                         Dialogs.Answer(file)
                         Press(answer, "btnPreview")
                         answer.Close()
@@ -514,12 +516,12 @@ Public Class TeacherTests
         Assert.Equal(New Byte() {1, 2, 3}, IO.File.ReadAllBytes(file))
         Assert.Contains("Descarga Realizada", Dialogs.Messages)
         IO.File.Delete(file)
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub TeacherSeesTheDeliveredTasksOfThePeriodAndExportsThem()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
         Dim delivered As Object() = Nothing
         Dim main = OnGrades(k,
@@ -540,13 +542,13 @@ Public Class TeacherTests
         Assert.Equal(New Object() {1, k.Student & " ANA", 1, 0, False, True}, delivered)
         Assert.True(IO.File.Exists(file))
         IO.File.Delete(file)
-        Finish(main)
+        main.Close()
     End Sub
 
     ' ------------------------------------------------------------ coordination
 
     ''' <summary>A coordinator (COORDINADOR profile) who follows the class's teacher; returns the login.</summary>
-    Private Shared Function NewCoordinator(k As Klass) As String
+    Private Shared Function NewCoordinator(k As Course) As String
         Dim name = "c" & k.User.Substring(1)
         Dim id = NewUser(name, "COORDINADOR")
         Db("INSERT INTO Maestros_Coordinadores (coordinador_id, maestro_id) VALUES (@p0, @p1)", id, k.TeacherId)
@@ -554,12 +556,12 @@ Public Class TeacherTests
     End Function
 
     ''' <summary>The teacher's grades of the student in period 1: 80 and 90 (85 on the aspect's 100).</summary>
-    Private Shared Sub Grade(k As Klass)
+    Private Shared Sub Grade(k As Course)
         Db("INSERT INTO Alumnos_Notas (aspecto_mat_id, inscripcion_id, P1_N1, P1_N2) VALUES (@p0, @p1, 80, 90)", k.AspectMatId, k.EnrolmentId)
     End Sub
 
     ''' <summary>A task the teacher gave section A, with a file, as the tasks form stores it.</summary>
-    Private Shared Function NewTask(k As Klass, description As String, file As Byte()) As Long
+    Private Shared Function NewTask(k As Course, description As String, file As Byte()) As Long
         Db("SELECT sp_alumno_tareas_inserta(@p0, 'P1_N6', @p1, @p2, @p3, 'guia.pdf', NULL)", k.AspectMatId, description, Date.Now, file)
         Dim task = CLng(Db("SELECT max(tarea_id) FROM Alumnos_Tareas WHERE aspecto_mat_id = @p0", k.AspectMatId))
         Db("SELECT sp_alumno_tareas_inserta_tracking(@p0, 'A', @p1, @p2)", task, k.Group, k.AspectMatId)
@@ -583,7 +585,7 @@ Public Class TeacherTests
 
     <Fact>
     Public Sub CoordinationOpensTheGradesOfAnEnrolmentAndExportsThem()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Grade(k)
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
         Dim grades As Object() = Nothing
@@ -607,24 +609,24 @@ Public Class TeacherTests
         Assert.Equal(New Object() {1, k.Subject, k.Aspect, 85D}, grades)
         Assert.True(IO.File.Exists(file))
         IO.File.Delete(file)
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub CoordinationGeneratesTheGradesOfASectionForThePeriodAndTheYear()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Grade(k)
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
         Dim main = Login()
         Dim f = Tool(main, "grpCoordinacionConsultaNotasAlumno")
         Assert.IsType(Of garsaza.frmConsultaNotas)(f)
-        CObj(Find(Of Control)(f, "ListaCiclos")).Value = CInt(Db("SELECT ciclo_id FROM Ciclos WHERE estatus_id = 'AC'"))
-        CObj(Find(Of Control)(f, "ListaGrupos")).Value = k.GroupId
-        CObj(Find(Of Control)(f, "ListaSecciones")).Value = "A"
+        Field(f, "ListaCiclos").Value = CInt(Db("SELECT ciclo_id FROM Ciclos WHERE estatus_id = 'AC'"))
+        Field(f, "ListaGrupos").Value = k.GroupId
+        Field(f, "ListaSecciones").Value = "A"
         Press(f, "btnGenerar")
         Dim grid = Find(Of UltraGrid)(f, "gdatos")
         Assert.Equal(New Object() {1, k.Student & " ANA", k.Subject, 85D}, New Object() {grid.Rows.Count, Cell(grid, 0, "Alumno"), Cell(grid, 0, "Materia"), CDec(Cell(grid, 0, "Nota"))})
-        CObj(Find(Of Control)(f, "checkPromedioAnual")).Checked = True
+        Field(f, "checkPromedioAnual").Checked = True
         Press(f, "btnGenerar")
         grid = Find(Of UltraGrid)(f, "gdatos")
         Assert.Equal(New Object() {1, 85D, True, 85D}, New Object() {grid.Rows.Count, CDec(Cell(grid, 0, "Nota_P1")), IsDBNull(Cell(grid, 0, "Nota_P2")), CDec(Cell(grid, 0, "Nota_Anual"))})
@@ -632,13 +634,13 @@ Public Class TeacherTests
         Press(f, "btnExportar")
         Assert.True(IO.File.Exists(file))
         IO.File.Delete(file)
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub CoordinatorSeesOnlyTheCoordinationToolsAndTheirTeachersSubjectsReadOnly()
-        Dim k = NewClass()
-        Dim other = NewClass()
+        Dim k = NewCourse()
+        NewCourse() ' another teacher's subject, which the list leaves out
         Grade(k)
         Dim main = Login(NewCoordinator(k), "clave")
         Assert.Equal({"grpCoordinacionConsultaMaestros", "grpCoordinacionConsultaNotas", "grpCoordinacionConsultaNotasAlumno", "grpCoordinacionConsultaNotasAvance",
@@ -657,13 +659,13 @@ Public Class TeacherTests
         DoubleClick(grid, 0)
         Rethrow()
         Assert.Equal(New Object() {1, 80D, Infragistics.Win.DefaultableBoolean.False}, entry)
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub CoordinatorSeesTheGradeEntryProgressOfTheirTeachers()
-        Dim k = NewClass()
-        Dim other = NewClass()
+        Dim k = NewCourse()
+        NewCourse() ' another teacher's subject, which the list leaves out
         Grade(k)
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
         Dim main = Login(NewCoordinator(k), "clave")
@@ -676,15 +678,14 @@ Public Class TeacherTests
         Press(f, "btnExportarExcel")
         Assert.True(IO.File.Exists(file))
         IO.File.Delete(file)
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub CoordinatorSeesTheTasksOfTheirTeachersDownloadsOneAndExports()
-        Dim k = NewClass()
-        Dim other = NewClass()
+        Dim k = NewCourse()
         NewTask(k, "GUIA DE ESTUDIO", {7, 8, 9})
-        NewTask(other, "OTRA GUIA", {1})
+        NewTask(NewCourse(), "OTRA GUIA", {1}) ' another teacher's task, which the list leaves out
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".pdf")
         Dim sheet = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
         Dim main = Login(NewCoordinator(k), "clave")
@@ -705,12 +706,12 @@ Public Class TeacherTests
         Assert.True(IO.File.Exists(sheet))
         IO.File.Delete(file)
         IO.File.Delete(sheet)
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub CoordinatorSeesTheTeachersAssignedToThemWithoutChangingThem()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim main = Login(NewCoordinator(k), "clave")
         Dim f = Tool(main, "grpCoordinacionConsultaMaestros")
         Assert.IsType(Of garsaza.frmCoordinadoresMaestros)(f)
@@ -718,12 +719,12 @@ Public Class TeacherTests
         Dim strip = AllControls(f).OfType(Of ToolStrip)().First()
         Assert.False(strip.Items("btnAgregar").Enabled)
         Assert.False(strip.Items("btnEliminar").Enabled)
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub SubjectsOfAGroupShowTheTeacherOfEachSection()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim teachers As Object() = Nothing
         Dim main = Login()
         Dim f = Tool(main, "grpControlAcademicoGruposMaterias")
@@ -738,12 +739,12 @@ Public Class TeacherTests
         Press(f, "btnAsignarMaestros")
         Rethrow()
         Assert.Equal(New Object() {1, k.Teacher, "A", k.Subject}, teachers)
-        Finish(main)
+        main.Close()
     End Sub
 
     <Fact>
     Public Sub CoordinationSeesTheDeliveryOfTasksAndExportsIt()
-        Dim k = NewClass()
+        Dim k = NewCourse()
         Dim task = NewTask(k, "ENSAYO", Nothing)
         HandIn(task, k, "MI ENSAYO", {4, 5})
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "tea-" & k.User & ".xlsx")
@@ -758,7 +759,7 @@ Public Class TeacherTests
         Press(f, "btnExportarExcel")
         Assert.True(IO.File.Exists(file))
         IO.File.Delete(file)
-        Finish(main)
+        main.Close()
     End Sub
 
 End Class
