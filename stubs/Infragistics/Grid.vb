@@ -898,18 +898,24 @@ Namespace Infragistics.Win.UltraWinGrid
             If ok AndAlso r.Tag Is Nothing Then
                 ok = CommitNewRow(r)
             ElseIf ok Then
-                _dirtyRow = Nothing
                 ' The row's changes go to its item, as the grid commits an updated row: a row the
                 ' navigator added stays in the list when the form later cancels its current edit.
+                ' An item that refuses them keeps the row in edit, with the error shown.
                 _quiet += 1
                 Try
                     Dim index = _list.IndexOf(r.Tag)
                     If TypeOf r.Tag Is IEditableObject Then DirectCast(r.Tag, IEditableObject).EndEdit()
                     If TypeOf _list Is ICancelAddNew AndAlso index >= 0 Then DirectCast(_list, ICancelAddNew).EndNew(index)
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    ok = False
                 Finally
                     _quiet -= 1
                 End Try
-                RaiseEvent AfterRowUpdate(Me, New RowEventArgs(WrapRow(r)))
+                If ok Then
+                    _dirtyRow = Nothing
+                    RaiseEvent AfterRowUpdate(Me, New RowEventArgs(WrapRow(r)))
+                End If
             End If
             If Not ok AndAlso IsHandleCreated Then
                 BeginInvoke(New MethodInvoker(
