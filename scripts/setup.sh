@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Prepares this machine to build and run the program: installs what it lacks (Mono, Xvfb,
-# PostgreSQL), starts PostgreSQL, loads database/, and starts the SQL Server stand-in.
+# PostgreSQL), starts PostgreSQL, gives it a printer, loads database/, and starts the SQL Server
+# stand-in.
 set -euo pipefail
 top=$(cd "$(dirname "$0")/.." && pwd)
 
@@ -13,6 +14,8 @@ if [ ${#need[@]} -gt 0 ]; then
   apt-get update -q
   apt-get install -y -q "${need[@]}"
 fi
+
+bash "$top/scripts/printer.sh"
 
 # GARSAZA_DB and GARSAZA_PORT pick another database and stand-in port (default garsaza, 1433).
 bash "$top/database/load.sh"
