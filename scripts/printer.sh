@@ -13,9 +13,10 @@ if ! command -v cupsd >/dev/null 2>&1 || ! command -v lpadmin >/dev/null 2>&1; t
   apt-get install -y -q --no-install-recommends cups-daemon cups-client
 fi
 
-lpstat -r >/dev/null 2>&1 || cupsd
+running() { lpstat -r 2>/dev/null | grep -q "scheduler is running"; }
+running || cupsd
 for _ in $(seq 1 30); do
-  lpstat -r >/dev/null 2>&1 && break
+  running && break
   sleep 0.5
 done
 
