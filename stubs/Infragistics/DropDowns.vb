@@ -86,6 +86,15 @@ Namespace Infragistics.Win.UltraWinGrid
                     SelectedIndex = -1
                 Else
                     SelectedValue = value
+                    ' A value of another numeric type (an Integer for a smallint key) still finds its row.
+                    If SelectedIndex < 0 Then
+                        For i = 0 To Items.Count - 1
+                            If String.Equals(Convert.ToString(FilterItemOnProperty(Items(i), ValueMember)), Convert.ToString(value)) Then
+                                SelectedIndex = i
+                                Exit For
+                            End If
+                        Next
+                    End If
                 End If
             End Set
         End Property

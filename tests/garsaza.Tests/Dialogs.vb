@@ -38,6 +38,9 @@ Public NotInheritable Class Dialogs
     End Property
 
     Private Shared Sub Tick(sender As Object, e As EventArgs)
+        ' A form showing a message box is not ready for its answer yet (under Mono a form whose
+        ' Load shows a message is already visible): its action waits for a later tick.
+        Dim messageShown = Application.OpenForms.Cast(Of Form).Any(Function(x) x.Visible AndAlso x.GetType().FullName.EndsWith("MessageBoxForm"))
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse f.IsDisposed OrElse Not f.Visible Then Continue For
             Dim kind = f.GetType().FullName
@@ -64,7 +67,7 @@ Public NotInheritable Class Dialogs
                     f.Controls.OfType(Of TextBox)().First().Text = text
                     f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                 End If
-            ElseIf Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) AndAlso Seen.Add(f) Then
+            ElseIf Not messageShown AndAlso Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) AndAlso Seen.Add(f) Then
                 ' Mono does not run a timer's Tick again while it is running, so the dialogs the
                 ' action opens (its messages, look-ups) are answered by a timer of their own.
                 Dim inner As New Timer With {.Interval = 50}

@@ -493,7 +493,7 @@ Public Class PaymentTests
                        PickRow("Vw_Consulta_FamiliasUltraGrid", "familia_id", s.Familia),
                        DialogResult.Yes, DialogResult.OK, DialogResult.Yes, DialogResult.OK, report, DialogResult.OK, report)
         Press(f, "btnAgregar")
-        Said("Se imprimira en:CAJA " & u)
+        Said("Se imprimira en:GARSAZA")
         Dim docs = Table("SELECT * FROM Facturas_Recibos_Encabezado WHERE empresa_id = @p0 ORDER BY tipo_doc_id", empresa).Rows.Cast(Of DataRow)().ToList()
         Assert.Equal({"FV", "RE"}, docs.Select(Function(r) CStr(r("tipo_doc_id"))).ToArray())
         Assert.Equal({400D, 80D}, docs.Select(Function(r) CDec(r("total"))).ToArray())
@@ -509,7 +509,7 @@ Public Class PaymentTests
         Dim printed = Directory.GetFiles(spool, "ReporteFactura-*.txt")
         Assert.Single(printed)
         Dim text = IO.File.ReadAllText(printed(0))
-        Assert.Contains("Printer: CAJA " & u, text)
+        Assert.Contains("Printer: GARSAZA", text)
         Assert.Contains("serie: FV" & u, text)
         Assert.Contains("documento_nit: NIT" & u, text)
         Assert.Contains("concepto_dsc: COLEGIATURA " & u, text)
@@ -704,7 +704,7 @@ Public Class PaymentTests
                                                  r.Close()
                                              End Sub))
         Press(f, "btnImprimir")
-        Said("Se imprimira en:CAJA " & u)
+        Said("Se imprimira en:GARSAZA")
         Assert.Contains("RECIBO", text)
         Assert.Contains("documento_nombre: FACTURA " & u, text)
         Assert.Contains("concepto_dsc: COLEGIATURA " & u, text)
@@ -876,7 +876,7 @@ Public Class PaymentTests
         Dim empresa = Insert("INSERT INTO Empresas (empresa_dsc, empresa_nit, empresa_direccion) VALUES (@p0, @p1, 'CIUDAD')", "EMPRESA " & u, "E" & u)
         For Each tipo In {"FV", "RE", "NC"}
             Insert("INSERT INTO Empresas_Resoluciones (empresa_id, resolucion_dsc, fecha_autorizacion, serie, no_inicial, no_final, tipo_doc_id, estatus_id, impresora, nombre_papel) VALUES (@p0, @p1, @p2, @p3, 1, 3, @p4, 'AC', @p5, 'Carta')",
-                   empresa, "RESOLUCION " & tipo & " " & u, #1/1/2025#, tipo & u, tipo, "CAJA " & u)
+                   empresa, "RESOLUCION " & tipo & " " & u, #1/1/2025#, tipo & u, tipo, "GARSAZA")
         Next
         Return empresa
     End Function
