@@ -274,9 +274,13 @@ Namespace Infragistics.Win.UltraWinGrid
                 col.IsBound = True
                 seen.Add(col)
             Next
-            For Each col In band.Columns.ToList()
-                If Not seen.Contains(col) Then band.Columns.Remove(col)
-            Next
+            ' A list that shows no columns yet (a binding source before its EndInit) keeps the
+            ' designer's columns and their settings for the list it will show.
+            If seen.Count > 0 Then
+                For Each col In band.Columns.ToList()
+                    If Not seen.Contains(col) Then band.Columns.Remove(col)
+                Next
+            End If
 
             RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(_layout))
             _bound = True
@@ -656,6 +660,9 @@ Namespace Infragistics.Win.UltraWinGrid
                 For Each dc As DataGridViewColumn In Columns
                     Dim pd = PropertyOf(dc)
                     Dim v = r.Cells(dc.Index).Value
+                    ' Mono's add row keeps the display text picked in a value-list cell: store its value.
+                    Dim stored As Object = Nothing
+                    If TypeOf dc Is DataGridViewComboBoxColumn AndAlso v IsNot Nothing AndAlso Not LookUp(dc.Index, v, True, stored) AndAlso LookUp(dc.Index, v, False, stored) Then v = stored
                     If pd IsNot Nothing AndAlso Not pd.IsReadOnly AndAlso v IsNot Nothing Then pd.SetValue(item, v)
                 Next
                 If TypeOf item Is IEditableObject Then DirectCast(item, IEditableObject).EndEdit()
@@ -912,7 +919,9 @@ Namespace Infragistics.Win.UltraWinGrid
             RaiseEvent BeforeRowUpdate(Me, be)
             Dim ok = Not be.Cancel
             If ok AndAlso r.Tag Is Nothing Then
+                ' A new row committed is an updated row too, as BeforeRowUpdate above.
                 ok = CommitNewRow(r)
+                If ok Then RaiseEvent AfterRowUpdate(Me, New RowEventArgs(WrapRow(r)))
             ElseIf ok Then
                 ' The row's changes go to its item, as the grid commits an updated row: a row the
                 ' navigator added stays in the list when the form later cancels its current edit.
