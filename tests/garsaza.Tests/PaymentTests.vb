@@ -104,6 +104,57 @@ Public Class PaymentTests
         Finish(main)
     End Sub
 
+    <Fact>
+    Public Sub StatementsOfAllFamiliesAreShownFromThePlans()
+        Dim u = Unique()
+        Dim s = NewEnrolment(u)
+        Dim concepto = NewConcept("CUOTA " & u)
+        NewCharge(s.Inscripcion, concepto, 210, Date.Today.AddDays(-3))
+        Dim futuro = NewConcept("FUTURO " & u)
+        NewCharge(s.Inscripcion, futuro, 90, Date.Today.AddDays(30))
+        Dim main = Begin()
+        Dim f = Tool(main, "grpPagosYCobrosPlanesdePago")
+        Dialogs.Answer(DialogResult.Yes)
+        Press(f, "btnGeneraEstadosCuenta")
+        Dim shown = Application.OpenForms.OfType(Of garsaza.frmReportesShow)().Single()
+        Assert.Equal("ESTADO DE CUENTA TODOS", shown.Text)
+        Dim text = ReportText(shown)
+        Assert.Contains("Familia " & s.Familia & " APELLIDO " & u & " NOMBRE " & u & "  GRUPO " & u, text)
+        Assert.Contains("CUOTA " & u, text)
+        Assert.DoesNotContain("FUTURO " & u, text)
+        shown.Close()
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub ChargesAreGeneratedFromTheGroupsPlansOnce()
+        Dim u = Unique()
+        Dim s = NewEnrolment(u)
+        Dim inscripcion = NewConcept("INSCRIPCION " & u)
+        Dim colegiatura = NewConcept("COLEGIATURA " & u)
+        For Each p In {New With {.c = inscripcion, .m = 500D, .d = #1/5/2031#}, New With {.c = colegiatura, .m = 650D, .d = #2/5/2031#}}
+            Insert("INSERT INTO Grupos_Planes_Pago (plan_pago_dsc, grupo_id, concepto_id, monto, fecha_inicio, fecha_vencimiento) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
+                   "PLAN " & u, s.Grupo, p.c, p.m, p.d, p.d.AddDays(10))
+        Next
+        Dim main = Begin()
+        Dim f = Tool(main, "grpPagosYCobrosCuentaPorCobrar")
+        For run = 1 To 2
+            Dialogs.Answer(Fill(Sub(d As Form)
+                                    SelectRows(GridOf(d, "Vw_Consulta_InscripcionesUltraGrid"), "inscripcion_id", s.Inscripcion)
+                                    Press(d, "btnGenerarCuentasPorCobrar")
+                                End Sub),
+                           DialogResult.OK)
+            Press(f, "btnGenerarCuentaPorCobrar")
+            Said("Se ha generado la cuenta por cobrar")
+        Next
+        Dim made = Charges(s.Inscripcion)
+        Assert.Equal({inscripcion, colegiatura}, made.Select(Function(r) CInt(r("concepto_id"))).ToArray())
+        Assert.Equal({500D, 650D}, made.Select(Function(r) CDec(r("monto"))).ToArray())
+        Assert.Equal({#1/15/2031#, #2/15/2031#}, made.Select(Function(r) CDate(r("fecha_vencimiento"))).ToArray())
+        Assert.All(made, Sub(r) Assert.False(IsDBNull(r("plan_pago_id"))))
+        Finish(main)
+    End Sub
+
     ' ------------------------------------------------------------------ receivables
 
     <Fact>
