@@ -253,11 +253,11 @@ Public Class frmColegiosAddShort
                     comando.Parameters("@email_password").Value = LTrim(RTrim(txtEmailPassword.Text))
                     comando.Parameters("@email_puerto").Value = txtPuerto.Value
 
-                    If NoHabiaFoto = True Then
+                    ' A logo picked from a file is an Image and is converted; the bytes CargarDatos
+                    ' assigned from the column go back unchanged.
+                    If NoHabiaFoto = True OrElse TypeOf txtLogo.Image Is Image Then
                         comando.Parameters("@logo").Value = ImageToByte(CType(txtLogo.Image, Image))
                     Else
-                        ' Passes the picture box value unchanged. This relies on it still holding
-                        ' what CargarDatos assigned from the column.
                         comando.Parameters("@logo").Value = txtLogo.Image
                     End If
 
@@ -268,7 +268,7 @@ Public Class frmColegiosAddShort
                     comando.Parameters("@email_password").Value = txtEmailPassword.Text
                     comando.Parameters("@email_puerto").Value = txtPuerto.Value
 
-                    If NoHabiaImagenFondo = True Then
+                    If NoHabiaImagenFondo = True OrElse TypeOf txtImagenFondo.Image Is Image Then
                         comando.Parameters("@imagen_fondo").Value = ImageToByte(CType(txtImagenFondo.Image, Image))
                     Else
                         comando.Parameters("@imagen_fondo").Value = txtImagenFondo.Image

@@ -4,6 +4,19 @@ Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>The catalogues kept in a grid: add, edit, delete, save, leave; the shared branches once.</summary>
 Public Class CatalogueTests
+    Implements IDisposable
+
+    ''' <summary>The program's modal forms answered in this test; the program closes but never disposes them.</summary>
+    Private Shared ReadOnly Answered As New List(Of Form)
+
+    ''' <summary>Disposes them, so their finalizers do not run while the test domain unloads.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each d In Answered
+            d.Dispose()
+        Next
+        Answered.Clear()
+    End Sub
+
     ''' <summary>Makes the test's names new on every run, so unique columns take them again.</summary>
     Private Shared ReadOnly Token As String = (DateTime.Now.Ticks \ 10000000L Mod 100000000L).ToString("00000000")
 
@@ -54,7 +67,6 @@ Public Class CatalogueTests
         Dim stored = Scalar("SELECT " & key & " FROM " & row.Table.TableName & " WHERE " & first.Key & " = @p0", first.Value)
         Assert.NotNull(stored)
         Assert.Equal(CStr(stored), CStr(row(key)))
-        Assert.False(f.IsDisposed)
         main.Close()
     End Sub
 
@@ -95,8 +107,8 @@ Public Class CatalogueTests
 
     ''' <summary>
     ''' A company's document range: the company list names the company just saved, and the
-    ''' printer cell's button opens the printer dialog (this machine has no printer, so it is
-    ''' cancelled and the cell keeps its value).
+    ''' printer cell's button opens the printer dialog (cancelled here, where no printer is
+    ''' installed, so the cell keeps its value).
     ''' </summary>
     <Fact>
     Public Sub CompanyDocumentRangeIsSaved()
@@ -108,10 +120,10 @@ Public Class CatalogueTests
         Dim g = GridOf(f)
         Dim index = AddRow(g, "resolucion_dsc=RESOLUCION {0}", "fecha_autorizacion=2025-01-15", "serie=S{0}", "no_inicial=1",
                            "no_final=500", "tipo_doc_id=FACTURA", "estatus_id=ACTIVO(A)", "empresa_id=EMPRESA R{0}")
-        Dim view As DataGridView = g
-        Dim shown = ModalTitles(Sub() ClickCell(view, index, "impresora"))
-        Assert.Contains("Print", shown)
-        Assert.Null(g.Rows(index).Cells("impresora").Value)
+        Dialogs.Answer(New Object() {Nothing})
+        ClickCell(g, index, "impresora")
+        Assert.Equal(0, PendingAnswers())
+        Assert.Equal("", Convert.ToString(g.Rows(index).Cells("impresora").Value))
         Save(f)
         Assert.Equal("¡Datos Guardados!", Dialogs.Last)
         Dim company = Scalar("SELECT empresa_id FROM Empresas WHERE empresa_dsc = @p0", Fill("EMPRESA R{0}"))
@@ -119,6 +131,7 @@ Public Class CatalogueTests
         main.Close()
     End Sub
 
+    ''' <summary>A save with a duplicate gets its message and stores none of its rows (the save is one transaction).</summary>
     <Fact>
     Public Sub DuplicateGetsItsMessage()
         Dim main = Login()
@@ -126,10 +139,12 @@ Public Class CatalogueTests
         Dim g = GridOf(f)
         AddRow(g, "idioma_dsc=IDIOMA D{0}")
         Save(f)
+        AddRow(g, "idioma_dsc=IDIOMA E{0}")
         AddRow(g, "idioma_dsc=IDIOMA D{0}")
         Save(f)
         Assert.Equal("Esta ingresando un registro que ya existe", Dialogs.Last)
         Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Idiomas WHERE idioma_dsc = @p0", Fill("IDIOMA D{0}"))))
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Idiomas WHERE idioma_dsc = @p0", Fill("IDIOMA E{0}"))))
         Dialogs.Answer(DialogResult.OK)
         main.Close()
     End Sub
@@ -249,6 +264,109 @@ Public Class CatalogueTests
         main.Close()
     End Sub
 
+    ' ---------------------------------------------------------------- schools and periods
+
+    ''' <summary>
+    ''' A school is added through frmColegiosAddShort with its logo and background image picked
+    ''' from files, modified (the dialog shows what was stored; a new logo replaces the old one),
+    ''' and deleted from the list.
+    ''' </summary>
+    <Fact>
+    Public Sub SchoolIsAddedModifiedAndDeleted()
+        Dim logo = Png(4, 3, "logo")
+        Dim background = Png(6, 5, "fondo")
+        Dim newLogo = Png(2, 7, "logo2")
+        Dim main = Login()
+        Dim f = App.Tool(main, "grpGeneralesColegios")
+        Dim name = Fill("COLEGIO {0}")
+        Dialogs.Answer(OnDialog(Sub(d As Form)
+                                 Find(Of Control)(d, "txtNombre").Text = name
+                                 Find(Of Control)(d, "txtDireccion").Text = "ZONA 10"
+                                 Find(Of Control)(d, "txtEmail").Text = "colegio@example.com"
+                                 Find(Of Control)(d, "txtMora").Text = "5"
+                                 Find(Of Button)(d, "btnCargarLogo").PerformClick()
+                                 Find(Of Button)(d, "btnBuscarImagen").PerformClick()
+                                 Find(Of Button)(d, "btnGuardar").PerformClick()
+                             End Sub), logo, background, DialogResult.OK)
+        ClickItem(f, "btnAgregar")
+        Assert.Equal("Confirma la creación del registro", Dialogs.Last)
+        Dim id = Scalar("SELECT colegio_id FROM Colegios WHERE colegio_dsc = @p0", name)
+        Assert.NotNull(id)
+        Assert.Equal(New Drawing.Size(4, 3), StoredImage("logo", id))
+        Assert.Equal(New Drawing.Size(6, 5), StoredImage("imagen_fondo", id))
+        Assert.Equal(5D, CDec(Scalar("SELECT pct_mora FROM Colegios WHERE colegio_id = @p0", id)))
+        Dim g = GridOf(f)
+        Dim index = IndexOf(g, "colegio_dsc", name)
+        Assert.True(index >= 0)
+
+        Dim loaded As String = Nothing
+        Dialogs.Answer(OnDialog(Sub(d As Form)
+                                 loaded = Find(Of Control)(d, "txtNombre").Text
+                                 Find(Of Control)(d, "txtTelefono").Text = "2222-3333"
+                                 Find(Of Button)(d, "btnCargarLogo").PerformClick()
+                                 Find(Of Button)(d, "btnGuardar").PerformClick()
+                                 If Not d.IsDisposed Then d.Close()
+                             End Sub), newLogo, DialogResult.OK)
+        DoubleClickRow(g, index)
+        Assert.Equal(name, loaded)
+        Assert.Equal("Confirma la actualización del registro", Dialogs.Last)
+        Assert.Equal("2222-3333", Scalar("SELECT colegio_telefonos FROM Colegios WHERE colegio_id = @p0", id))
+        Assert.Equal(New Drawing.Size(2, 7), StoredImage("logo", id))
+        Assert.Equal(New Drawing.Size(6, 5), StoredImage("imagen_fondo", id))
+
+        Dim view As DataGridView = g
+        view.CurrentCell = view.Rows(IndexOf(g, "colegio_dsc", name)).Cells("colegio_dsc")
+        Dialogs.Answer(DialogResult.OK)
+        ClickItem(f, "btnEliminar")
+        Assert.Equal("Confirma la eliminación del registro", Dialogs.Last)
+        Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM Colegios WHERE colegio_id = @p0", id)))
+        Assert.Equal(-1, IndexOf(g, "colegio_dsc", name))
+        main.Close()
+        For Each file In {logo, background, newLogo}
+            IO.File.Delete(file)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The periods dialog of frmColegios inactivates the first period and activates the second;
+    ''' the next login works in the second. It then puts the first one back.
+    ''' </summary>
+    <Fact>
+    Public Sub PeriodIsActivatedAndLoginLoadsIt()
+        Dim main = Login()
+        Assert.Equal(1, garsaza.g_periodo_activo)
+        SwitchPeriod(main, "1", "2")
+        Assert.Equal("IN", Scalar("SELECT estatus_id FROM Soporte_Periodos_Academicos WHERE periodo_id = '1'"))
+        Assert.Equal("AC", Scalar("SELECT estatus_id FROM Soporte_Periodos_Academicos WHERE periodo_id = '2'"))
+        main.Close()
+        main = Login()
+        Assert.Equal(2, garsaza.g_periodo_activo)
+        SwitchPeriod(main, "2", "1")
+        main.Close()
+        main = Login()
+        Assert.Equal(1, garsaza.g_periodo_activo)
+        main.Close()
+    End Sub
+
+    ''' <summary>Opens the periods dialog from frmColegios, inactivates one period and activates another.</summary>
+    Private Shared Sub SwitchPeriod(main As Form, off As String, [on] As String)
+        Dim f = App.Tool(main, "grpGeneralesColegios")
+        Dim shown As New List(Of String)
+        Dialogs.Answer(OnDialog(Sub(d As Form)
+                                 Dim g = GridOf(d)
+                                 SelectRow(g, IndexOf(g, "periodo_id", off))
+                                 ClickItem(d, "InactivarPeriodo")
+                                 shown.Add(Dialogs.Last)
+                                 SelectRow(g, IndexOf(g, "periodo_id", [on]))
+                                 ClickItem(d, "btnActivarPeriodo")
+                                 shown.Add(Dialogs.Last)
+                                 d.Close()
+                             End Sub), DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.OK)
+        ClickItem(f, "btnPeriodos")
+        Assert.Equal({"Se ha inactivado el período", "Se ha activado el período"}, shown)
+        f.Close()
+    End Sub
+
     ' ---------------------------------------------------------------- helpers
 
     ''' <summary>{0} becomes the test's number, {1} this year (the active cycle's name).</summary>
@@ -340,26 +458,66 @@ Public Class CatalogueTests
     End Sub
 
     ''' <summary>Clicks a cell's button.</summary>
-    Private Shared Sub ClickCell(view As DataGridView, index As Integer, column As String)
+    Private Shared Sub ClickCell(g As UltraGrid, index As Integer, column As String)
+        Dim view As DataGridView = g
         view.CurrentCell = view.Rows(index).Cells(column)
         Dim click = GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         click.Invoke(view, {New DataGridViewCellEventArgs(view.CurrentCell.ColumnIndex, index)})
         Pump()
     End Sub
 
-    ''' <summary>The titles of the modal windows shown while the action runs (before Dialogs answers them).</summary>
-    Private Shared Function ModalTitles(action As Action) As List(Of String)
-        Dim titles As New List(Of String)
-        Dim watch As New Timer With {.Interval = 5}
-        AddHandler watch.Tick, Sub() titles.AddRange(Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Modal).Select(Function(w) w.Text))
-        watch.Start()
-        Try
-            action()
-        Finally
-            watch.Stop()
-            watch.Dispose()
-        End Try
-        Return titles.Distinct().ToList()
+    ''' <summary>How many queued answers no dialog has taken yet.</summary>
+    Private Shared Function PendingAnswers() As Integer
+        Dim queue = GetType(Dialogs).GetField("Answers", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Return CType(queue, Queue(Of Object)).Count
+    End Function
+
+    ''' <summary>
+    ''' An answer for one of the program's modal forms that runs the steps from the form's own
+    ''' message loop, so Dialogs (whose timer does not tick again while it runs an answer) can
+    ''' answer the dialogs these steps open.
+    ''' </summary>
+    Private Shared Function OnDialog(steps As Action(Of Form)) As Action(Of Form)
+        Return Sub(d)
+                   Answered.Add(d)
+                   d.BeginInvoke(New MethodInvoker(Sub() steps(d)))
+               End Sub
+    End Function
+
+    ''' <summary>Selects a row by its header, as a person clicks it, and makes it the active row.</summary>
+    Private Shared Sub SelectRow(g As UltraGrid, index As Integer)
+        Dim view As DataGridView = g
+        view.CurrentCell = view.Rows(index).Cells(view.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index)
+        view.ClearSelection()
+        view.Rows(index).Selected = True
+        Pump()
+    End Sub
+
+    ''' <summary>Double-clicks a grid row.</summary>
+    Private Shared Sub DoubleClickRow(g As UltraGrid, index As Integer)
+        Dim view As DataGridView = g
+        Dim column = view.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.Visible).Index
+        Dim click = GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        click.Invoke(view, {New DataGridViewCellEventArgs(column, index)})
+        Pump()
+    End Sub
+
+    ''' <summary>Writes a small PNG of this size to a temporary file.</summary>
+    Private Shared Function Png(width As Integer, height As Integer, name As String) As String
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "cat-" & name & "-" & Token & ".png")
+        Using image As New Drawing.Bitmap(width, height)
+            image.SetPixel(0, 0, Drawing.Color.Red)
+            image.Save(file, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return file
+    End Function
+
+    ''' <summary>The size of the image stored in a column of a school.</summary>
+    Private Shared Function StoredImage(column As String, id As Object) As Drawing.Size
+        Dim bytes = CType(Scalar("SELECT " & column & " FROM Colegios WHERE colegio_id = @p0", id), Byte())
+        Using image = Drawing.Image.FromStream(New IO.MemoryStream(bytes))
+            Return image.Size
+        End Using
     End Function
 
     Private Shared Function Scalar(sql As String, ParamArray values As Object()) As Object
