@@ -23,7 +23,8 @@ Public Class CatalogueTests
     ''' <summary>
     ''' Opens the form from its tool, types a row into the grid's add row (the first "column=text"
     ''' is the one looked for; {0} becomes a new number), saves with the navigator and finds the
-    ''' row in the database under the key the save read back into the grid.
+    ''' row in the database under the key the save read back into the grid. No other message
+    ''' than the save's own shows on the way.
     ''' </summary>
     <Theory>
     <InlineData("grpGeneralesRegiones", "zona=ZONA {0}", "pais=GUATEMALA", "departamento=GUATEMALA", "municipio=MIXCO")>
@@ -55,11 +56,11 @@ Public Class CatalogueTests
     <InlineData("grpControlAcademicoObservaciones", "observaciones_dsc=OBSERVACION {0}")>
     Public Sub RowTypedInTheGridIsSaved(tool As String, ParamArray cells As String())
         Dim main = Login()
+        Dim shown = Dialogs.Messages.Count
         Dim f = App.Tool(main, tool)
         Dim g = GridOf(f)
         Dim first = Split(Fill(cells(0)))
         AddRow(g, cells)
-        Dim shown = Dialogs.Messages.Count
         Save(f)
         Assert.All(Dialogs.Messages.Skip(shown), Sub(m) Assert.Equal("¡Datos Guardados!", m))
         Dim row = RowOf(g, first.Key, first.Value)
