@@ -73,7 +73,9 @@ INSERT INTO Soporte_Periodos_Academicos (periodo_id, periodo_dsc, estatus_id) VA
     ('4', 'CUARTO BIMESTRE', 'IN');
 
 -- ---------------------------------------------------------------- options of the ribbon
--- llave = the ribbon tool's key in frmMain, formulario = the form it opens.
+-- llave = the ribbon tool's key in frmMain, formulario = the form it opens. Notas opens the
+-- aspects screen (frmGruposMateriasAspectosMaestros, every row for the administrator): frmNotas
+-- takes its aspect (Tag) and section (lblSeccion2) from that screen's double click.
 INSERT INTO Soporte_Opciones (opcion_dsc, llave, modulo, formulario) VALUES
     ('Colegios',                 'grpGeneralesColegios',                     'GENERALES', 'frmColegios'),
     ('Ciclos Escolares',         'grpGeneralesCiclosEscolares',              'GENERALES', 'frmCiclos'),
@@ -100,7 +102,7 @@ INSERT INTO Soporte_Opciones (opcion_dsc, llave, modulo, formulario) VALUES
     ('Grupos/Materias',          'grpControlAcademicoGruposMaterias',        'CONTROL ACADEMICO', 'frmGruposMaterias'),
     ('Materias/Aspectos',        'grpControlAcademicoMateriasAspectos',      'CONTROL ACADEMICO', 'frmGruposMateriasAspectos'),
     ('Materias/Maestros',        'grpControlAcademicoMateriasMaestros',      'CONTROL ACADEMICO', 'frmGruposMateriasMaestros'),
-    ('Notas',                    'grpControlAcademicoNotas',                 'CONTROL ACADEMICO', 'frmNotas'),
+    ('Notas',                    'grpControlAcademicoNotas',                 'CONTROL ACADEMICO', 'frmGruposMateriasAspectosMaestros'),
     ('Boletas',                  'grpControlAcademicoBoletas',               'CONTROL ACADEMICO', 'frmConsultaFiltrosBoletas'),
     ('Solicitudes de Material',  'grpControlAcademicoSolicitudesdeMaterial', 'CONTROL ACADEMICO', 'frmMaterialesSolicitudes'),
     ('Notas Coordinación',       'grpCoordinacionNotas',                     'COORDINACION', 'frmConsultaInscripciones'),
@@ -109,7 +111,7 @@ INSERT INTO Soporte_Opciones (opcion_dsc, llave, modulo, formulario) VALUES
     ('Consulta Avance',          'grpCoordinacionConsultaNotasAvance',       'COORDINACION', 'frmConsultaNotasAvance'),
     ('Consulta Maestros',        'grpCoordinacionConsultaMaestros',          'COORDINACION', 'frmCoordinadoresMaestros'),
     ('Consulta Tareas',          'grpCoordinacionConsultaTareas',            'COORDINACION', 'frmCoordinadoresMaestrosTareas'),
-    ('Tareas Entregadas',        'grpCoordinacionTareasEntregadas',          'COORDINACION', 'frmNotasTareasEntregadas'),
+    ('Tareas Entregadas',        'grpCoordinacionTareasEntregadas',          'COORDINACION', 'frmNotasTareasEstadistica'),
     ('Conceptos',                'grpPagosYCobrosConceptos',                 'PAGOS Y COBROS', 'frmConceptos'),
     ('Documentos Válidos',       'grpPagosYCobrosDocumentosValidos',         'PAGOS Y COBROS', 'frmDocumentosValidos'),
     ('Planes de Pago',           'grpPagosYCobrosPlanesdePago',              'PAGOS Y COBROS', 'frmGruposPlanesPago'),
@@ -165,6 +167,15 @@ CROSS JOIN Soporte_Opciones o
 WHERE p.perfil_dsc = 'MAESTRO'
   AND o.formulario IN ('frmGruposMateriasAspectosMaestros', 'frmGruposMateriasAspectosMaestrosPlanificaciones',
                        'frmNotasTareas', 'frmMaterialesSolicitudes')
+ORDER BY o.opcion_id;
+
+-- The coordinator profile: the coordination consultations, without add, modify or delete.
+INSERT INTO Seguridad_Perfiles_Opciones (perfil_id, opcion_id, agregar, actualizar, eliminar)
+SELECT p.perfil_id, o.opcion_id, false, false, false
+FROM Seguridad_Perfiles p
+CROSS JOIN Soporte_Opciones o
+WHERE p.perfil_dsc = 'COORDINADOR'
+  AND o.modulo = 'COORDINACION'
 ORDER BY o.opcion_id;
 
 -- usuario admin, password admin (stored by sp_seguridad_usuarios_insert as it stores every
