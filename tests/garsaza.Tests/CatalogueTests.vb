@@ -17,6 +17,9 @@ Public Class CatalogueTests
         Answered.Clear()
     End Sub
 
+    ''' <summary>The printer scripts/printer.sh installs.</summary>
+    Private Const Printer As String = "GARSAZA"
+
     ''' <summary>Makes the test's names new on every run, so unique columns take them again.</summary>
     Private Shared ReadOnly Token As String = (DateTime.Now.Ticks \ 10000000L Mod 100000000L).ToString("00000000")
 
@@ -108,8 +111,7 @@ Public Class CatalogueTests
 
     ''' <summary>
     ''' A company's document range: the company list names the company just saved, and the
-    ''' printer cell's button opens the printer dialog (cancelled here, where no printer is
-    ''' installed, so the cell keeps its value).
+    ''' printer cell's button takes the printer picked in the printer dialog.
     ''' </summary>
     <Fact>
     Public Sub CompanyDocumentRangeIsSaved()
@@ -121,14 +123,14 @@ Public Class CatalogueTests
         Dim g = GridOf(f)
         Dim index = AddRow(g, "resolucion_dsc=RESOLUCION {0}", "fecha_autorizacion=2025-01-15", "serie=S{0}", "no_inicial=1",
                            "no_final=500", "tipo_doc_id=FACTURA", "estatus_id=ACTIVO(A)", "empresa_id=EMPRESA R{0}")
-        Dialogs.Answer(New Object() {Nothing})
+        Dialogs.Answer(Printer)
         ClickCell(g, index, "impresora")
-        Assert.Equal(0, PendingAnswers())
-        Assert.Equal("", Convert.ToString(g.Rows(index).Cells("impresora").Value))
+        Assert.Equal(Printer, g.Rows(index).Cells("impresora").Value)
         Save(f)
         Assert.Equal("¡Datos Guardados!", Dialogs.Last)
         Dim company = Scalar("SELECT empresa_id FROM Empresas WHERE empresa_dsc = @p0", Fill("EMPRESA R{0}"))
         Assert.Equal(company, Scalar("SELECT empresa_id FROM Empresas_Resoluciones WHERE serie = @p0", Fill("S{0}")))
+        Assert.Equal(Printer, Scalar("SELECT impresora FROM Empresas_Resoluciones WHERE serie = @p0", Fill("S{0}")))
         main.Close()
     End Sub
 
@@ -467,21 +469,11 @@ Public Class CatalogueTests
         Pump()
     End Sub
 
-    ''' <summary>How many queued answers no dialog has taken yet.</summary>
-    Private Shared Function PendingAnswers() As Integer
-        Dim queue = GetType(Dialogs).GetField("Answers", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
-        Return CType(queue, Queue(Of Object)).Count
-    End Function
-
-    ''' <summary>
-    ''' An answer for one of the program's modal forms that runs the steps from the form's own
-    ''' message loop, so Dialogs (whose timer does not tick again while it runs an answer) can
-    ''' answer the dialogs these steps open.
-    ''' </summary>
+    ''' <summary>An answer for one of the program's modal forms, which the test disposes at its end.</summary>
     Private Shared Function OnDialog(steps As Action(Of Form)) As Action(Of Form)
         Return Sub(d)
                    Answered.Add(d)
-                   d.BeginInvoke(New MethodInvoker(Sub() steps(d)))
+                   steps(d)
                End Sub
     End Function
 

@@ -22,8 +22,9 @@ Public NotInheritable Class Dialogs
 
     ''' <summary>
     ''' Queues answers, one for each dialog in the order they appear: a DialogResult for a message
-    ''' box, a String for an input box or a file dialog (Nothing cancels it), an Action(Of Form)
-    ''' for one of the program's modal forms. A message box without an answer gets Yes.
+    ''' box, a String for an input box, a file dialog or the printer dialog (Nothing cancels it),
+    ''' an Action(Of Form) for one of the program's modal forms. A message box without an answer
+    ''' gets Yes.
     ''' </summary>
     Public Shared Sub Answer(ParamArray values As Object())
         For Each v In values
@@ -51,6 +52,11 @@ Public NotInheritable Class Dialogs
                 Dim buttons = f.Controls.OfType(Of Button)().ToList()
                 If file Is Nothing Then
                     buttons.First(Function(b) b.Text = "Cancel").PerformClick()
+                ElseIf f.Text = "Print" Then
+                    ' The printer dialog: the answer names the printer to pick.
+                    Dim printers = f.Controls.OfType(Of GroupBox)().SelectMany(Function(g) g.Controls.OfType(Of ComboBox)()).First()
+                    printers.SelectedIndex = printers.FindStringExact(file)
+                    buttons.First(Function(b) b.Text = "OK").PerformClick()
                 Else
                     Dim names = f.Controls.OfType(Of ComboBox)().ToList()
                     names.First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
