@@ -160,6 +160,15 @@ Public Class TeacherTests
         Assert.Fail("no button " & name & " on " & f.Name)
     End Sub
 
+    ''' <summary>Presses Guardar on a form that closes itself when it has saved; fails if it stays open.</summary>
+    Private Shared Sub Save(entry As Form)
+        Press(entry, "btnGuardar")
+        If entry.Visible Then
+            entry.Close()
+            Throw New Exception(entry.Name & " stayed open: " & Dialogs.Last)
+        End If
+    End Sub
+
     Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
         Dim found As New List(Of Control)
         For Each c As Control In parent.Controls
@@ -235,7 +244,7 @@ Public Class TeacherTests
                         Assert.Equal(k.User, Field(user, "txtUsuario").Text)
                         Assert.False(Field(user, "txtNombre").Enabled)
                         Field(user, "txtClave").Text = "nueva"
-                        Press(user, "btnGuardar")
+                        Save(user)
                     End Sub))
                 Press(screen, "btnCambioClave")
             End Sub)
@@ -261,6 +270,7 @@ Public Class TeacherTests
                         grid.ActiveRow.Cells("observaciones").Value = "PARA LA CLASE"
                         grid.UpdateData()
                         Press(requests, "Maestros_Solicitudes_MaterialBindingNavigatorSaveItem")
+                        Dialogs.Answer(DialogResult.OK) ' leave without saving, were anything left unsaved
                         requests.Close()
                     End Sub))
                 Press(screen, "btnSolicitudMaterial")
@@ -291,7 +301,7 @@ Public Class TeacherTests
                                 Assert.Equal("Debe ingresar una descripción", Dialogs.Last)
                                 Field(entry, "txtObservaciones").Text = "UNIDAD 1"
                                 Dialogs.Answer(DialogResult.OK)
-                                Press(entry, "btnGuardar")
+                                Save(entry)
                             End Sub))
                         Press(plans, "ToolStripButton1")
                         rows.Add(grid.Rows.Count)
@@ -302,7 +312,7 @@ Public Class TeacherTests
                                 Assert.Equal("UNIDAD 1", Field(entry, "txtObservaciones").Text)
                                 Field(entry, "txtObservaciones").Text = "UNIDAD 1 Y 2"
                                 Dialogs.Answer(DialogResult.OK)
-                                Press(entry, "btnGuardar")
+                                Save(entry)
                             End Sub))
                         DoubleClick(grid, 0)
                         Assert.Equal("UNIDAD 1 Y 2", Cell(grid, 0, "planificacion_dsc"))
@@ -375,11 +385,7 @@ Public Class TeacherTests
         Field(entry, "txtObservaciones").Text = description
         Field(entry, "checkA").Checked = True
         Dialogs.Answer(DialogResult.OK)
-        Press(entry, "btnGuardar")
-        If entry.Visible Then
-            entry.Close()
-            Throw New Exception("the task form stayed open: " & Dialogs.Last)
-        End If
+        Save(entry)
     End Sub
 
     Private Shared Sub AddTask(tasks As Form, key As String, description As String)
