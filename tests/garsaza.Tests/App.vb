@@ -20,12 +20,13 @@ Public Module App
     End Function
 
     ''' <summary>
-    ''' Under Mono the program's My.Settings reads the runner's own .exe.config, not this test
-    ''' assembly's, and so falls back to its default connection string; give it the one this
-    ''' run's configuration names (tests/run.sh writes the database and port chosen).
+    ''' Points the program's My.Settings.garsazaCS at the test config's connection string (the one
+    ''' tests/run.sh sets to GARSAZA_DB and GARSAZA_PORT): in the test's AppDomain Mono's settings
+    ''' provider finds no entry assembly and would keep the compiled-in default.
     ''' </summary>
     Private Sub UseTestConnection()
-        Dim settings = CType(GetType(garsaza.frmMain).Assembly.GetType("garsaza.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+        Dim kind = GetType(garsaza.frmMain).Assembly.GetType("garsaza.My.MySettings")
+        Dim settings = CType(kind.GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
         settings("garsazaCS") = System.Configuration.ConfigurationManager.ConnectionStrings("garsaza.My.MySettings.garsazaCS").ConnectionString
     End Sub
 
