@@ -626,6 +626,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 ' The value is the row's own at once: the forms drop the binding's pending edit
                 ' (BindingSource.CancelEdit) before they push the grid's edits and save.
                 If TypeOf r.Tag Is IEditableObject Then DirectCast(r.Tag, IEditableObject).EndEdit()
+                If TypeOf _list Is ICancelAddNew Then DirectCast(_list, ICancelAddNew).EndNew(IndexOfItem(r.Tag))
             Catch ex As Exception
                 MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Try
@@ -1005,7 +1006,7 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
             MyBase.OnCellContentClick(e)
-            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso TypeOf Columns(e.ColumnIndex).CellTemplate Is EditButtonCell Then
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso ColumnOf(Columns(e.ColumnIndex)) IsNot Nothing AndAlso ColumnOf(Columns(e.ColumnIndex)).Style = ColumnStyle.EditButton Then
                 RaiseEvent ClickCellButton(Me, New CellEventArgs(New UltraGridCell(WrapRow(MyBase.Rows(e.RowIndex)), ColumnOf(Columns(e.ColumnIndex)))))
             End If
         End Sub

@@ -467,7 +467,13 @@ Public Class AcademicTests
         Dim view As DataGridView = grid
         view.CurrentCell = view.Rows(row).Cells(column)
         If Not view.BeginEdit(True) Then Return False
-        view.EditingControl.Text = text
+        Dim box = TryCast(view.EditingControl, ComboBox)
+        If box IsNot Nothing Then
+            box.SelectedIndex = box.FindStringExact(text)
+            Assert.True(box.SelectedIndex >= 0, "no " & text & " in the list of " & column)
+        Else
+            view.EditingControl.Text = text
+        End If
         view.NotifyCurrentCellDirty(True)
         If Not view.EndEdit() Then
             view.CancelEdit()
@@ -588,6 +594,123 @@ Public Class AcademicTests
         Assert.Equal(30D, CDec(shown(1)))
         Assert.True(shown(2) Is Nothing OrElse IsDBNull(shown(2)))
         Assert.Equal(42D, CDec(shown(3)))
+        Finish(main)
+    End Sub
+
+    ' ------------------------------------------------------------ report cards
+
+    ''' <summary>Picks the group in frmConsultaGrupos, opened by the form's group button.</summary>
+    Private Sub PickGroup(f As Form, k As Klass)
+        Dialogs.Answer(Modal(Sub(g)
+                                 Dim grid = GridOf(g)
+                                 DoubleClick(grid, RowOf(grid, "grupo_id", k.GroupId))
+                             End Sub))
+        Click(f, "btnBuscarGrupo")
+        Check()
+    End Sub
+
+    Private Shared Function Card(enrolment As Long, column As String) As Object
+        Return Db("SELECT " & column & " FROM Alumnos_Boletas WHERE inscripcion_id = @p0", enrolment)
+    End Function
+
+    <Fact>
+    Public Sub ReportCardsOfAGroupAreStoredPublishedAndWithdrawn()
+        Dim k = NewClass()
+        Dim aspects = Graded(k)
+        Db("INSERT INTO Alumnos_Notas (aspecto_mat_id, inscripcion_id, P1_N1, P1_N2) VALUES (@p0, @p1, 80, 90)", aspects(0), k.EnrolmentId)
+        Dim withheld = CInt(Db("INSERT INTO Familias (codigo_alterno, no_mostrar_notas) VALUES (@p0, true); SELECT SCOPE_IDENTITY()", "W" & k.Student))
+        Dim other = Enrol(k, "B" & k.Student, "OTRO" & k.Student, withheld)
+        Dim main = Login()
+        Dim f = Tool(main, "grpControlAcademicoBoletas")
+        Assert.IsType(Of garsaza.frmConsultaFiltrosBoletas)(f)
+
+        Click(f, "btnGenerarArchivos")
+        Assert.Equal("Para ejecutar esta opción debe seleccionar un grupo", Dialogs.Last)
+
+        PickGroup(f, k)
+        Assert.Equal(k.Group, Find(Of Control)(f, "txtGrupoId").Text)
+        Find(Of UltraComboEditor)(f, "ListaCiclos").Value = garsaza.g_ciclo_activo
+        Find(Of UltraComboEditor)(f, "ListaPeriodos").Value = 1
+        Click(f, "btnGenerarArchivos")
+        ' One PDF per enrolment of the group, named by the student's code.
+        Assert.Equal(2, CInt(Db("SELECT count(*) FROM Alumnos_Boletas b INNER JOIN Alumnos_Inscripciones i ON i.inscripcion_id = b.inscripcion_id WHERE i.grupo_id = @p0", k.GroupId)))
+        Assert.Equal("A" & k.Student.Substring(6) & ".pdf", CStr(Card(k.EnrolmentId, "codigo_alterno")))
+        Dim pdf = Text.Encoding.GetEncoding(28591).GetString(CType(Card(k.EnrolmentId, "archivo"), Byte()))
+        Assert.StartsWith("%PDF", pdf)
+        Assert.Contains(k.Subject, pdf)
+        Assert.Contains("P1: 51", pdf)
+
+        Click(f, "btnProcesarBoletas")
+        Assert.Equal("Proceso Concluido con éxito", Dialogs.Last)
+        Assert.True(CBool(Card(k.EnrolmentId, "publicada")))
+        Assert.False(CBool(Card(other, "publicada")))
+
+        Click(f, "btnQuitarNotas")
+        Assert.Equal("Proceso Concluido con éxito", Dialogs.Last)
+        Assert.False(CBool(Card(k.EnrolmentId, "publicada")))
+        Finish(main)
+    End Sub
+
+    <Fact>
+    Public Sub ReportCardOfAStudentIsShown()
+        Dim k = NewClass("GRAFICA")
+        Dim aspects = Graded(k)
+        Db("INSERT INTO Alumnos_Notas (aspecto_mat_id, inscripcion_id, P1_N1) VALUES (@p0, @p1, 50)", aspects(0), k.EnrolmentId)
+        Dim main = Login()
+        Dim f = Tool(main, "grpControlAcademicoBoletas")
+        Dialogs.Answer(Modal(Sub(s)
+                                 Dim grid = GridOf(s)
+                                 DoubleClick(grid, RowOf(grid, "inscripcion_id", k.EnrolmentId))
+                             End Sub))
+        Click(f, "btnBuscarAlumno")
+        Check()
+        Assert.Equal(k.Student & " ANA", Find(Of Control)(f, "txtAlumno").Text)
+        PickGroup(f, k)
+        Find(Of UltraComboEditor)(f, "ListaCiclos").Value = garsaza.g_ciclo_activo
+        Find(Of UltraComboEditor)(f, "ListaPeriodos").Value = 1
+        Dim title As String = Nothing, shown As String = Nothing
+        Dialogs.Answer(Modal(Sub(r)
+                                 title = r.Text
+                                 shown = Find(Of Control)(r, "Reporte").Controls(0).Text
+                             End Sub))
+        Click(f, "btnGuardar")
+        Check()
+        Assert.Equal("REPORTE BOLETAS", title)
+        ' The pre-primary card (GRAFICA) lists each aspect: 50 of its 60 points is 30.
+        Assert.Contains("PREPRIMARIA", shown)
+        Assert.Contains(k.Aspect, shown)
+        Assert.Contains("P1: 30", shown)
+        Finish(main)
+    End Sub
+
+    ' ------------------------------------------------------------ material requests
+
+    <Fact>
+    Public Sub MaterialRequestIsAddedSavedAndAuthorized()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim material = CInt(Db("INSERT INTO Materiales (material_dsc, codigo_alterno) VALUES (@p0, @p1); SELECT SCOPE_IDENTITY()", "PAPEL " & tag, "M" & tag))
+        Dim main = Login()
+        Dim f = Tool(main, "grpControlAcademicoSolicitudesdeMaterial")
+        Assert.IsType(Of garsaza.frmMaterialesSolicitudes)(f)
+        Dim grid = GridOf(f)
+        Press(f, "BindingNavigatorAddNewItem")
+        Dim view As DataGridView = grid
+        Dim row = view.CurrentRow.Index
+        Assert.True(TypeInto(grid, row, "material_id", "PAPEL " & tag))
+        Assert.True(TypeInto(grid, row, "maestro_id", "ADMINISTRADOR"))
+        Assert.True(TypeInto(grid, row, "cantidad", "12"))
+        Assert.True(TypeInto(grid, row, "observaciones", "  PARA EXAMENES  "))
+        Press(f, "Maestros_Solicitudes_MaterialBindingNavigatorSaveItem")
+        Assert.Equal("¡Datos Guardados!", Dialogs.Last)
+        Dim id = CLng(Db("SELECT solicitud_id FROM Maestros_Solicitudes_Material WHERE material_id = @p0", material))
+        Assert.Equal("SO", CStr(Db("SELECT estatus_id FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)))
+        Assert.Equal(12D, CDec(Db("SELECT cantidad FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)))
+        Assert.Equal("PARA EXAMENES", CStr(Db("SELECT observaciones FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)))
+        Assert.Equal(Date.Today, CDate(Db("SELECT fecha FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)).Date)
+
+        Pick(grid, RowOf(grid, "solicitud_id", id))
+        Press(f, "btnAutorizar")
+        Assert.Equal("AU", CStr(Db("SELECT estatus_id FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)))
         Finish(main)
     End Sub
 
