@@ -154,6 +154,16 @@ Public Class AcademicTests
         Pump()
     End Sub
 
+    ''' <summary>Exports the form's grid through its button to a workbook named in the save dialog; True when it was written.</summary>
+    Private Shared Function Exported(f As Form, button As String) As Boolean
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "aca-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dialogs.Answer(file)
+        Press(f, button)
+        Dim written = IO.File.Exists(file) AndAlso New IO.FileInfo(file).Length > 0
+        If IO.File.Exists(file) Then IO.File.Delete(file)
+        Return written
+    End Function
+
     Private Shared Sub SetPct(f As Form, p1 As Object, p2 As Object, p3 As Object, p4 As Object)
         Find(Of UltraNumericEditor)(f, "txtPctP1").Value = p1
         Find(Of UltraNumericEditor)(f, "txtPctP2").Value = p2
@@ -215,6 +225,7 @@ Public Class AcademicTests
         Check()
         Assert.Equal({25D, 25D, 30D, 20D}, shown.Select(Function(v) CDec(v)).ToArray())
         Assert.Equal(New Decimal?() {0.25D, 0.25D, 0.3D, 0.15D}, StoredPcts(Assignment(k)))
+        Assert.True(Exported(screen, "btnExportarExcel"))
         Finish(main)
     End Sub
 
@@ -297,11 +308,7 @@ Public Class AcademicTests
         Dim list = Tool(main, "grpControlAcademicoMateriasMaestros")
         Assert.IsType(Of garsaza.frmGruposMateriasMaestros)(list)
         Assert.True(RowOf(GridOf(list), "grupo_dsc", k.Group) >= 0)
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "aca-" & Guid.NewGuid().ToString("N") & ".xlsx")
-        Dialogs.Answer(file)
-        Press(list, "btnExportarExcel")
-        Assert.True(IO.File.Exists(file))
-        IO.File.Delete(file)
+        Assert.True(Exported(list, "btnExportarExcel"))
         Finish(main)
     End Sub
 
@@ -365,6 +372,7 @@ Public Class AcademicTests
         Assert.Equal({30D, 35D, 40D, 45D}, {CDec(stored("valor_zona_p1")), CDec(stored("valor_zona_p2")), CDec(stored("valor_zona_p3")), CDec(stored("valor_zona_p4"))})
         Assert.Equal("IN", CStr(stored("estatus_id")))
         Assert.Equal(0, CInt(stored("incluir_promedio")))
+        Assert.True(Exported(screen, "btnExportarExcel"))
         Finish(main)
     End Sub
 
@@ -492,7 +500,7 @@ Public Class AcademicTests
         Dim k = NewClass()
         Dim aspects = Graded(k)
         Dim saved As String = Nothing, detail As String = Nothing, annual As String = Nothing
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "aca-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim workbook As Boolean
         Dim main = Grades(aspects(0),
             Sub(f)
                 Dim grid = Find(Of UltraGrid)(f, "Alumnos_NotasUltraGrid")
@@ -512,8 +520,7 @@ Public Class AcademicTests
                                          annual = CStr(g.Rows(0).Cells("materia_dsc").Value) & " " & CDec(g.Rows(0).Cells("P1_Nota").Value).ToString("0.00") & " " & CDec(g.Rows(0).Cells("Nota_Anual").Value).ToString("0.00")
                                      End Sub))
                 Press(f, "btnConsultaNotaAnual")
-                Dialogs.Answer(file)
-                Press(f, "btnExportar")
+                workbook = Exported(f, "btnExportar")
             End Sub)
         Assert.Equal("¡Datos Guardados!", saved)
         Assert.Equal(80D, CDec(Grade(k, aspects(0), "P1_N1")))
@@ -522,8 +529,7 @@ Public Class AcademicTests
         Assert.Equal(k.Aspect & "=51.00", detail)
         ' The year's grade weighs the period by the subject's 40 %.
         Assert.Equal(k.Subject & " 51.00 20.40", annual)
-        Assert.True(IO.File.Exists(file))
-        IO.File.Delete(file)
+        Assert.True(workbook)
         Finish(main)
     End Sub
 
@@ -686,7 +692,7 @@ Public Class AcademicTests
     ' ------------------------------------------------------------ material requests
 
     <Fact>
-    Public Sub MaterialRequestIsAddedSavedAndAuthorized()
+    Public Sub MaterialRequestIsAddedEditedSavedAndAuthorized()
         Dim tag = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim material = CInt(Db("INSERT INTO Materiales (material_dsc, codigo_alterno) VALUES (@p0, @p1); SELECT SCOPE_IDENTITY()", "PAPEL " & tag, "M" & tag))
         Dim main = Login()
@@ -707,6 +713,10 @@ Public Class AcademicTests
         Assert.Equal(12D, CDec(Db("SELECT cantidad FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)))
         Assert.Equal("PARA EXAMENES", CStr(Db("SELECT observaciones FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)))
         Assert.Equal(Date.Today, CDate(Db("SELECT fecha FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)).Date)
+
+        Assert.True(TypeInto(grid, RowOf(grid, "solicitud_id", id), "cantidad", "15"))
+        Press(f, "Maestros_Solicitudes_MaterialBindingNavigatorSaveItem")
+        Assert.Equal(15D, CDec(Db("SELECT cantidad FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)))
 
         Pick(grid, RowOf(grid, "solicitud_id", id))
         Press(f, "btnAutorizar")
