@@ -169,6 +169,15 @@ WHERE p.perfil_dsc = 'MAESTRO'
                        'frmNotasTareas', 'frmMaterialesSolicitudes')
 ORDER BY o.opcion_id;
 
+-- The coordinator profile: the coordination consultations, without add, modify or delete.
+INSERT INTO Seguridad_Perfiles_Opciones (perfil_id, opcion_id, agregar, actualizar, eliminar)
+SELECT p.perfil_id, o.opcion_id, false, false, false
+FROM Seguridad_Perfiles p
+CROSS JOIN Soporte_Opciones o
+WHERE p.perfil_dsc = 'COORDINADOR'
+  AND o.modulo = 'COORDINACION'
+ORDER BY o.opcion_id;
+
 -- usuario admin, password admin (stored by sp_seguridad_usuarios_insert as it stores every
 -- password).
 SELECT sp_seguridad_usuarios_insert(

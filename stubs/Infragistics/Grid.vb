@@ -523,6 +523,9 @@ Namespace Infragistics.Win.UltraWinGrid
                     Dim c = If(keepColumn >= 0 AndAlso keepColumn < Columns.Count AndAlso Columns(keepColumn).Visible, Columns(keepColumn), FirstVisibleColumn())
                     If c IsNot Nothing Then CurrentCell = target.Cells(c.Index)
                 End If
+                ' The rows come in with none selected, as the grid's own rows do: a DataGridView
+                ' selecting full rows selects its current row.
+                ClearSelection()
             Finally
                 _quiet -= 1
             End Try
@@ -912,8 +915,24 @@ Namespace Infragistics.Win.UltraWinGrid
             If ok AndAlso r.Tag Is Nothing Then
                 ok = CommitNewRow(r)
             ElseIf ok Then
-                _dirtyRow = Nothing
-                RaiseEvent AfterRowUpdate(Me, New RowEventArgs(WrapRow(r)))
+                ' The row's changes go to its item, as the grid commits an updated row: a row the
+                ' navigator added stays in the list when the form later cancels its current edit.
+                ' An item that refuses them keeps the row in edit, with the error shown.
+                _quiet += 1
+                Try
+                    Dim index = _list.IndexOf(r.Tag)
+                    If TypeOf r.Tag Is IEditableObject Then DirectCast(r.Tag, IEditableObject).EndEdit()
+                    If TypeOf _list Is ICancelAddNew AndAlso index >= 0 Then DirectCast(_list, ICancelAddNew).EndNew(index)
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    ok = False
+                Finally
+                    _quiet -= 1
+                End Try
+                If ok Then
+                    _dirtyRow = Nothing
+                    RaiseEvent AfterRowUpdate(Me, New RowEventArgs(WrapRow(r)))
+                End If
             End If
             If Not ok AndAlso IsHandleCreated Then
                 BeginInvoke(New MethodInvoker(
@@ -1009,6 +1028,12 @@ Namespace Infragistics.Win.UltraWinGrid
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso ColumnOf(Columns(e.ColumnIndex)) IsNot Nothing AndAlso ColumnOf(Columns(e.ColumnIndex)).Style = ColumnStyle.EditButton Then
                 RaiseEvent ClickCellButton(Me, New CellEventArgs(New UltraGridCell(WrapRow(MyBase.Rows(e.RowIndex)), ColumnOf(Columns(e.ColumnIndex)))))
             End If
+        End Sub
+
+        ''' <summary>A grid on the screen for the first time has no row selected: the DataGridView selects its current row there.</summary>
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            ClearSelection()
         End Sub
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
