@@ -16,7 +16,7 @@ cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/*.dll ~/.nuget/packa
 cp "$out/garsaza.Tests.dll.config" "$out/xunit.console.exe.config"
 mkdir -p tests/results; rm -f tests/results/results.xml
 cd "$out"
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe garsaza.Tests.dll -parallel none -noappdomain -xml "$top/tests/results/results.xml" "$@"
+MONO_IOMAP=all timeout 3000 xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe garsaza.Tests.dll -parallel none -noappdomain -xml "$top/tests/results/results.xml" "$@"
 cd "$top"
 total=$(grep -o 'total="[0-9]*"' tests/results/results.xml | head -1 | grep -o '[0-9]*')
 failed=$(grep -o 'failed="[0-9]*"' tests/results/results.xml | head -1 | grep -o '[0-9]*')

@@ -81,9 +81,20 @@ Public NotInheritable Class Dialogs
                 Finally
                     inner.Dispose()
                 End Try
+            ElseIf Not Seen.Contains(f) Then
+                ' A modal form that nothing answers would hang the run: after 20 s it is named
+                ' among the messages and closed, and the test goes on to fail.
+                If Not Waiting.ContainsKey(f) Then
+                    Waiting(f) = Date.Now
+                ElseIf Date.Now - Waiting(f) > TimeSpan.FromSeconds(20) Then
+                    Messages.Add("Unanswered dialog: " & kind & " " & f.Text)
+                    Seen.Add(f)
+                    f.Close()
+                End If
             End If
         Next
     End Sub
 
     Private Shared ReadOnly Seen As New HashSet(Of Form)
+    Private Shared ReadOnly Waiting As New Dictionary(Of Form, Date)
 End Class
