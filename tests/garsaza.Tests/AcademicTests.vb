@@ -144,7 +144,9 @@ Public Class AcademicTests
 
     ''' <summary>
     ''' Closes the program and disposes the modal forms it showed (the program leaves them to the
-    ''' finalizer, where Mono fails laying out their navigators once the domain unloads).
+    ''' finalizer, where Mono fails laying out their navigators once the domain unloads). The
+    ''' percentages the assignment dialogs left in the program's globals are cleared, as a new
+    ''' start of the program has them: a dialog closed without Salir keeps them for the next one.
     ''' </summary>
     Private Sub Finish(main As Form)
         main.Close()
@@ -152,6 +154,10 @@ Public Class AcademicTests
             f.Dispose()
         Next
         Pump()
+        garsaza.g_pct1 = Nothing
+        garsaza.g_pct2 = Nothing
+        garsaza.g_pct3 = Nothing
+        garsaza.g_pct4 = Nothing
     End Sub
 
     ''' <summary>Exports the form's grid through its button to a workbook named in the save dialog; True when it was written.</summary>
