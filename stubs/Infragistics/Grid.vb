@@ -1036,6 +1036,27 @@ Namespace Infragistics.Win.UltraWinGrid
             ClearSelection()
         End Sub
 
+        ''' <summary>
+        ''' Mono's DataGridView can show and hide its scroll bars in turn without end when the rows
+        ''' just fit, each paint inside the last; a grid caught in that keeps its vertical bar only.
+        ''' </summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            _paintDepth += 1
+            Try
+                If _paintDepth > 1 Then
+                    If (Date.Now - _nestedSince).TotalSeconds > 1 Then _nestedSince = Date.Now : _nestedPaints = 0
+                    _nestedPaints += 1
+                    If _nestedPaints > 20 AndAlso ScrollBars = ScrollBars.Both Then ScrollBars = ScrollBars.Vertical
+                End If
+                MyBase.OnPaint(e)
+            Finally
+                _paintDepth -= 1
+            End Try
+        End Sub
+        Private _paintDepth As Integer
+        Private _nestedPaints As Integer
+        Private _nestedSince As Date
+
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             _filterColumn = Nothing
             MyBase.OnGotFocus(e)
