@@ -139,7 +139,10 @@ Public Class frmGruposPlanesPago
             ' The edit dialog receives the plan id as label text and takes the MODIFICAR path.
             vrFrmPasoAddShort.lblId.Text = e.Row.Cells("plan_pago_id").Value
             vrFrmPasoAddShort.lblAccion.Text = "MODIFICAR"
+            Dim grupo As Integer = e.Row.Cells("grupo_id").Value
             vrFrmPasoAddShort.ShowDialog()
+            ' The list shows the plan's group again, with what the dialog stored.
+            Me.Vw_Consulta_Grupos_Planes_PagoTableAdapter.FillByGrupo(Me.ConsultasDS.Vw_Consulta_Grupos_Planes_Pago, grupo)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -122,6 +122,7 @@ Namespace FastReport
                             source.Parameters.Add(New CommandParameter With {
                                 .Name = parameterNode.GetAttribute("Name"),
                                 .Expression = parameterNode.GetAttribute("Expression"),
+                                .DataType = parameterNode.GetAttribute("DataType"),
                                 .DefaultValue = parameterNode.GetAttribute("DefaultValue")})
                         Next
                         connection.Tables.Add(source)
@@ -143,7 +144,9 @@ Namespace FastReport
                             value = Evaluate(parameter.Expression.Trim("["c, "]"c), Nothing, Nothing)
                         End If
                         If value Is Nothing AndAlso parameter.DefaultValue <> "" Then value = parameter.DefaultValue
-                        command.Parameters.AddWithValue("@" & parameter.Name, If(value, DBNull.Value))
+                        Dim added = command.Parameters.AddWithValue("@" & parameter.Name, If(value, DBNull.Value))
+                        ' DataType is the parameter's SqlDbType, as the template gives it.
+                        If parameter.DataType <> "" Then added.SqlDbType = CType(CInt(parameter.DataType), SqlDbType)
                     Next
                     connection.Open()
                     Using adapter As New SqlDataAdapter(command)
@@ -244,6 +247,7 @@ Namespace FastReport.Data
     Friend Class CommandParameter
         Friend Name As String
         Friend Expression As String
+        Friend DataType As String
         Friend DefaultValue As String
     End Class
 

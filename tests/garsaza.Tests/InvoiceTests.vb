@@ -341,6 +341,33 @@ Public Class InvoiceTests
         Finish(main)
     End Sub
 
+    <Fact>
+    Public Sub CashiersStatementOfAFamilyRunsFromTheBeginning()
+        Dim u = Unique()
+        Dim s = NewEnrolment(u)
+        Dim concepto = NewConcept("COLEGIATURA " & u)
+        NewCharge(s.Inscripcion, concepto, 210, #1/10/2000#)
+        NewCharge(s.Inscripcion, concepto, 90, Date.Today.AddDays(-1))
+        Dim main = Begin()
+        Dim f = Tool(main, "grpPagosYCobrosFacturasYRecibos")
+        Dim text As String = Nothing
+        Dialogs.Answer(Fill(Sub(d As Form)
+                                Press(d, "btnBuscarFamilia")
+                                Press(d, "btnImprimirEC")
+                                Dim shown = Application.OpenForms.OfType(Of garsaza.frmReportesShow)().Single()
+                                text = ReportText(shown)
+                                shown.Close()
+                                Press(d, "btnSalir")
+                            End Sub),
+                       PickRow("Vw_Consulta_FamiliasUltraGrid", "familia_id", s.Familia))
+        Press(f, "btnAgregar")
+        Assert.Contains("ESTADO DE CUENTA POR FAMILIA", text)
+        Assert.Contains("Monto: 210", text)
+        Assert.Contains("Monto: 90", text)
+        Assert.Contains("Saldo pendiente: 300", text)
+        Finish(main)
+    End Sub
+
     ' ------------------------------------------------------------------ credit notes
 
     <Fact>

@@ -53,6 +53,7 @@ Public Class PaymentTests
                              End Sub))
         DoubleClick(grid, grid.Rows(0))
         Assert.Equal(500D, CDec(Scalar("SELECT monto FROM Grupos_Planes_Pago WHERE plan_pago_id = @p0", plan)))
+        Assert.Equal(500D, CDec(grid.Rows(0).Cells("monto").Value))
         Assert.Equal(#2/10/2030#, CDate(Scalar("SELECT fecha_vencimiento FROM Grupos_Planes_Pago WHERE plan_pago_id = @p0", plan)))
         Finish(main)
     End Sub
@@ -398,8 +399,9 @@ Public Class PaymentTests
         NewCharge(s.Inscripcion, concepto, 500, #9/10/2031#)
         Dim main = Begin()
         Dim f = Tool(main, "grpPagosYCobrosCuentaPorCobrar")
+        ' The start date is left empty: the statement runs from the beginning.
         Dialogs.Answer(Fill(Sub(d As Form)
-                                Find(Of UltraCalendarCombo)(d, "txtFechaInicio").Value = #1/1/2031#
+                                Find(Of UltraCalendarCombo)(d, "txtFechaInicio").Value = Nothing
                                 Find(Of UltraCalendarCombo)(d, "txtFechaFin").Value = #6/30/2031#
                                 Press(d, "btnBuscarAlumno")
                                 Find(Of UltraOptionSet)(d, "opAgrupado").CheckedIndex = 1
