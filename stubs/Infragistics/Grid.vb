@@ -484,6 +484,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private Sub LoadRows()
             If Not _bound Then Return
             Dim keep = If(CurrentRow IsNot Nothing, CurrentRow.Tag, Nothing)
+            Dim dirty = If(_dirtyRow IsNot Nothing, _dirtyRow.Tag, Nothing)
             Dim keepColumn = If(CurrentCell IsNot Nothing, CurrentCell.ColumnIndex, -1)
             Dim sortColumn = SortedColumn
             Dim sortOrder = Me.SortOrder
@@ -509,6 +510,8 @@ Namespace Infragistics.Win.UltraWinGrid
                     newRows.Add(r)
                 Next
                 MyBase.Rows.AddRange(newRows.ToArray())
+                ' A changed row keeps its pending update through the rebuild.
+                _dirtyRow = RowOfItem(dirty)
                 Try
                     If sortColumn IsNot Nothing AndAlso sortOrder <> SortOrder.None AndAlso Columns.Contains(sortColumn) Then
                         Sort(sortColumn, If(sortOrder = SortOrder.Ascending, ListSortDirection.Ascending, ListSortDirection.Descending))
@@ -533,6 +536,9 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _quiet -= 1
             End Try
+            ' A rebuild that activates another row (the navigator's "+") leaves the active one.
+            Dim left = RowOfItem(keep)
+            If _quiet = 0 AndAlso left IsNot Nothing AndAlso left IsNot CurrentRow Then LeaveRow(left)
             If InitializeRowEvent IsNot Nothing Then
                 For Each r As DataGridViewRow In MyBase.Rows
                     If Not r.IsNewRow Then RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(WrapRow(r)))
@@ -588,6 +594,7 @@ Namespace Infragistics.Win.UltraWinGrid
             If r Is Nothing OrElse Not r.Visible OrElse r Is CurrentRow Then Return
             Dim c = If(CurrentCell IsNot Nothing, Columns(CurrentCell.ColumnIndex), FirstVisibleColumn())
             If c Is Nothing Then Return
+            Dim previous = CurrentRow
             _quiet += 1
             Try
                 CurrentCell = r.Cells(c.Index)
@@ -595,6 +602,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _quiet -= 1
             End Try
+            If previous IsNot Nothing AndAlso previous IsNot CurrentRow Then LeaveRow(previous)
         End Sub
 
         Protected Overrides Sub OnCurrentCellChanged(e As EventArgs)
