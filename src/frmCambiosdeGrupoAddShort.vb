@@ -8,7 +8,30 @@ Public Class frmCambiosdeGrupoAddShort
     Private sqlConnection1 As New SqlConnection(My.MySettings.Default.garsazaCS)
 
     Sub CargaDatos()
+        Try
+            If sqlConnection1.State = ConnectionState.Closed Then sqlConnection1.Open()
+            Dim sqlCommand1 As SqlCommand
+            Dim dr1 As SqlDataReader
+            Dim tInscripcion As Object = Nothing
 
+            sqlCommand1 = New SqlCommand("select c.inscripcion_anterior_id, c.inscripcion_id, c.grupo_id, g.grupo_dsc, c.fecha_inicio, c.observaciones from Alumnos_Inscripciones_Cambios c inner join Grupos g on g.grupo_id = c.grupo_id where c.cambio_grupo_id = @cambio_grupo_id", sqlConnection1)
+            sqlCommand1.Parameters.AddWithValue("@cambio_grupo_id", lblId.Text)
+            dr1 = sqlCommand1.ExecuteReader()
+            While dr1.Read()
+                txtInscripcionAnterior.Value = dr1(0)
+                tInscripcion = dr1(1)
+                txtGrupo.Tag = dr1(2)
+                txtGrupo.Text = dr1(3).ToString
+                txtFechaInicio.Value = dr1(4)
+                txtObservaciones.Text = IIf(IsDBNull(dr1(5)), "", dr1(5))
+            End While
+            sqlConnection1.Close()
+
+            ' The enrolment the change made gives the student, the section and the status.
+            CargaDatosInscripciones(tInscripcion)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Sub CargaDatosInscripciones(ByVal tInscripcion As Double)
@@ -157,7 +180,19 @@ Public Class frmCambiosdeGrupoAddShort
                     MsgBox("Debe asignar una Sección", MsgBoxStyle.Information, "Verifique")
                     Exit Sub
                 End If
+                If sqlConnection1.State = ConnectionState.Closed Then sqlConnection1.Open()
 
+                ' The change keeps the group; the enrolment it made keeps the group and the section.
+                Dim sqlCommand1 As New SqlCommand
+                sqlCommand1.Connection = sqlConnection1
+                sqlCommand1.CommandText = "update Alumnos_Inscripciones_Cambios set grupo_id = @grupo_id where cambio_grupo_id = @cambio_grupo_id; " &
+                    "update Alumnos_Inscripciones set grupo_id = @grupo_id, seccion = @seccion where inscripcion_id = (select inscripcion_id from Alumnos_Inscripciones_Cambios where cambio_grupo_id = @cambio_grupo_id)"
+                sqlCommand1.CommandType = CommandType.Text
+                sqlCommand1.Parameters.AddWithValue("@grupo_id", txtGrupo.Tag)
+                sqlCommand1.Parameters.AddWithValue("@seccion", ListaSecciones.Value)
+                sqlCommand1.Parameters.AddWithValue("@cambio_grupo_id", lblId.Text)
+                sqlCommand1.ExecuteNonQuery()
+                sqlConnection1.Close()
 
                 MsgBox("Se ha actualizado el registro", MsgBoxStyle.Information, "ACTUALIZACIÓN DE REGISTROS") : Me.Close()
             End If

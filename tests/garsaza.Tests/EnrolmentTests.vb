@@ -238,7 +238,8 @@ Public Class EnrolmentTests
         Dim name = Unique("ALUMNO")
         Dim alumno = AddStudent(main, AddFamily(main, Unique("PADRE")), name)
         Dim grupo = Group(Unique("GRUPO"))
-        Dim nuevo = Group(Unique("GRUPO"))
+        Dim nuevoDsc = Unique("GRUPO")
+        Dim nuevo = Group(nuevoDsc)
         Dim id = Enrol(main, alumno, grupo, "B", False)
         Dialogs.Messages.Clear()
 
@@ -263,6 +264,24 @@ Public Class EnrolmentTests
         Dim grid = Find(Of UltraGrid)(f, "Vw_Consulta_Cambios_GrupoUltraGrid")
         Dim row = Rows(grid).Single(Function(r) CLng(r.Cells("inscripcion_anterior_id").Value) = id)
         Assert.Equal(nuevo, CInt(row.Cells("grupo_nuevo_id").Value))
+
+        ' A double click shows the change as it was made, and a section changed there is stored.
+        Dialogs.Messages.Clear()
+        Dim shown As String() = Nothing
+        Dialogs.Answer(New Action(Of Form)(
+            Sub(d)
+                shown = {"txtInscripcionAnterior", "txtAlumno", "txtGrupo", "txtObservaciones"}.Select(Function(n) Find(Of Control)(d, n).Text).
+                    Append(CStr(Find(Of UltraComboEditor)(d, "ListaSecciones").Value)).ToArray()
+                Find(Of UltraComboEditor)(d, "ListaSecciones").Value = "C"
+                Find(Of Button)(d, "btnGuardar").PerformClick()
+                If d.Visible Then d.Close()
+            End Sub))
+        DoubleClick(grid, Pick(grid, "cambio_id", row.Cells("cambio_id").Value))
+        Assert.Equal(CStr(id), shown(0))
+        Assert.Contains(name, shown(1))
+        Assert.Equal({nuevoDsc, "CAMBIO", "B"}, shown.Skip(2))
+        Assert.Equal({"Se ha actualizado el registro"}, Dialogs.Messages.ToArray())
+        Assert.Equal("C", Sql("SELECT seccion FROM Alumnos_Inscripciones WHERE alumno_id = @p0 AND grupo_id = @p1 AND estatus_id = 'AC'", alumno, nuevo))
 
         ' The enrolment left behind is inactive and cannot move again.
         Dialogs.Messages.Clear()
