@@ -196,33 +196,32 @@ Public Class frmAlumnosTransporteAddShort
                 ' changed on this form.
                 ListaAlumnos.Value = Me.Tag
                 CargaDatosFacturacion()
-
-                ' The concept code fixes the transport type: 2 checks Completo (item 1); 3 and 11
-                ' check Medio (item 0). Any other code leaves no option checked. The option set is
-                ' disabled, so the user cannot override it.
-                If lblConceptoId.Text = "2" Then
-                    opTipoTransporte.Items(1).CheckState = CheckState.Checked
-                    txtDireccion2.Enabled = True
-                    ListaBuses2.Enabled = True
-                    ListaHorarios2.Enabled = True
-                End If
-
-                If lblConceptoId.Text = "3" Then
-                    opTipoTransporte.Items(0).CheckState = CheckState.Checked
-                    txtDireccion2.Enabled = False
-                    ListaBuses2.Enabled = False
-                    ListaHorarios2.Enabled = False
-                End If
-
-                If lblConceptoId.Text = "11" Then
-                    opTipoTransporte.Items(0).CheckState = CheckState.Checked
-                    txtDireccion2.Enabled = False
-                    ListaBuses2.Enabled = False
-                    ListaHorarios2.Enabled = False
-                End If
-
             ElseIf lblAccion.Text = "MODIFICAR" Then
                 CargarDatos()
+            End If
+
+            ' The concept code fixes the transport type: 2 checks Completo (item 1); 3 and 11
+            ' check Medio (item 0). Any other code leaves no option checked. The option set is
+            ' disabled, so the user cannot override it.
+            If lblConceptoId.Text = "2" Then
+                opTipoTransporte.Items(1).CheckState = CheckState.Checked
+                txtDireccion2.Enabled = True
+                ListaBuses2.Enabled = True
+                ListaHorarios2.Enabled = True
+            End If
+
+            If lblConceptoId.Text = "3" Then
+                opTipoTransporte.Items(0).CheckState = CheckState.Checked
+                txtDireccion2.Enabled = False
+                ListaBuses2.Enabled = False
+                ListaHorarios2.Enabled = False
+            End If
+
+            If lblConceptoId.Text = "11" Then
+                opTipoTransporte.Items(0).CheckState = CheckState.Checked
+                txtDireccion2.Enabled = False
+                ListaBuses2.Enabled = False
+                ListaHorarios2.Enabled = False
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

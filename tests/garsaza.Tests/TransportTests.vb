@@ -54,15 +54,23 @@ Public Class TransportTests
         Assert.Equal(asignacion, CLng(row.Cells("asignacion_bus_id").Value))
         Assert.Equal("OFICINA", row.Cells("direccion2").Value)
 
+        Dim tipo As String = Nothing
+        Dialogs.Messages.Clear()
         Dialogs.Answer(New Action(Of Form)(
             Sub(d)
                 Assert.Equal("CASA", Find(Of Control)(d, "txtDireccion1").Text)
                 Assert.Equal(bus2, CInt(Find(Of UltraComboEditor)(d, "ListaBuses2").Value))
+                tipo = Find(Of UltraOptionSet)(d, "opTipoTransporte").CheckedItem?.DisplayText
+                Find(Of Control)(d, "txtDireccion2").Text = ""
+                Find(Of Button)(d, "btnGuardar").PerformClick()
                 Find(Of Control)(d, "txtDireccion1").Text = "CASA NUEVA"
+                Find(Of Control)(d, "txtDireccion2").Text = "OFICINA"
                 Find(Of Button)(d, "btnGuardar").PerformClick()
             End Sub))
         DoubleClick(grid, row)
-        Assert.Equal("Se ha realizado el proceso de asignación", Dialogs.Last)
+        Assert.Equal({"Debe ingresar la segunda dirección si es transporte completo",
+                      "Se ha realizado el proceso de asignación"}, Dialogs.Messages.ToArray())
+        Assert.Equal("Completo", tipo)
         Assert.Equal("CASA NUEVA", Sql("SELECT direccion1 FROM Transporte_Asignaciones WHERE asignacion_bus_id = @p0", asignacion))
 
         Dim excel = TempFile(".xlsx")
