@@ -95,7 +95,7 @@ INSERT INTO Soporte_Opciones (opcion_dsc, llave, modulo, formulario) VALUES
     ('Admisiones',               'grpControlAlumnosAdmisiones',              'CONTROL ALUMNOS', 'frmAdmisiones'),
     ('Inscripciones',            'grpControlAlumnosInscripciones',           'CONTROL ALUMNOS', 'frmInscripciones'),
     ('Cambios de Grupo',         'grpControlAlumnosCambiosdeGrupo',          'CONTROL ALUMNOS', 'frmCambiosdeGrupo'),
-    ('Retiros y Bajas',          'grpControlAlumnosRetirosyBajas',           'CONTROL ALUMNOS', 'frmAlumnosRetirosBajas'),
+    ('Retiros y Bajas',          'grpControlAlumnosRetirosyBajas',           'CONTROL ALUMNOS', 'frmInscripciones'),
     ('Materias',                 'grpControlAcademicoMaterias',              'CONTROL ACADEMICO', 'frmMaterias'),
     ('Aspectos',                 'grpControlAcademicoAspectos',              'CONTROL ACADEMICO', 'frmAspectosEvaluacion'),
     ('Observaciones',            'grpControlAcademicoObservaciones',         'CONTROL ACADEMICO', 'frmObservacionesAcademicas'),

@@ -89,7 +89,7 @@ Public Class EnrolmentTests
         Dim alumno = AddStudent(main, AddFamily(main, Unique("PADRE")), name)
         Dim id = Enrol(main, alumno, Group(Unique("GRUPO")), "A", False)
 
-        Dim f = Tool(main, "grpControlAlumnosInscripciones")
+        Dim f = Tool(main, "grpControlAlumnosRetirosyBajas")
         Dim grid = Find(Of UltraGrid)(f, "Vw_Consulta_InscripcionesUltraGrid")
         Dialogs.Answer(New Action(Of Form)(
             Sub(d)
