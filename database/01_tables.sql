@@ -2,7 +2,8 @@
 -- DataTables, the TableAdapters' SQL, the forms' SQL and the stored procedures' parameters.
 -- Names are unquoted so that T-SQL's case-insensitive names reach them.
 -- Types: nvarchar(n)/char(n) -> varchar(n), nvarchar(max) -> text, bit -> boolean,
--- datetime -> timestamp, image/varbinary -> bytea, decimal(18,0) identity keys -> bigint.
+-- datetime -> timestamp, image/varbinary -> bytea, decimal(18,0) identity keys -> bigint;
+-- at the end the varchar and text columns become case-insensitive text (citext).
 
 -- ---------------------------------------------------------------- support lists and statuses
 
@@ -812,3 +813,31 @@ CREATE TABLE Bancos_Movimientos_Det_Temp (
     HABER                   numeric(18,2),
     transaccion             varchar(150) NOT NULL
 );
+
+-- ---------------------------------------------------------------- text compared as SQL Server compares it
+
+-- SQL Server compares text without regard to case (its collation is case-insensitive), so every
+-- varchar and text column becomes citext, whose =, <>, LIKE, ORDER BY, GROUP BY and keys ignore
+-- case: a varchar(n) column becomes the domain citext_n (citext of at most n characters, whose
+-- n the SQL Server stand-in reports as the column's length), a text column citext. The foreign
+-- keys are dropped for the change and made again.
+CREATE EXTENSION IF NOT EXISTS citext;
+DO $$
+DECLARE
+    c   record;
+    fks text[];
+BEGIN
+    SELECT array_agg(format('ALTER TABLE %s ADD CONSTRAINT %I %s', conrelid::regclass, conname, pg_get_constraintdef(oid)))
+      INTO fks FROM pg_constraint WHERE contype = 'f' AND connamespace = 'public'::regnamespace;
+    FOR c IN SELECT conrelid::regclass AS t, conname FROM pg_constraint WHERE contype = 'f' AND connamespace = 'public'::regnamespace LOOP
+        EXECUTE format('ALTER TABLE %s DROP CONSTRAINT %I', c.t, c.conname);
+    END LOOP;
+    FOR c IN SELECT table_name, column_name, character_maximum_length AS n FROM information_schema.columns
+              WHERE table_schema = 'public' AND data_type IN ('character varying', 'text') LOOP
+        IF c.n IS NOT NULL AND to_regtype('citext_' || c.n) IS NULL THEN
+            EXECUTE format('CREATE DOMAIN %I AS citext CHECK (char_length(VALUE) <= %s)', 'citext_' || c.n, c.n);
+        END IF;
+        EXECUTE format('ALTER TABLE %I ALTER COLUMN %I TYPE %I', c.table_name, c.column_name, COALESCE('citext_' || c.n, 'citext'));
+    END LOOP;
+    EXECUTE array_to_string(fks, '; ');
+END $$;

@@ -36,7 +36,7 @@ Module Program
     End Function
 
     ' Loads tsql.sql (SQL Server's built-ins as PostgreSQL functions) into a database, once per
-    ' database and run, and again if the database was made anew since.
+    ' database and run, and again if the database was made anew since (then with its types anew).
     Sub LoadFunctions(c As NpgsqlConnection)
         SyncLock Loaded
             If Loaded.Contains(c.Database) Then
@@ -47,6 +47,7 @@ Module Program
             Using q As New NpgsqlCommand(File.ReadAllText(Path.Combine(AppContext.BaseDirectory, "tsql.sql")), c)
                 q.ExecuteNonQuery()
             End Using
+            c.ReloadTypes()   ' a database made anew has new type ids (citext)
             Loaded.Add(c.Database)
         End SyncLock
     End Sub

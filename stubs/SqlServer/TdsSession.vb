@@ -25,6 +25,7 @@ Friend Class TdsSession
     Private _db As String = ""
     Private _verb As String = ""
     Private _sql As String = ""
+    Private ReadOnly _lengths As New Dictionary(Of (UInteger, Short), Integer)   ' (table or view, column number) -> n of its citext_n
 
     Sub New(client As TcpClient)
         _client = client : _net = client.GetStream()
@@ -120,6 +121,13 @@ Friend Class TdsSession
             _pg = New NpgsqlConnection(cs.ConnectionString)
             _pg.Open()
             Program.LoadFunctions(_pg)
+            ' The columns of type citext_n (database/01_tables.sql), which SQL Server knows as nvarchar(n).
+            Using q As New NpgsqlCommand("SELECT a.attrelid, a.attnum, substring(t.typname FROM 8)::int FROM pg_attribute a JOIN pg_type t ON t.oid = a.atttypid " &
+                                         "WHERE t.typtype = 'd' AND t.typname ~ '^citext_[0-9]+$'", _pg)
+                Using r = q.ExecuteReader()
+                    While r.Read() : _lengths((r.GetFieldValue(Of UInteger)(0), r.GetInt16(1))) = r.GetInt32(2) : End While
+                End Using
+            End Using
         Catch ex As Exception
             w.Message(&HAA, 4060, 11, "Cannot open database """ & db & """ requested by the login. The login failed. " & ex.Message)
             w.Done(&HFD, TokenWriter.DoneError, 0, 0) : Send(w.Finish())
@@ -293,9 +301,14 @@ Friend Class TdsSession
 
     ' Writes a result set (COLMETADATA and ROWs); returns its row count.
     Private Function WriteRows(r As NpgsqlDataReader, names As Dictionary(Of String, String), w As TokenWriter) As Long
-        Dim cols As New List(Of Col)
+        Dim cols As New List(Of Col), schema As IReadOnlyList(Of Schema.NpgsqlDbColumn) = Nothing
         For i = 0 To r.FieldCount - 1
-            Dim c = Col.ForPg(r.GetDataTypeName(i)), nm = r.GetName(i), spelt As String = Nothing
+            Dim type = r.GetDataTypeName(i), n As Integer
+            If type.EndsWith("citext") Then   ' a column of type citext_n is nvarchar(n)
+                If schema Is Nothing Then schema = r.GetColumnSchema()
+                If _lengths.TryGetValue((schema(i).TableOID, If(schema(i).ColumnAttributeNumber, 0S)), n) Then type = "character varying(" & n & ")"
+            End If
+            Dim c = Col.ForPg(type), nm = r.GetName(i), spelt As String = Nothing
             If names IsNot Nothing AndAlso names.TryGetValue(nm, spelt) Then nm = spelt
             c.Name = If(nm = "?column?", "", nm)
             cols.Add(c)

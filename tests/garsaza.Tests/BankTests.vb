@@ -167,4 +167,29 @@ Public Class BankTests
         IO.File.Delete(file)
         Finish(main)
     End Sub
+
+    ''' <summary>Accounts typed DETALLE, detalle and Detalle are all offered by Cuentas Bancarias and by the cheque's accounting lines.</summary>
+    <Fact>
+    Public Sub DetailAccountsAreOfferedWhateverTheCaseOfTheirType()
+        Dim u = Unique()
+        Dim ids = {"1" & u, "2" & u, "3" & u}
+        Scalar("INSERT INTO Cuentas_Contables (cuenta_contable_id, cuenta_contable_dsc, tipo) VALUES (@p0, 'A', 'DETALLE'), (@p1, 'B', 'detalle'), (@p2, 'C', 'Detalle')", ids(0), ids(1), ids(2))
+        Dim main = Begin()
+        Dim listed = Offered(GridOf(Tool(main, "grpGastosCuentasBancarias"), "Bancos_CuentasUltraGrid"))
+        Assert.All(ids, Sub(id) Assert.Contains(id, listed))
+        listed = Nothing
+        Dialogs.Answer(Fill(Sub(d As Form)
+                                listed = Offered(GridOf(d, "gDatosCuentasContables"))
+                                Press(d, "btnSalir")
+                            End Sub))
+        Press(Tool(main, "grpGastosCheques"), "btnAgregar")
+        Assert.All(ids, Sub(id) Assert.Contains(id, listed))
+        Finish(main)
+    End Sub
+
+    ''' <summary>The accounts the grid's cuenta_contable_id drop-down offers.</summary>
+    Private Shared Function Offered(grid As UltraGrid) As String()
+        Dim column = CType(CType(grid, DataGridView).Columns("cuenta_contable_id"), DataGridViewComboBoxColumn)
+        Return CType(column.DataSource, Collections.IList).Cast(Of Object)().Select(Function(r) CStr(r("cuenta_contable_id"))).ToArray()
+    End Function
 End Class
