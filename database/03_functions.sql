@@ -3,7 +3,7 @@
 -- OUT parameters. The SQL Server stand-in calls them as SELECT * FROM name(p => value, ...)
 -- with the parameters the client sent, so every input parameter has a default (a parameter the
 -- client leaves as Nothing is not sent and takes NULL). Parameter types follow the SqlDbType
--- the callers declare (Int/SmallInt -> integer, Decimal -> numeric, NVarChar/Char -> varchar,
+-- the callers declare (Int/SmallInt -> integer, Decimal -> numeric, NVarChar/Char -> citext,
 -- DateTime/Date -> timestamp, Bit -> boolean, Image/VarBinary -> bytea); values are converted
 -- to the columns' types inside. Procedures that return nothing return void.
 -- Inside the functions, table columns are always qualified, and '#variable_conflict
@@ -16,8 +16,8 @@ CREATE EXTENSION IF NOT EXISTS pgcrypto;
 -- @error = 1 when the user exists and the password matches the one stored by
 -- sp_seguridad_usuarios_insert/update; 0 otherwise.
 CREATE FUNCTION sp_seguridad_usuarios_checkpass(
-    uid varchar DEFAULT NULL,
-    pwd varchar DEFAULT NULL,
+    uid citext DEFAULT NULL,
+    pwd citext DEFAULT NULL,
     OUT error integer)
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -36,12 +36,12 @@ $$;
 -- Adds a user. The password typed in the form arrives in usuario_pwd_encrypt and is stored
 -- as a bcrypt hash; usuario_pwd (which the form leaves unsent) goes to pwd as it comes.
 CREATE FUNCTION sp_seguridad_usuarios_insert(
-    maestro_nombre      varchar DEFAULT NULL,
-    usuario_dsc         varchar DEFAULT NULL,
-    usuario_pwd_encrypt varchar DEFAULT NULL,
+    maestro_nombre      citext DEFAULT NULL,
+    usuario_dsc         citext DEFAULT NULL,
+    usuario_pwd_encrypt citext DEFAULT NULL,
     perfil_id           integer DEFAULT NULL,
-    estatus_id          varchar DEFAULT NULL,
-    usuario_pwd         varchar DEFAULT NULL)
+    estatus_id          citext DEFAULT NULL,
+    usuario_pwd         citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -56,12 +56,12 @@ $$;
 
 CREATE FUNCTION sp_seguridad_usuarios_update(
     maestro_id          integer DEFAULT NULL,
-    maestro_nombre      varchar DEFAULT NULL,
-    usuario_dsc         varchar DEFAULT NULL,
-    usuario_pwd_encrypt varchar DEFAULT NULL,
+    maestro_nombre      citext DEFAULT NULL,
+    usuario_dsc         citext DEFAULT NULL,
+    usuario_pwd_encrypt citext DEFAULT NULL,
     perfil_id           integer DEFAULT NULL,
-    estatus_id          varchar DEFAULT NULL,
-    usuario_pwd         varchar DEFAULT NULL)
+    estatus_id          citext DEFAULT NULL,
+    usuario_pwd         citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -93,15 +93,15 @@ $$;
 -- ================================================================ schools
 
 CREATE FUNCTION sp_colegios_inserta(
-    colegio_dsc       varchar DEFAULT NULL,
-    colegio_direccion varchar DEFAULT NULL,
-    colegio_telefonos varchar DEFAULT NULL,
-    colegio_email     varchar DEFAULT NULL,
+    colegio_dsc       citext DEFAULT NULL,
+    colegio_direccion citext DEFAULT NULL,
+    colegio_telefonos citext DEFAULT NULL,
+    colegio_email     citext DEFAULT NULL,
     pct_mora          numeric DEFAULT NULL,
     logo              bytea   DEFAULT NULL,
     imagen_fondo      bytea   DEFAULT NULL,
-    email_smtp_server varchar DEFAULT NULL,
-    email_password    varchar DEFAULT NULL,
+    email_smtp_server citext DEFAULT NULL,
+    email_password    citext DEFAULT NULL,
     email_puerto      integer DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -116,15 +116,15 @@ $$;
 
 CREATE FUNCTION sp_colegios_actualiza(
     colegio_id        integer DEFAULT NULL,
-    colegio_dsc       varchar DEFAULT NULL,
-    colegio_direccion varchar DEFAULT NULL,
-    colegio_telefonos varchar DEFAULT NULL,
-    colegio_email     varchar DEFAULT NULL,
+    colegio_dsc       citext DEFAULT NULL,
+    colegio_direccion citext DEFAULT NULL,
+    colegio_telefonos citext DEFAULT NULL,
+    colegio_email     citext DEFAULT NULL,
     pct_mora          numeric DEFAULT NULL,
     logo              bytea   DEFAULT NULL,
     imagen_fondo      bytea   DEFAULT NULL,
-    email_smtp_server varchar DEFAULT NULL,
-    email_password    varchar DEFAULT NULL,
+    email_smtp_server citext DEFAULT NULL,
+    email_password    citext DEFAULT NULL,
     email_puerto      integer DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -148,44 +148,44 @@ $$;
 -- ================================================================ families
 
 CREATE FUNCTION sp_famila_inserta(
-    codigo_alterno              varchar DEFAULT NULL,
-    padre_nombres               varchar DEFAULT NULL,
-    padre_celular               varchar DEFAULT NULL,
-    padre_profesion_id          varchar DEFAULT NULL,
-    padre_estado_civil          varchar DEFAULT NULL,
-    padre_empresa               varchar DEFAULT NULL,
-    padre_empresa_telefono      varchar DEFAULT NULL,
-    padre_direccion_casa        varchar DEFAULT NULL,
-    padre_email                 varchar DEFAULT NULL,
-    padre_casa_telefono         varchar DEFAULT NULL,
-    padre_empresa_direccion     varchar DEFAULT NULL,
-    padre_dpi                   varchar DEFAULT NULL,
-    madre_nombres               varchar DEFAULT NULL,
-    madre_celular               varchar DEFAULT NULL,
-    madre_profesion_id          varchar DEFAULT NULL,
-    madre_estado_civil          varchar DEFAULT NULL,
-    madre_empresa               varchar DEFAULT NULL,
-    madre_empresa_telefono      varchar DEFAULT NULL,
-    madre_direccion_casa        varchar DEFAULT NULL,
-    madre_email                 varchar DEFAULT NULL,
-    madre_casa_telefono         varchar DEFAULT NULL,
-    madre_empresa_direccion     varchar DEFAULT NULL,
-    madre_dpi                   varchar DEFAULT NULL,
-    encargado_nombres           varchar DEFAULT NULL,
-    encargado_celular           varchar DEFAULT NULL,
-    encargado_profesion_id      varchar DEFAULT NULL,
-    encargado_estado_civil      varchar DEFAULT NULL,
-    encargado_empresa           varchar DEFAULT NULL,
-    encargado_empresa_telefono  varchar DEFAULT NULL,
-    encargado_direccion_casa    varchar DEFAULT NULL,
-    encargado_email             varchar DEFAULT NULL,
-    encargado_casa_telefono     varchar DEFAULT NULL,
-    encargado_empresa_direccion varchar DEFAULT NULL,
-    encargado_dpi               varchar DEFAULT NULL,
-    responsable_cuenta          varchar DEFAULT NULL,
-    factura_nombre              varchar DEFAULT NULL,
-    factura_nit                 varchar DEFAULT NULL,
-    factura_direccion           varchar DEFAULT NULL,
+    codigo_alterno              citext DEFAULT NULL,
+    padre_nombres               citext DEFAULT NULL,
+    padre_celular               citext DEFAULT NULL,
+    padre_profesion_id          citext DEFAULT NULL,
+    padre_estado_civil          citext DEFAULT NULL,
+    padre_empresa               citext DEFAULT NULL,
+    padre_empresa_telefono      citext DEFAULT NULL,
+    padre_direccion_casa        citext DEFAULT NULL,
+    padre_email                 citext DEFAULT NULL,
+    padre_casa_telefono         citext DEFAULT NULL,
+    padre_empresa_direccion     citext DEFAULT NULL,
+    padre_dpi                   citext DEFAULT NULL,
+    madre_nombres               citext DEFAULT NULL,
+    madre_celular               citext DEFAULT NULL,
+    madre_profesion_id          citext DEFAULT NULL,
+    madre_estado_civil          citext DEFAULT NULL,
+    madre_empresa               citext DEFAULT NULL,
+    madre_empresa_telefono      citext DEFAULT NULL,
+    madre_direccion_casa        citext DEFAULT NULL,
+    madre_email                 citext DEFAULT NULL,
+    madre_casa_telefono         citext DEFAULT NULL,
+    madre_empresa_direccion     citext DEFAULT NULL,
+    madre_dpi                   citext DEFAULT NULL,
+    encargado_nombres           citext DEFAULT NULL,
+    encargado_celular           citext DEFAULT NULL,
+    encargado_profesion_id      citext DEFAULT NULL,
+    encargado_estado_civil      citext DEFAULT NULL,
+    encargado_empresa           citext DEFAULT NULL,
+    encargado_empresa_telefono  citext DEFAULT NULL,
+    encargado_direccion_casa    citext DEFAULT NULL,
+    encargado_email             citext DEFAULT NULL,
+    encargado_casa_telefono     citext DEFAULT NULL,
+    encargado_empresa_direccion citext DEFAULT NULL,
+    encargado_dpi               citext DEFAULT NULL,
+    responsable_cuenta          citext DEFAULT NULL,
+    factura_nombre              citext DEFAULT NULL,
+    factura_nit                 citext DEFAULT NULL,
+    factura_direccion           citext DEFAULT NULL,
     no_mostrar_notas            boolean DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -214,44 +214,44 @@ $$;
 
 CREATE FUNCTION sp_famila_actualiza(
     familia_id                  integer DEFAULT NULL,
-    codigo_alterno              varchar DEFAULT NULL,
-    padre_nombres               varchar DEFAULT NULL,
-    padre_celular               varchar DEFAULT NULL,
-    padre_profesion_id          varchar DEFAULT NULL,
-    padre_estado_civil          varchar DEFAULT NULL,
-    padre_empresa               varchar DEFAULT NULL,
-    padre_empresa_telefono      varchar DEFAULT NULL,
-    padre_direccion_casa        varchar DEFAULT NULL,
-    padre_email                 varchar DEFAULT NULL,
-    padre_casa_telefono         varchar DEFAULT NULL,
-    padre_empresa_direccion     varchar DEFAULT NULL,
-    padre_dpi                   varchar DEFAULT NULL,
-    madre_nombres               varchar DEFAULT NULL,
-    madre_celular               varchar DEFAULT NULL,
-    madre_profesion_id          varchar DEFAULT NULL,
-    madre_estado_civil          varchar DEFAULT NULL,
-    madre_empresa               varchar DEFAULT NULL,
-    madre_empresa_telefono      varchar DEFAULT NULL,
-    madre_direccion_casa        varchar DEFAULT NULL,
-    madre_email                 varchar DEFAULT NULL,
-    madre_casa_telefono         varchar DEFAULT NULL,
-    madre_empresa_direccion     varchar DEFAULT NULL,
-    madre_dpi                   varchar DEFAULT NULL,
-    encargado_nombres           varchar DEFAULT NULL,
-    encargado_celular           varchar DEFAULT NULL,
-    encargado_profesion_id      varchar DEFAULT NULL,
-    encargado_estado_civil      varchar DEFAULT NULL,
-    encargado_empresa           varchar DEFAULT NULL,
-    encargado_empresa_telefono  varchar DEFAULT NULL,
-    encargado_direccion_casa    varchar DEFAULT NULL,
-    encargado_email             varchar DEFAULT NULL,
-    encargado_casa_telefono     varchar DEFAULT NULL,
-    encargado_empresa_direccion varchar DEFAULT NULL,
-    encargado_dpi               varchar DEFAULT NULL,
-    responsable_cuenta          varchar DEFAULT NULL,
-    factura_nombre              varchar DEFAULT NULL,
-    factura_nit                 varchar DEFAULT NULL,
-    factura_direccion           varchar DEFAULT NULL,
+    codigo_alterno              citext DEFAULT NULL,
+    padre_nombres               citext DEFAULT NULL,
+    padre_celular               citext DEFAULT NULL,
+    padre_profesion_id          citext DEFAULT NULL,
+    padre_estado_civil          citext DEFAULT NULL,
+    padre_empresa               citext DEFAULT NULL,
+    padre_empresa_telefono      citext DEFAULT NULL,
+    padre_direccion_casa        citext DEFAULT NULL,
+    padre_email                 citext DEFAULT NULL,
+    padre_casa_telefono         citext DEFAULT NULL,
+    padre_empresa_direccion     citext DEFAULT NULL,
+    padre_dpi                   citext DEFAULT NULL,
+    madre_nombres               citext DEFAULT NULL,
+    madre_celular               citext DEFAULT NULL,
+    madre_profesion_id          citext DEFAULT NULL,
+    madre_estado_civil          citext DEFAULT NULL,
+    madre_empresa               citext DEFAULT NULL,
+    madre_empresa_telefono      citext DEFAULT NULL,
+    madre_direccion_casa        citext DEFAULT NULL,
+    madre_email                 citext DEFAULT NULL,
+    madre_casa_telefono         citext DEFAULT NULL,
+    madre_empresa_direccion     citext DEFAULT NULL,
+    madre_dpi                   citext DEFAULT NULL,
+    encargado_nombres           citext DEFAULT NULL,
+    encargado_celular           citext DEFAULT NULL,
+    encargado_profesion_id      citext DEFAULT NULL,
+    encargado_estado_civil      citext DEFAULT NULL,
+    encargado_empresa           citext DEFAULT NULL,
+    encargado_empresa_telefono  citext DEFAULT NULL,
+    encargado_direccion_casa    citext DEFAULT NULL,
+    encargado_email             citext DEFAULT NULL,
+    encargado_casa_telefono     citext DEFAULT NULL,
+    encargado_empresa_direccion citext DEFAULT NULL,
+    encargado_dpi               citext DEFAULT NULL,
+    responsable_cuenta          citext DEFAULT NULL,
+    factura_nombre              citext DEFAULT NULL,
+    factura_nit                 citext DEFAULT NULL,
+    factura_direccion           citext DEFAULT NULL,
     no_mostrar_notas            boolean DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -307,27 +307,27 @@ $$;
 
 CREATE FUNCTION sp_alumno_inserta(
     familia_id                            integer DEFAULT NULL,
-    codigo_alterno                        varchar DEFAULT NULL,
-    alumno_nombres                        varchar DEFAULT NULL,
-    alumno_apellidos                      varchar DEFAULT NULL,
+    codigo_alterno                        citext DEFAULT NULL,
+    alumno_nombres                        citext DEFAULT NULL,
+    alumno_apellidos                      citext DEFAULT NULL,
     alumno_fecha_nac                      timestamp DEFAULT NULL,
     alumno_fotografia                     bytea DEFAULT NULL,
-    alumno_direccion                      varchar DEFAULT NULL,
-    alumno_email                          varchar DEFAULT NULL,
+    alumno_direccion                      citext DEFAULT NULL,
+    alumno_email                          citext DEFAULT NULL,
     religion_id                           integer DEFAULT NULL,
     nacionalidad_id                       integer DEFAULT NULL,
-    alumno_medico_nombre                  varchar DEFAULT NULL,
-    alumno_medico_direccion               varchar DEFAULT NULL,
-    alumno_medico_telefonos               varchar DEFAULT NULL,
-    alumno_medico_hospital                varchar DEFAULT NULL,
-    alumno_tipo_sangre                    varchar DEFAULT NULL,
-    alumno_servicio_emergencia            varchar DEFAULT NULL,
-    alumno_servicio_emergencia_afiliacion varchar DEFAULT NULL,
-    alumno_servicio_emergencia_telefono   varchar DEFAULT NULL,
+    alumno_medico_nombre                  citext DEFAULT NULL,
+    alumno_medico_direccion               citext DEFAULT NULL,
+    alumno_medico_telefonos               citext DEFAULT NULL,
+    alumno_medico_hospital                citext DEFAULT NULL,
+    alumno_tipo_sangre                    citext DEFAULT NULL,
+    alumno_servicio_emergencia            citext DEFAULT NULL,
+    alumno_servicio_emergencia_afiliacion citext DEFAULT NULL,
+    alumno_servicio_emergencia_telefono   citext DEFAULT NULL,
     file_emergencia                       bytea DEFAULT NULL,
     fecha_ultima_actualizacion            timestamp DEFAULT NULL,
-    alumno_genero                         varchar DEFAULT NULL,
-    alumno_vive_con                       varchar DEFAULT NULL,
+    alumno_genero                         citext DEFAULT NULL,
+    alumno_vive_con                       citext DEFAULT NULL,
     modalidad_id                          integer DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -350,27 +350,27 @@ $$;
 CREATE FUNCTION sp_alumno_actualiza(
     alumno_id                             integer DEFAULT NULL,
     familia_id                            integer DEFAULT NULL,
-    codigo_alterno                        varchar DEFAULT NULL,
-    alumno_nombres                        varchar DEFAULT NULL,
-    alumno_apellidos                      varchar DEFAULT NULL,
+    codigo_alterno                        citext DEFAULT NULL,
+    alumno_nombres                        citext DEFAULT NULL,
+    alumno_apellidos                      citext DEFAULT NULL,
     alumno_fecha_nac                      timestamp DEFAULT NULL,
     alumno_fotografia                     bytea DEFAULT NULL,
-    alumno_direccion                      varchar DEFAULT NULL,
-    alumno_email                          varchar DEFAULT NULL,
+    alumno_direccion                      citext DEFAULT NULL,
+    alumno_email                          citext DEFAULT NULL,
     religion_id                           integer DEFAULT NULL,
     nacionalidad_id                       integer DEFAULT NULL,
-    alumno_medico_nombre                  varchar DEFAULT NULL,
-    alumno_medico_direccion               varchar DEFAULT NULL,
-    alumno_medico_telefonos               varchar DEFAULT NULL,
-    alumno_medico_hospital                varchar DEFAULT NULL,
-    alumno_tipo_sangre                    varchar DEFAULT NULL,
-    alumno_servicio_emergencia            varchar DEFAULT NULL,
-    alumno_servicio_emergencia_afiliacion varchar DEFAULT NULL,
-    alumno_servicio_emergencia_telefono   varchar DEFAULT NULL,
+    alumno_medico_nombre                  citext DEFAULT NULL,
+    alumno_medico_direccion               citext DEFAULT NULL,
+    alumno_medico_telefonos               citext DEFAULT NULL,
+    alumno_medico_hospital                citext DEFAULT NULL,
+    alumno_tipo_sangre                    citext DEFAULT NULL,
+    alumno_servicio_emergencia            citext DEFAULT NULL,
+    alumno_servicio_emergencia_afiliacion citext DEFAULT NULL,
+    alumno_servicio_emergencia_telefono   citext DEFAULT NULL,
     file_emergencia                       bytea DEFAULT NULL,
     fecha_ultima_actualizacion            timestamp DEFAULT NULL,
-    alumno_genero                         varchar DEFAULT NULL,
-    alumno_vive_con                       varchar DEFAULT NULL,
+    alumno_genero                         citext DEFAULT NULL,
+    alumno_vive_con                       citext DEFAULT NULL,
     modalidad_id                          integer DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -409,7 +409,7 @@ $$;
 CREATE FUNCTION sp_alumno_enfermedad_inserta(
     alumno_id     integer DEFAULT NULL,
     enfermedad_id integer DEFAULT NULL,
-    observaciones varchar DEFAULT NULL)
+    observaciones citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -422,7 +422,7 @@ $$;
 CREATE FUNCTION sp_alumno_medicamento_inserta(
     alumno_id      integer DEFAULT NULL,
     medicamento_id integer DEFAULT NULL,
-    observaciones  varchar DEFAULT NULL)
+    observaciones  citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -436,26 +436,26 @@ $$;
 
 CREATE FUNCTION sp_alumno_admision_inserta(
     fecha_inicio                  timestamp DEFAULT NULL,
-    paso_1_padre_nombre           varchar DEFAULT NULL,
-    paso_1_padre_dpi              varchar DEFAULT NULL,
-    paso_1_padre_email            varchar DEFAULT NULL,
-    paso_1_padre_telefono         varchar DEFAULT NULL,
-    paso_1_madre_nombre           varchar DEFAULT NULL,
-    paso_1_madre_dpi              varchar DEFAULT NULL,
-    paso_1_madre_email            varchar DEFAULT NULL,
-    paso_1_madre_telefono         varchar DEFAULT NULL,
-    paso_1_encargado_nombre       varchar DEFAULT NULL,
-    paso_1_encargado_dpi          varchar DEFAULT NULL,
-    paso_1_encargado_email        varchar DEFAULT NULL,
-    paso_1_encargado_telefono     varchar DEFAULT NULL,
-    paso_1_alumno_nombre          varchar DEFAULT NULL,
+    paso_1_padre_nombre           citext DEFAULT NULL,
+    paso_1_padre_dpi              citext DEFAULT NULL,
+    paso_1_padre_email            citext DEFAULT NULL,
+    paso_1_padre_telefono         citext DEFAULT NULL,
+    paso_1_madre_nombre           citext DEFAULT NULL,
+    paso_1_madre_dpi              citext DEFAULT NULL,
+    paso_1_madre_email            citext DEFAULT NULL,
+    paso_1_madre_telefono         citext DEFAULT NULL,
+    paso_1_encargado_nombre       citext DEFAULT NULL,
+    paso_1_encargado_dpi          citext DEFAULT NULL,
+    paso_1_encargado_email        citext DEFAULT NULL,
+    paso_1_encargado_telefono     citext DEFAULT NULL,
+    paso_1_alumno_nombre          citext DEFAULT NULL,
     paso_1_alumno_fecha_nac       timestamp DEFAULT NULL,
     paso_1_alumno_grado           integer DEFAULT NULL,
-    paso_1_alumno_colegio         varchar DEFAULT NULL,
+    paso_1_alumno_colegio         citext DEFAULT NULL,
     paso_1_como_se_entero         integer DEFAULT NULL,
-    paso_1_otros_comentarios      varchar DEFAULT NULL,
+    paso_1_otros_comentarios      citext DEFAULT NULL,
     paso_1_fecha_asignada_reunion timestamp DEFAULT NULL,
-    paso_1_forma_reunion          varchar DEFAULT NULL,
+    paso_1_forma_reunion          citext DEFAULT NULL,
     paso_1_tiene_hermanos         boolean DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -479,28 +479,28 @@ $$;
 CREATE FUNCTION sp_alumno_admision_actualiza(
     admision_id                     integer DEFAULT NULL,
     fecha_inicio                    timestamp DEFAULT NULL,
-    paso_1_padre_nombre             varchar DEFAULT NULL,
-    paso_1_padre_dpi                varchar DEFAULT NULL,
-    paso_1_padre_email              varchar DEFAULT NULL,
-    paso_1_padre_telefono           varchar DEFAULT NULL,
-    paso_1_madre_nombre             varchar DEFAULT NULL,
-    paso_1_madre_dpi                varchar DEFAULT NULL,
-    paso_1_madre_email              varchar DEFAULT NULL,
-    paso_1_madre_telefono           varchar DEFAULT NULL,
-    paso_1_encargado_nombre         varchar DEFAULT NULL,
-    paso_1_encargado_dpi            varchar DEFAULT NULL,
-    paso_1_encargado_email          varchar DEFAULT NULL,
-    paso_1_encargado_telefono       varchar DEFAULT NULL,
-    paso_1_alumno_nombre            varchar DEFAULT NULL,
+    paso_1_padre_nombre             citext DEFAULT NULL,
+    paso_1_padre_dpi                citext DEFAULT NULL,
+    paso_1_padre_email              citext DEFAULT NULL,
+    paso_1_padre_telefono           citext DEFAULT NULL,
+    paso_1_madre_nombre             citext DEFAULT NULL,
+    paso_1_madre_dpi                citext DEFAULT NULL,
+    paso_1_madre_email              citext DEFAULT NULL,
+    paso_1_madre_telefono           citext DEFAULT NULL,
+    paso_1_encargado_nombre         citext DEFAULT NULL,
+    paso_1_encargado_dpi            citext DEFAULT NULL,
+    paso_1_encargado_email          citext DEFAULT NULL,
+    paso_1_encargado_telefono       citext DEFAULT NULL,
+    paso_1_alumno_nombre            citext DEFAULT NULL,
     paso_1_alumno_fecha_nac         timestamp DEFAULT NULL,
     paso_1_alumno_grado             integer DEFAULT NULL,
-    paso_1_alumno_colegio           varchar DEFAULT NULL,
+    paso_1_alumno_colegio           citext DEFAULT NULL,
     paso_1_como_se_entero           integer DEFAULT NULL,
-    paso_1_otros_comentarios        varchar DEFAULT NULL,
+    paso_1_otros_comentarios        citext DEFAULT NULL,
     paso_1_fecha_asignada_reunion   timestamp DEFAULT NULL,
-    paso_1_forma_reunion            varchar DEFAULT NULL,
+    paso_1_forma_reunion            citext DEFAULT NULL,
     paso_1_tiene_hermanos           boolean DEFAULT NULL,
-    paso_2_observaciones_reunion    varchar DEFAULT NULL,
+    paso_2_observaciones_reunion    citext DEFAULT NULL,
     paso_2_cuotas                   timestamp DEFAULT NULL,
     paso_2_hoja_solicitud           timestamp DEFAULT NULL,
     paso_2_formulario_desarrollo    boolean DEFAULT NULL,
@@ -509,12 +509,12 @@ CREATE FUNCTION sp_alumno_admision_actualiza(
     paso_2_formulario_referencias_2 boolean DEFAULT NULL,
     paso_2_hoja_solicitud_llena     timestamp DEFAULT NULL,
     paso_2_certificado_nac          timestamp DEFAULT NULL,
-    paso_2_numero_recibo            varchar DEFAULT NULL,
+    paso_2_numero_recibo            citext DEFAULT NULL,
     paso_2_monto_recibo             numeric DEFAULT NULL,
     paso_2_fecha_recibo             timestamp DEFAULT NULL,
     paso_2_fecha_examen             timestamp DEFAULT NULL,
-    paso_2_notas                    varchar DEFAULT NULL,
-    paso_3_resultados_pruebas       varchar DEFAULT NULL,
+    paso_2_notas                    citext DEFAULT NULL,
+    paso_3_resultados_pruebas       citext DEFAULT NULL,
     paso_3_dpi_padre                boolean DEFAULT NULL,
     paso_3_dpi_madre                boolean DEFAULT NULL,
     paso_3_dpi_encargado            boolean DEFAULT NULL,
@@ -524,12 +524,12 @@ CREATE FUNCTION sp_alumno_admision_actualiza(
     paso_3_solvencia_colegio        boolean DEFAULT NULL,
     paso_3_fotografia               boolean DEFAULT NULL,
     paso_3_informe_conducta         boolean DEFAULT NULL,
-    paso_3_observaciones            varchar DEFAULT NULL,
+    paso_3_observaciones            citext DEFAULT NULL,
     paso_3_carta_aceptacion         boolean DEFAULT NULL,
     paso_4_aceptado                 boolean DEFAULT NULL,
     paso_4_fecha_entrevista         timestamp DEFAULT NULL,
-    paso_4_persona_atendera         varchar DEFAULT NULL,
-    paso_4_observaciones            varchar DEFAULT NULL)
+    paso_4_persona_atendera         citext DEFAULT NULL,
+    paso_4_observaciones            citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -598,10 +598,10 @@ $$;
 CREATE FUNCTION sp_alumno_inscripcion_inserta(
     alumno_id          integer DEFAULT NULL,
     grupo_id           integer DEFAULT NULL,
-    seccion            varchar DEFAULT NULL,
-    observaciones      varchar DEFAULT NULL,
-    estatus_id         varchar DEFAULT NULL,
-    razon_inactivacion varchar DEFAULT NULL)
+    seccion            citext DEFAULT NULL,
+    observaciones      citext DEFAULT NULL,
+    estatus_id         citext DEFAULT NULL,
+    razon_inactivacion citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -615,10 +615,10 @@ $$;
 CREATE FUNCTION sp_alumno_inscripcion_actualiza(
     inscripcion_id     numeric DEFAULT NULL,
     grupo_id           integer DEFAULT NULL,
-    seccion            varchar DEFAULT NULL,
-    observaciones      varchar DEFAULT NULL,
-    estatus_id         varchar DEFAULT NULL,
-    razon_inactivacion varchar DEFAULT NULL)
+    seccion            citext DEFAULT NULL,
+    observaciones      citext DEFAULT NULL,
+    estatus_id         citext DEFAULT NULL,
+    razon_inactivacion citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -639,10 +639,10 @@ $$;
 -- (grupo_siguiente_id), in the given section; students already enrolled there are skipped.
 CREATE FUNCTION sp_alumno_inscripcion_inserta_grupo(
     grupo_id           integer DEFAULT NULL,
-    seccion            varchar DEFAULT NULL,
-    observaciones      varchar DEFAULT NULL,
-    estatus_id         varchar DEFAULT NULL,
-    razon_inactivacion varchar DEFAULT NULL)
+    seccion            citext DEFAULT NULL,
+    observaciones      citext DEFAULT NULL,
+    estatus_id         citext DEFAULT NULL,
+    razon_inactivacion citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -668,9 +668,9 @@ $$;
 -- the next group, keeping the section.
 CREATE FUNCTION sp_alumno_inscripcion_inserta_todos(
     ciclo_id           integer DEFAULT NULL,
-    observaciones      varchar DEFAULT NULL,
-    estatus_id         varchar DEFAULT NULL,
-    razon_inactivacion varchar DEFAULT NULL)
+    observaciones      citext DEFAULT NULL,
+    estatus_id         citext DEFAULT NULL,
+    razon_inactivacion citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -694,7 +694,7 @@ CREATE FUNCTION sp_alumno_inscripcion_cambio_inserta(
     inscripcion_id numeric   DEFAULT NULL,
     grupo_nuevo_id integer   DEFAULT NULL,
     fecha_inicio   timestamp DEFAULT NULL,
-    observaciones  varchar   DEFAULT NULL)
+    observaciones  citext   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -722,10 +722,10 @@ $$;
 -- Records a withdrawal (tipo R) or cancellation and inactivates the inscription.
 CREATE FUNCTION sp_alumno_retiro_baja(
     inscripcion_id numeric   DEFAULT NULL,
-    tipo           varchar   DEFAULT NULL,
+    tipo           citext   DEFAULT NULL,
     alumno_id      integer   DEFAULT NULL,
     fecha_inicio   timestamp DEFAULT NULL,
-    motivo         varchar   DEFAULT NULL)
+    motivo         citext   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -770,9 +770,9 @@ CREATE FUNCTION sp_alumnos_plan_pago_inserta(
     monto             numeric   DEFAULT NULL,
     fecha_inicio      timestamp DEFAULT NULL,
     fecha_vencimiento timestamp DEFAULT NULL,
-    observaciones     varchar   DEFAULT NULL,
+    observaciones     citext   DEFAULT NULL,
     usuario_id        integer   DEFAULT NULL,
-    estatus_id        varchar   DEFAULT NULL,
+    estatus_id        citext   DEFAULT NULL,
     ciclo_id          integer   DEFAULT NULL,
     grupo_id          integer   DEFAULT NULL,
     familia_id        integer   DEFAULT NULL,
@@ -819,11 +819,11 @@ CREATE FUNCTION sp_alumnos_plan_pago_actualiza(
     monto                numeric   DEFAULT NULL,
     fecha_inicio         timestamp DEFAULT NULL,
     fecha_vencimiento    timestamp DEFAULT NULL,
-    observaciones        varchar   DEFAULT NULL,
+    observaciones        citext   DEFAULT NULL,
     usuario_id           integer   DEFAULT NULL,
-    estatus_id           varchar   DEFAULT NULL,
+    estatus_id           citext   DEFAULT NULL,
     fecha_pago           timestamp DEFAULT NULL,
-    documento_pago       varchar   DEFAULT NULL)
+    documento_pago       citext   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -849,9 +849,9 @@ $$;
 CREATE FUNCTION sp_alumnos_plan_pago_actualiza_pago(
     cuenta_por_cobrar_id numeric   DEFAULT NULL,
     usuario_id           integer   DEFAULT NULL,
-    estatus_id           varchar   DEFAULT NULL,
+    estatus_id           citext   DEFAULT NULL,
     fecha_pago           timestamp DEFAULT NULL,
-    documento_pago       varchar   DEFAULT NULL)
+    documento_pago       citext   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -873,7 +873,7 @@ CREATE FUNCTION sp_alumno_inserta_cxc_moras(
     fecha_generacion timestamp DEFAULT NULL,
     fecha_pago       timestamp DEFAULT NULL,
     concepto_id      integer   DEFAULT NULL,
-    observaciones    varchar   DEFAULT NULL,
+    observaciones    citext   DEFAULT NULL,
     usuario_id       integer   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -1084,27 +1084,27 @@ CREATE FUNCTION sp_recibos_facturas_inserta_tercero(
     documento_id        numeric   DEFAULT NULL,
     usuario_id          integer   DEFAULT NULL,
     fecha               timestamp DEFAULT NULL,
-    documento_nombre    varchar   DEFAULT NULL,
-    documento_nit       varchar   DEFAULT NULL,
-    documento_direccion varchar   DEFAULT NULL,
-    documento_email     varchar   DEFAULT NULL,
+    documento_nombre    citext   DEFAULT NULL,
+    documento_nit       citext   DEFAULT NULL,
+    documento_direccion citext   DEFAULT NULL,
+    documento_email     citext   DEFAULT NULL,
     forma_pago_id1      integer   DEFAULT NULL,
     monto_pago_1        numeric   DEFAULT NULL,
-    referencia_1        varchar   DEFAULT NULL,
-    observaciones_1     varchar   DEFAULT NULL,
+    referencia_1        citext   DEFAULT NULL,
+    observaciones_1     citext   DEFAULT NULL,
     forma_pago_id2      integer   DEFAULT NULL,
     monto_pago_2        numeric   DEFAULT NULL,
-    referencia_2        varchar   DEFAULT NULL,
-    observaciones_2     varchar   DEFAULT NULL,
+    referencia_2        citext   DEFAULT NULL,
+    observaciones_2     citext   DEFAULT NULL,
     forma_pago_id3      integer   DEFAULT NULL,
     monto_pago_3        numeric   DEFAULT NULL,
-    referencia_3        varchar   DEFAULT NULL,
-    observaciones_3     varchar   DEFAULT NULL,
+    referencia_3        citext   DEFAULT NULL,
+    observaciones_3     citext   DEFAULT NULL,
     forma_pago_id4      integer   DEFAULT NULL,
     monto_pago_4        numeric   DEFAULT NULL,
-    referencia_4        varchar   DEFAULT NULL,
-    observaciones_4     varchar   DEFAULT NULL,
-    transaccion         varchar   DEFAULT NULL)
+    referencia_4        citext   DEFAULT NULL,
+    observaciones_4     citext   DEFAULT NULL,
+    transaccion         citext   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -1124,26 +1124,26 @@ CREATE FUNCTION sp_recibos_facturas_inserta_alumno(
     documento_id        numeric   DEFAULT NULL,
     usuario_id          integer   DEFAULT NULL,
     fecha               timestamp DEFAULT NULL,
-    documento_nombre    varchar   DEFAULT NULL,
-    documento_nit       varchar   DEFAULT NULL,
-    documento_direccion varchar   DEFAULT NULL,
+    documento_nombre    citext   DEFAULT NULL,
+    documento_nit       citext   DEFAULT NULL,
+    documento_direccion citext   DEFAULT NULL,
     forma_pago_id1      integer   DEFAULT NULL,
     monto_pago_1        numeric   DEFAULT NULL,
-    referencia_1        varchar   DEFAULT NULL,
-    observaciones_1     varchar   DEFAULT NULL,
+    referencia_1        citext   DEFAULT NULL,
+    observaciones_1     citext   DEFAULT NULL,
     forma_pago_id2      integer   DEFAULT NULL,
     monto_pago_2        numeric   DEFAULT NULL,
-    referencia_2        varchar   DEFAULT NULL,
-    observaciones_2     varchar   DEFAULT NULL,
+    referencia_2        citext   DEFAULT NULL,
+    observaciones_2     citext   DEFAULT NULL,
     forma_pago_id3      integer   DEFAULT NULL,
     monto_pago_3        numeric   DEFAULT NULL,
-    referencia_3        varchar   DEFAULT NULL,
-    observaciones_3     varchar   DEFAULT NULL,
+    referencia_3        citext   DEFAULT NULL,
+    observaciones_3     citext   DEFAULT NULL,
     forma_pago_id4      integer   DEFAULT NULL,
     monto_pago_4        numeric   DEFAULT NULL,
-    referencia_4        varchar   DEFAULT NULL,
-    observaciones_4     varchar   DEFAULT NULL,
-    transaccion         varchar   DEFAULT NULL,
+    referencia_4        citext   DEFAULT NULL,
+    observaciones_4     citext   DEFAULT NULL,
+    transaccion         citext   DEFAULT NULL,
     alumno_id           integer   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -1173,26 +1173,26 @@ CREATE FUNCTION sp_recibos_facturas_inserta_familia(
     documento_id        numeric   DEFAULT NULL,
     usuario_id          integer   DEFAULT NULL,
     fecha               timestamp DEFAULT NULL,
-    documento_nombre    varchar   DEFAULT NULL,
-    documento_nit       varchar   DEFAULT NULL,
-    documento_direccion varchar   DEFAULT NULL,
+    documento_nombre    citext   DEFAULT NULL,
+    documento_nit       citext   DEFAULT NULL,
+    documento_direccion citext   DEFAULT NULL,
     forma_pago_id1      integer   DEFAULT NULL,
     monto_pago_1        numeric   DEFAULT NULL,
-    referencia_1        varchar   DEFAULT NULL,
-    observaciones_1     varchar   DEFAULT NULL,
+    referencia_1        citext   DEFAULT NULL,
+    observaciones_1     citext   DEFAULT NULL,
     forma_pago_id2      integer   DEFAULT NULL,
     monto_pago_2        numeric   DEFAULT NULL,
-    referencia_2        varchar   DEFAULT NULL,
-    observaciones_2     varchar   DEFAULT NULL,
+    referencia_2        citext   DEFAULT NULL,
+    observaciones_2     citext   DEFAULT NULL,
     forma_pago_id3      integer   DEFAULT NULL,
     monto_pago_3        numeric   DEFAULT NULL,
-    referencia_3        varchar   DEFAULT NULL,
-    observaciones_3     varchar   DEFAULT NULL,
+    referencia_3        citext   DEFAULT NULL,
+    observaciones_3     citext   DEFAULT NULL,
     forma_pago_id4      integer   DEFAULT NULL,
     monto_pago_4        numeric   DEFAULT NULL,
-    referencia_4        varchar   DEFAULT NULL,
-    observaciones_4     varchar   DEFAULT NULL,
-    transaccion         varchar   DEFAULT NULL)
+    referencia_4        citext   DEFAULT NULL,
+    observaciones_4     citext   DEFAULT NULL,
+    transaccion         citext   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -1243,9 +1243,9 @@ $$;
 -- which become pending again.
 CREATE FUNCTION SP_FEL_ANREQUEST(
     Empresa_Id integer DEFAULT NULL,
-    Serie_Doc  varchar DEFAULT NULL,
+    Serie_Doc  citext DEFAULT NULL,
     No_Doc     integer DEFAULT NULL,
-    Tipo_Doc   varchar DEFAULT NULL)
+    Tipo_Doc   citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -1285,10 +1285,10 @@ $$;
 CREATE FUNCTION SP_INSERT_NC(
     Empresa_Id       numeric   DEFAULT NULL,
     Monto            numeric   DEFAULT NULL,
-    Observaciones    varchar   DEFAULT NULL,
+    Observaciones    citext   DEFAULT NULL,
     Fecha_Registro   timestamp DEFAULT NULL,
     No_Doc_Factura   numeric   DEFAULT NULL,
-    No_Serie_Factura varchar   DEFAULT NULL)
+    No_Serie_Factura citext   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -1328,7 +1328,7 @@ $$;
 -- Certifies the credit note of an invoice (citing the invoice's authorisation).
 CREATE FUNCTION SP_FEL_NCREQUEST(
     Empresa_Id integer DEFAULT NULL,
-    Serie_Fac  varchar DEFAULT NULL,
+    Serie_Fac  citext DEFAULT NULL,
     No_Factura integer DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -1360,10 +1360,10 @@ $$;
 -- ================================================================ banks
 
 CREATE FUNCTION sp_inserta_banco_movimiento_detalle_temp(
-    cuenta_contable_id varchar DEFAULT NULL,
+    cuenta_contable_id citext DEFAULT NULL,
     DEBE               numeric DEFAULT NULL,
     HABER              numeric DEFAULT NULL,
-    transaccion        varchar DEFAULT NULL)
+    transaccion        citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -1378,10 +1378,10 @@ CREATE FUNCTION sp_inserta_banco_movimiento_enc(
     fecha         timestamp DEFAULT NULL,
     tercero_id    integer   DEFAULT NULL,
     monto         numeric   DEFAULT NULL,
-    observaciones varchar   DEFAULT NULL,
+    observaciones citext   DEFAULT NULL,
     cuenta_id     integer   DEFAULT NULL,
     no_documento  numeric   DEFAULT NULL,
-    transaccion   varchar   DEFAULT NULL)
+    transaccion   citext   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -1401,7 +1401,7 @@ $$;
 -- Moves the accounting lines of the edit (transaccion) to the movement.
 CREATE FUNCTION sp_inserta_banco_movimiento_detalle(
     banco_movimiento_id numeric DEFAULT NULL,
-    transaccion         varchar DEFAULT NULL)
+    transaccion         citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -1418,7 +1418,7 @@ $$;
 -- ================================================================ groups, subjects, aspects, grades
 
 CREATE FUNCTION sp_grupo_plan_pago_inserta(
-    plan_pago_dsc     varchar   DEFAULT NULL,
+    plan_pago_dsc     citext   DEFAULT NULL,
     grupo_id          integer   DEFAULT NULL,
     concepto_id       integer   DEFAULT NULL,
     monto             numeric   DEFAULT NULL,
@@ -1435,7 +1435,7 @@ $$;
 
 CREATE FUNCTION sp_grupo_plan_pago_actualiza(
     plan_pago_id      numeric   DEFAULT NULL,
-    plan_pago_dsc     varchar   DEFAULT NULL,
+    plan_pago_dsc     citext   DEFAULT NULL,
     grupo_id          integer   DEFAULT NULL,
     concepto_id       integer   DEFAULT NULL,
     monto             numeric   DEFAULT NULL,
@@ -1486,7 +1486,7 @@ CREATE FUNCTION sp_grupo_materia_aspecto_actualiza_pct(
     p2               numeric DEFAULT NULL,
     p3               numeric DEFAULT NULL,
     p4               numeric DEFAULT NULL,
-    estatus_id       varchar DEFAULT NULL,
+    estatus_id       citext DEFAULT NULL,
     incluir_promedio boolean DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -1506,7 +1506,7 @@ $$;
 CREATE FUNCTION sp_grupo_materia_maestro_inserta(
     asignacion_id integer DEFAULT NULL,
     maestro_id    integer DEFAULT NULL,
-    seccion       varchar DEFAULT NULL)
+    seccion       citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -1520,7 +1520,7 @@ $$;
 CREATE FUNCTION sp_alumno_notas_inserta(
     aspecto_mat_id numeric DEFAULT NULL,
     grupo_id       integer DEFAULT NULL,
-    seccion        varchar DEFAULT NULL)
+    seccion        citext DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -1542,12 +1542,12 @@ $$;
 
 CREATE FUNCTION sp_alumno_tareas_inserta(
     aspecto_mat_id numeric   DEFAULT NULL,
-    clave          varchar   DEFAULT NULL,
-    descripcion    varchar   DEFAULT NULL,
+    clave          citext   DEFAULT NULL,
+    descripcion    citext   DEFAULT NULL,
     fecha_entrega  timestamp DEFAULT NULL,
     archivo        bytea     DEFAULT NULL,
-    archivo_dsc    varchar   DEFAULT NULL,
-    url            varchar   DEFAULT NULL)
+    archivo_dsc    citext   DEFAULT NULL,
+    url            citext   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -1562,12 +1562,12 @@ $$;
 CREATE FUNCTION sp_alumno_tareas_actualiza(
     tarea_id        numeric   DEFAULT NULL,
     aspecto_mat_id  numeric   DEFAULT NULL,
-    clave           varchar   DEFAULT NULL,
-    descripcion     varchar   DEFAULT NULL,
+    clave           citext   DEFAULT NULL,
+    descripcion     citext   DEFAULT NULL,
     fecha_entrega   timestamp DEFAULT NULL,
     archivo         bytea     DEFAULT NULL,
-    descripcion_dsc varchar   DEFAULT NULL,
-    url             varchar   DEFAULT NULL)
+    descripcion_dsc citext   DEFAULT NULL,
+    url             citext   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
 #variable_conflict use_variable
@@ -1590,8 +1590,8 @@ $$;
 -- Gives the task to every active student of a section of the aspect's group.
 CREATE FUNCTION sp_alumno_tareas_inserta_tracking(
     tarea_id       numeric DEFAULT NULL,
-    seccion        varchar DEFAULT NULL,
-    grupo_dsc      varchar DEFAULT NULL,
+    seccion        citext DEFAULT NULL,
+    grupo_dsc      citext DEFAULT NULL,
     aspecto_mat_id numeric DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -1618,7 +1618,7 @@ $$;
 -- Stores the report card (PDF) of an inscription, replacing the previous one.
 CREATE FUNCTION sp_alumno_boletaarchivo_inserta(
     inscripcion_id numeric DEFAULT NULL,
-    codigo_alterno varchar DEFAULT NULL,
+    codigo_alterno citext DEFAULT NULL,
     archivo        bytea   DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -1662,15 +1662,15 @@ $$;
 
 CREATE FUNCTION sp_transporte_alumnos_inserta_asignacion(
     inscripcion_id    numeric DEFAULT NULL,
-    direccion1        varchar DEFAULT NULL,
+    direccion1        citext DEFAULT NULL,
     horario_id1       integer DEFAULT NULL,
     bus_id1           integer DEFAULT NULL,
-    direccion2        varchar DEFAULT NULL,
+    direccion2        citext DEFAULT NULL,
     horario_id2       integer DEFAULT NULL,
     bus_id2           integer DEFAULT NULL,
-    factura_nombre    varchar DEFAULT NULL,
-    factura_nit       varchar DEFAULT NULL,
-    factura_direccion varchar DEFAULT NULL,
+    factura_nombre    citext DEFAULT NULL,
+    factura_nit       citext DEFAULT NULL,
+    factura_direccion citext DEFAULT NULL,
     concepto_id       integer DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -1686,15 +1686,15 @@ $$;
 CREATE FUNCTION sp_transporte_alumnos_actualiza_asignacion(
     asignacion_bus_id numeric DEFAULT NULL,
     inscripcion_id    numeric DEFAULT NULL,
-    direccion1        varchar DEFAULT NULL,
+    direccion1        citext DEFAULT NULL,
     horario_id1       integer DEFAULT NULL,
     bus_id1           integer DEFAULT NULL,
-    direccion2        varchar DEFAULT NULL,
+    direccion2        citext DEFAULT NULL,
     horario_id2       integer DEFAULT NULL,
     bus_id2           integer DEFAULT NULL,
-    factura_nombre    varchar DEFAULT NULL,
-    factura_nit       varchar DEFAULT NULL,
-    factura_direccion varchar DEFAULT NULL,
+    factura_nombre    citext DEFAULT NULL,
+    factura_nit       citext DEFAULT NULL,
+    factura_direccion citext DEFAULT NULL,
     concepto_id       integer DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -1723,10 +1723,10 @@ $$;
 -- Grades of a group's section in a period, one row per student and subject. The cycle and
 -- group arrive as the texts shown in the form (ciclo_dsc, grupo_dsc), the period by its id.
 CREATE FUNCTION sp_reporte_notas(
-    p_ciclo_id  varchar DEFAULT NULL,
-    p_grupo_dsc varchar DEFAULT NULL,
-    p_seccion   varchar DEFAULT NULL,
-    p_periodo   varchar DEFAULT NULL)
+    p_ciclo_id  citext DEFAULT NULL,
+    p_grupo_dsc citext DEFAULT NULL,
+    p_seccion   citext DEFAULT NULL,
+    p_periodo   citext DEFAULT NULL)
 RETURNS TABLE (Codigo varchar, Alumno text, Materia varchar, Nota numeric)
 LANGUAGE sql STABLE AS $$
     SELECT a.codigo_alterno,
@@ -1752,10 +1752,10 @@ $$;
 -- The year's grades of a group's section: one row per student and subject with the grade of
 -- each period and the year's grade (up to the period given).
 CREATE FUNCTION sp_reporte_notas_anual(
-    p_ciclo_id  varchar DEFAULT NULL,
-    p_grupo_dsc varchar DEFAULT NULL,
-    p_seccion   varchar DEFAULT NULL,
-    p_periodo   varchar DEFAULT NULL)
+    p_ciclo_id  citext DEFAULT NULL,
+    p_grupo_dsc citext DEFAULT NULL,
+    p_seccion   citext DEFAULT NULL,
+    p_periodo   citext DEFAULT NULL)
 RETURNS TABLE (Codigo varchar, Alumno text, Materia varchar, Nota_P1 numeric, Nota_P2 numeric,
                Nota_P3 numeric, Nota_P4 numeric, Nota_Anual numeric)
 LANGUAGE sql STABLE AS $$
