@@ -536,9 +536,6 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _quiet -= 1
             End Try
-            ' A rebuild that activates another row (the navigator's "+") leaves the active one.
-            Dim left = RowOfItem(keep)
-            If _quiet = 0 AndAlso left IsNot Nothing AndAlso left IsNot CurrentRow Then LeaveRow(left)
             If InitializeRowEvent IsNot Nothing Then
                 For Each r As DataGridViewRow In MyBase.Rows
                     If Not r.IsNewRow Then RaiseEvent InitializeRow(Me, New InitializeRowEventArgs(WrapRow(r)))

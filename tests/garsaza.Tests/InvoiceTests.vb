@@ -353,10 +353,7 @@ Public Class InvoiceTests
         Dim text As String = Nothing
         Dialogs.Answer(Fill(Sub(d As Form)
                                 Press(d, "btnBuscarFamilia")
-                                Press(d, "btnImprimirEC")
-                                Dim shown = Application.OpenForms.OfType(Of garsaza.frmReportesShow)().Single()
-                                text = ReportText(shown)
-                                shown.Close()
+                                text = StudentTests.Report(Sub() Press(d, "btnImprimirEC"), "ESTADO DE CUENTA")
                                 Press(d, "btnSalir")
                             End Sub),
                        PickRow("Vw_Consulta_FamiliasUltraGrid", "familia_id", s.Familia))

@@ -117,14 +117,10 @@ Public Class PaymentTests
         Dim main = Begin()
         Dim f = Tool(main, "grpPagosYCobrosPlanesdePago")
         Dialogs.Answer(DialogResult.Yes)
-        Press(f, "btnGeneraEstadosCuenta")
-        Dim shown = Application.OpenForms.OfType(Of garsaza.frmReportesShow)().Single()
-        Assert.Equal("ESTADO DE CUENTA TODOS", shown.Text)
-        Dim text = ReportText(shown)
+        Dim text = StudentTests.Report(Sub() Press(f, "btnGeneraEstadosCuenta"), "ESTADO DE CUENTA TODOS")
         Assert.Contains("Familia " & s.Familia & " APELLIDO " & u & " NOMBRE " & u & "  GRUPO " & u, text)
         Assert.Contains("CUOTA " & u, text)
         Assert.DoesNotContain("FUTURO " & u, text)
-        shown.Close()
         Finish(main)
     End Sub
 
@@ -408,16 +404,13 @@ Public Class PaymentTests
                                 Press(d, "btnGuardar")
                             End Sub),
                        PickRow("Vw_Consulta_AlumnosUltraGrid", "alumno_id", s.Alumno))
-        Press(f, "btnImprimirEstadosDeCuenta")
-        Dim shown = Application.OpenForms.OfType(Of garsaza.frmReportesShow)().Single()
-        Dim text = ReportText(shown)
+        Dim text = StudentTests.Report(Sub() Press(f, "btnImprimirEstadosDeCuenta"), "ESTADO DE CUENTA")
         Assert.Contains("ESTADO DE CUENTA POR ALUMNO", text)
         Assert.Contains("COLEGIATURA " & u, text)
         Assert.Contains("Monto: 320", text)
         Assert.Contains("Monto: 180", text)
         Assert.DoesNotContain("Monto: 500", text)
         Assert.Contains("Saldo pendiente: 320", text)
-        shown.Close()
         Finish(main)
     End Sub
 
