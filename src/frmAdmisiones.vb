@@ -41,6 +41,8 @@ Public Class frmAdmisiones
                 End If
             Next
         Catch ex As Exception
+            btnEliminar.Enabled = False
+            btnAgregar.Enabled = False
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -53,6 +55,7 @@ Public Class frmAdmisiones
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 
@@ -107,9 +110,9 @@ Public Class frmAdmisiones
                     Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
-                ' The id comes from the active row; the check above only requires that at least
+                ' The id comes from the first selected row; the check above requires that at least
                 ' one row is selected.
-                strEliminar = Vw_Consulta_Alumnos_AdmisionesUltraGrid.ActiveRow.Cells("admision_id").Value
+                strEliminar = Vw_Consulta_Alumnos_AdmisionesUltraGrid.Selected.Rows(0).Cells("admision_id").Value
                 ' The connection is a form-level field reused across clicks, so it is opened only
                 ' when closed and closed again after the delete.
                 If sqlConnection1.State = ConnectionState.Closed Then
