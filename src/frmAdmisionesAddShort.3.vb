@@ -102,6 +102,8 @@ Partial Public Class frmAdmisionesAddShort
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
