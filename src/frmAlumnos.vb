@@ -42,6 +42,8 @@ Public Class frmAlumnos
                 End If
             Next
         Catch ex As Exception
+            btnEliminar.Enabled = False
+            btnAgregar.Enabled = False
             MsgBox(ex.Message)
         End Try
 
@@ -54,6 +56,7 @@ Public Class frmAlumnos
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 
@@ -90,7 +93,7 @@ Public Class frmAlumnos
                     Exit Sub
                 End If
 
-                id = Vw_Consulta_AlumnosUltraGrid.ActiveRow.Cells("alumno_id").Value
+                id = Vw_Consulta_AlumnosUltraGrid.Selected.Rows(0).Cells("alumno_id").Value
 
                 ' The connection is a form-level field kept across clicks, so it is opened only
                 ' when it is closed.
@@ -104,8 +107,12 @@ Public Class frmAlumnos
                 command.CommandText = "DELETE FROM Alumnos WHERE alumno_id = @alumno_id"
                 command.Parameters.AddWithValue("@alumno_id", id)
                 command.CommandType = CommandType.Text
-                command.ExecuteNonQuery()
-                sqlConnection1.Close()
+                Try
+                    command.ExecuteNonQuery()
+                Finally
+                    command.Dispose()
+                    sqlConnection1.Close()
+                End Try
                 MsgBox("Se ha eliminado el registro", MsgBoxStyle.Information, "Verifique")
 
                 ' The list reloads with g_ciclo_activo, so a cycle chosen through the filter
@@ -164,7 +171,7 @@ Public Class frmAlumnos
 
             ' A cancelled dialog leaves FileName empty, so nothing is exported.
             If objsave.FileName <> "" Then
-                UltraGridExcelExporter1.Export(Me.Vw_Consulta_AlumnosUltraGrid, objsave.FileName, Infragistics.Documents.Excel.WorkbookFormat.Excel2007MacroEnabled)
+                UltraGridExcelExporter1.Export(Me.Vw_Consulta_AlumnosUltraGrid, objsave.FileName, Infragistics.Documents.Excel.WorkbookFormat.Excel2007)
             End If
             Me.Cursor = Cursors.Default
         Catch ex As Exception
