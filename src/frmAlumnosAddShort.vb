@@ -208,6 +208,7 @@ Public Class frmAlumnosAddShort
             sqlConnection1.Close()
 
         Catch ex As Exception
+            If sqlConnection1.State = ConnectionState.Open Then sqlConnection1.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -291,9 +292,9 @@ Public Class frmAlumnosAddShort
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
         Try
             If lblAccion.Text = "AGREGAR" Then
-                ' The raw length is checked before the trim that is applied when the parameter is
+                ' The length is checked after the same trim that is applied when the parameter is
                 ' filled.
-                If Len(txtNombres.Text) = 0 Then
+                If Len(Trim(txtNombres.Text)) = 0 Then
                     MsgBox("Debe colocar el nombre del alumno", vbInformation, "Verifique")
                     Exit Sub
                 End If
@@ -393,10 +394,10 @@ Public Class frmAlumnosAddShort
 
                 Dim AlumnoIdSiguiente As New SqlClient.SqlCommand
                 Dim AlumnoId As Integer = 0
-                ' IDENT_CURRENT gives the last identity value generated for Alumnos. The
+                ' @@IDENTITY gives the last identity value generated on this connection's session. The
                 ' enfermedad and medicamento rows below are written under that id, and the numeric
                 ' result is converted to Integer on assignment.
-                AlumnoIdSiguiente.CommandText = "SELECT IDENT_CURRENT('Alumnos')"
+                AlumnoIdSiguiente.CommandText = "SELECT @@IDENTITY"
                 AlumnoIdSiguiente.Connection = sqlConnection1
                 AlumnoIdSiguiente.CommandType = CommandType.Text
 
@@ -448,7 +449,7 @@ Public Class frmAlumnosAddShort
                 Me.Close()
 
             ElseIf lblAccion.Text = "MODIFICAR" Then
-                If Len(txtNombres.Text) = 0 Then
+                If Len(Trim(txtNombres.Text)) = 0 Then
                     MsgBox("Debe colocar el nombre del alumno", vbInformation, "Verifique")
                     Exit Sub
                 End If

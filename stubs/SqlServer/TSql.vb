@@ -66,6 +66,9 @@ Friend Module TSql
             ElseIf c = "/"c AndAlso j < s.Length AndAlso s(j) = "*"c Then
                 j = s.IndexOf("*/", j + 1, StringComparison.Ordinal) : j = If(j < 0, s.Length, j + 2)
                 r.Add(New Tok("c"c, s.Substring(i, j - i)))
+            ElseIf c = "@"c AndAlso s.Substring(i).StartsWith("@@IDENTITY", StringComparison.OrdinalIgnoreCase) Then
+                j = i + 10   ' the identity value this session generated last, in any scope (tsql.sql)
+                r.Add(New Tok("o"c, "scope_identity()"))
             ElseIf c = "@"c AndAlso j < s.Length AndAlso IsWord(s(j)) Then
                 While j < s.Length AndAlso IsWord(s(j)) : j += 1 : End While
                 r.Add(New Tok("p"c, s.Substring(i + 1, j - i - 1)))
