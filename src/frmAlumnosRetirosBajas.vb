@@ -47,6 +47,10 @@ Public Class frmAlumnosRetirosBajas
             txtAlumno.Text = alumnoCommand1.ExecuteScalar().ToString()
             sqlConnection1.Close()
         Catch ex As Exception
+            If sqlConnection1.State = ConnectionState.Open Then
+                sqlConnection1.Close()
+            End If
+
             MsgBox(ex.Message)
         End Try
     End Sub
