@@ -39,6 +39,8 @@ Public Class frmAlumnosTransporte
                 End If
             Next
         Catch ex As Exception
+            btnEliminar.Enabled = False
+            btnAgregar.Enabled = False
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -49,6 +51,7 @@ Public Class frmAlumnosTransporte
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 
@@ -141,6 +144,7 @@ Public Class frmAlumnosTransporte
                 Me.Vw_Consulta_Alumnos_TransporteTableAdapter.Fill(Me.TransporteAlumnosDS.Vw_Consulta_Alumnos_Transporte)
             End If
         Catch ex As Exception
+            sqlConnection1.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -154,7 +158,7 @@ Public Class frmAlumnosTransporte
             ofile1.ShowDialog()
             ' A cancelled dialog leaves FileName empty, so nothing is exported.
             If ofile1.FileName <> "" Then
-                UltraGridExcelExporter1.Export(Vw_Consulta_Alumnos_TransporteUltraGrid, ofile1.FileName, Infragistics.Documents.Excel.WorkbookFormat.Excel2007MacroEnabled)
+                UltraGridExcelExporter1.Export(Vw_Consulta_Alumnos_TransporteUltraGrid, ofile1.FileName, Infragistics.Documents.Excel.WorkbookFormat.Excel2007)
             End If
             Me.Cursor = Cursors.Default
         Catch ex As Exception
