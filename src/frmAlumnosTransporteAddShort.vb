@@ -11,8 +11,8 @@ Public Class frmAlumnosTransporteAddShort
     Dim sqlConnection1 As New SqlClient.SqlConnection(My.Settings.garsazaCS)
 
     ''' <summary>
-    ''' Returns False only when a required field is empty. If an exception is thrown, the message is
-    ''' shown and the result stays True, because it was set on the first line.
+    ''' Returns False when a required field is empty. If an exception is thrown, the message is
+    ''' shown and the result is False.
     ''' </summary>
     Private Function f_valida_ingreso() As Boolean
         f_valida_ingreso = True
@@ -23,7 +23,7 @@ Public Class frmAlumnosTransporteAddShort
 
         Try
             ' CheckedItem is Nothing when no option is checked. That goes to the Catch block, so
-            ' validation passes.
+            ' validation fails.
             If opTipoTransporte.CheckedItem.DisplayText = "Completo" Then
                 If sqlConnection1.State = ConnectionState.Closed Then sqlConnection1.Open()
                 cmd = New SqlClient.SqlCommand
@@ -89,6 +89,7 @@ Public Class frmAlumnosTransporteAddShort
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            f_valida_ingreso = False
         End Try
     End Function
 
@@ -125,6 +126,7 @@ Public Class frmAlumnosTransporteAddShort
             ' Closing the connection also ends the open reader.
             sqlConnection1.Close()
         Catch ex As Exception
+            sqlConnection1.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -152,6 +154,7 @@ Public Class frmAlumnosTransporteAddShort
 
             sqlConnection1.Close()
         Catch ex As Exception
+            sqlConnection1.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -324,6 +327,8 @@ Public Class frmAlumnosTransporteAddShort
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
