@@ -55,16 +55,17 @@ Public Class frmAspectosEvaluacion
     Private Sub Aspectos_EvaluacionBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Aspectos_EvaluacionBindingNavigatorSaveItem.Click
 
         Try
-            If Me.ConfiguracionGeneralDS.HasChanges() = False Then 'validamos si hay cambios en el DS
-                Exit Sub
-            End If
-
-            Me.Aspectos_EvaluacionBindingSource.CancelEdit()
             ' Pushes the grid's pending cell edit into the binding source so EndEdit and UpdateAll
             ' see it.
             Me.Aspectos_EvaluacionUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.Aspectos_EvaluacionBindingSource.CancelEdit()
             Me.Validate()
             Me.Aspectos_EvaluacionBindingSource.EndEdit()
+            If Me.ConfiguracionGeneralDS.HasChanges() = False Then 'validamos si hay cambios en el DS
+                Exit Sub
+            End If
             ' Uses the designer's InsertUpdateDelete order, so inserts run before updates and
             ' deletes.
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
@@ -116,6 +117,7 @@ Public Class frmAspectosEvaluacion
             Try
                 Me.Aspectos_EvaluacionBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.Aspectos_EvaluacionBindingSource.CancelEdit()
             End Try
         End If
