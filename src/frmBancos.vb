@@ -36,15 +36,17 @@ Public Class frmBancos
     Private Sub BancosBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BancosBindingNavigatorSaveItem.Click
         Try
             ' Guarda los Datos
-            If Not GastosDS.HasChanges() Then
-                Exit Sub
-            End If
-            BancosBindingSource.CancelEdit()
             ' The grid's UpdateMode is OnUpdate, so cell edits stay in the grid until UpdateData
             ' pushes them to the bound rows.
             BancosUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            BancosBindingSource.CancelEdit()
             Me.Validate()
             BancosBindingSource.EndEdit()
+            If Not GastosDS.HasChanges() Then
+                Exit Sub
+            End If
             ' Only BancosTableAdapter is set on the manager, so only the Bancos table is written,
             ' inserts first, then updates, then deletes.
             TableAdapterManager.UpdateAll(Me.GastosDS)
@@ -83,9 +85,10 @@ Public Class frmBancos
     Private Sub frmBancos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.BancosTableAdapter.Fill(Me.GastosDS.Bancos)
-            ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ValidaSeguridad()
         End Try
 
     End Sub
@@ -122,14 +125,15 @@ Public Class frmBancos
     End Sub
 
     Private Sub BancosBindingNavigator_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles BancosBindingNavigator.ItemClicked
-        ' Before moving back or adding a row, the current row is committed; if that fails, its
-        ' pending edit is discarded.
+        ' Before moving back or adding a row, the current row is committed; if that fails, the
+        ' error is shown and its pending edit is discarded.
         If e.ClickedItem.Equals(BancosBindingNavigator.MoveFirstItem) Or _
                                    e.ClickedItem.Equals(BancosBindingNavigator.MovePreviousItem) Or _
                                    e.ClickedItem.Equals(BancosBindingNavigator.AddNewItem) Then
             Try
                 BancosBindingSource.EndEdit()
             Catch Exception As Exception
+                MsgBox(Exception.Message)
                 BancosBindingSource.CancelEdit()
             End Try
         End If
