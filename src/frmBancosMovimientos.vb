@@ -33,6 +33,10 @@ Public Class frmBancosMovimientos
                     End If
                     If g_Deja_Agregar = False Then
                         Me.btnAgregar.Enabled = False
+                        Me.btnCopiar.Enabled = False
+                    End If
+                    If g_Deja_Modificar = False Then
+                        Me.btnAnularDocumento.Enabled = False
                     End If
                 End If
 
@@ -45,13 +49,13 @@ Public Class frmBancosMovimientos
 
     Private Sub frmBancosMovimientos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' ValidaSeguridad runs only when Fill succeeds, because both calls share one Try.
+            ' ValidaSeguridad runs after the Try, so it runs whether or not Fill succeeds.
             Me.Vw_Consulta_Movimientos_BancosTableAdapter.Fill(Me.GastosDS.Vw_Consulta_Movimientos_Bancos)
 
-            ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        ValidaSeguridad()
     End Sub
 
     Private Sub btnAgregar_Click(sender As Object, e As EventArgs) Handles btnAgregar.Click
@@ -60,6 +64,7 @@ Public Class frmBancosMovimientos
             Dim frm As New frmBancosMovimientosAddShort
             frm.lblAccion.Text = "AGREGAR"
             frm.ShowDialog()
+            frm.Dispose()
             ' The list is reloaded after the dialog closes, whatever its outcome. ClearBeforeFill
             ' is set, so rows are replaced rather than appended.
             Me.Vw_Consulta_Movimientos_BancosTableAdapter.Fill(Me.GastosDS.Vw_Consulta_Movimientos_Bancos)
@@ -89,12 +94,12 @@ Public Class frmBancosMovimientos
 
                     Exit Sub
                 End If
-                ' Only the active row is deleted, even when several rows are selected. The
-                ' selection count above only confirms that something is selected.
-                intIdRegistro = Me.Vw_Consulta_Movimientos_BancosUltraGrid.ActiveRow.Cells("banco_movimiento_id").Value
+                ' Only the first selected row is deleted, even when several rows are selected. The
+                ' selection count above confirms that one is selected.
+                intIdRegistro = Me.Vw_Consulta_Movimientos_BancosUltraGrid.Selected.Rows(0).Cells("banco_movimiento_id").Value
 
                 ' The connection is shared at form level and opened only when closed. If a command
-                ' throws, Close is skipped and the next action reuses the open connection.
+                ' throws, the Catch closes it.
                 If sqlConnection1.State = ConnectionState.Closed Then
                     sqlConnection1.Open()
                 End If
@@ -114,6 +119,7 @@ Public Class frmBancosMovimientos
 
         Catch ex As Exception
             Cursor = Cursors.Default
+            sqlConnection1.Close()
             ' Errors are classified by searching the upper-cased message text. A message
             ' containing neither word is shown as it is.
             If ex.Message.ToString.ToUpper.Contains("DUPLICATE") = True Then
@@ -201,6 +207,7 @@ Public Class frmBancosMovimientos
             End If
         Catch ex As Exception
             Cursor = Cursors.Default
+            sqlConnection1.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -221,7 +228,7 @@ Public Class frmBancosMovimientos
 
                     Exit Sub
                 End If
-                intIdRegistro = Me.Vw_Consulta_Movimientos_BancosUltraGrid.ActiveRow.Cells("banco_movimiento_id").Value
+                intIdRegistro = Me.Vw_Consulta_Movimientos_BancosUltraGrid.Selected.Rows(0).Cells("banco_movimiento_id").Value
 
                 ' Nothing assigned to an Integer gives 0.
                 Dim intNumeroDocumento As Integer = Nothing
@@ -245,24 +252,21 @@ Public Class frmBancosMovimientos
 
                 Dim sqlCommand1 As New SqlCommand
                 sqlCommand1.Connection = sqlConnection1
+                Dim sqlTransaction1 As SqlTransaction = sqlConnection1.BeginTransaction()
+                sqlCommand1.Transaction = sqlTransaction1
                 ' estatus_id is not in the column list, so the copy does not take the source's
                 ' status. Only no_documento and transaccion differ from the source header.
-                sqlCommand1.CommandText = "INSERT INTO Bancos_Movimientos_Enc (fecha, tercero_id, monto, observaciones, cuenta_id, no_documento, transaccion) SELECT fecha, tercero_id, monto, observaciones, cuenta_id, @no_documento, @transaccion FROM Bancos_Movimientos_Enc WHERE banco_movimiento_id = @banco_movimiento_id"
+                ' SCOPE_IDENTITY in the same batch gives the id this insert generated, which the
+                ' detail lines below are linked to.
+                sqlCommand1.CommandText = "INSERT INTO Bancos_Movimientos_Enc (fecha, tercero_id, monto, observaciones, cuenta_id, no_documento, transaccion) SELECT fecha, tercero_id, monto, observaciones, cuenta_id, @no_documento, @transaccion FROM Bancos_Movimientos_Enc WHERE banco_movimiento_id = @banco_movimiento_id; SELECT SCOPE_IDENTITY()"
                 sqlCommand1.Parameters.AddWithValue("@no_documento", intNumeroDocumento)
                 sqlCommand1.Parameters.AddWithValue("@transaccion", strTransaccionNueva)
                 sqlCommand1.Parameters.AddWithValue("@banco_movimiento_id", intIdRegistro)
                 sqlCommand1.CommandType = CommandType.Text
-                sqlCommand1.ExecuteNonQuery()
 
                 Dim IdRegistro As Long = 0
                 'Obtenemos el último ID
-                Dim sqlCommand2 As New SqlCommand
-                ' The detail lines below are linked to this value, so the header insert must run
-                ' before this query.
-                sqlCommand2.CommandText = "SELECT IDENT_CURRENT('Bancos_Movimientos_Enc')"
-                sqlCommand2.Connection = sqlConnection1
-                sqlCommand2.CommandType = CommandType.Text
-                IdRegistro = sqlCommand2.ExecuteScalar
+                IdRegistro = sqlCommand1.ExecuteScalar
                 'Insertamos los detalles
                 sqlCommand1.Connection = sqlConnection1
                 ' Copies every detail line of the source movement under the new header id.
@@ -274,6 +278,7 @@ Public Class frmBancosMovimientos
                 sqlCommand1.Parameters.AddWithValue("@banco_movimiento_id", intIdRegistro)
                 sqlCommand1.CommandType = CommandType.Text
                 sqlCommand1.ExecuteNonQuery()
+                sqlTransaction1.Commit()
 
                 sqlConnection1.Close()
 
@@ -285,6 +290,7 @@ Public Class frmBancosMovimientos
 
         Catch ex As Exception
             Cursor = Cursors.Default
+            sqlConnection1.Close()
             If ex.Message.ToString.ToUpper.Contains("DUPLICATE") = True Then
                 MsgBox("Esta ingresando un registro que ya existe", MsgBoxStyle.Exclamation, "VERIFIQUE")
             ElseIf ex.Message.ToString.ToUpper.Contains("REFERENCE") = True Then
@@ -310,7 +316,7 @@ Public Class frmBancosMovimientos
 
                     Exit Sub
                 End If
-                intIdRegistro = Me.Vw_Consulta_Movimientos_BancosUltraGrid.ActiveRow.Cells("banco_movimiento_id").Value
+                intIdRegistro = Me.Vw_Consulta_Movimientos_BancosUltraGrid.Selected.Rows(0).Cells("banco_movimiento_id").Value
 
                 If sqlConnection1.State = ConnectionState.Closed Then
                     sqlConnection1.Open()
@@ -333,6 +339,7 @@ Public Class frmBancosMovimientos
 
         Catch ex As Exception
             Cursor = Cursors.Default
+            sqlConnection1.Close()
             If ex.Message.ToString.ToUpper.Contains("DUPLICATE") = True Then
                 MsgBox("Esta ingresando un registro que ya existe", MsgBoxStyle.Exclamation, "VERIFIQUE")
             ElseIf ex.Message.ToString.ToUpper.Contains("REFERENCE") = True Then
