@@ -238,10 +238,11 @@ Public Class frmBancosMovimientosAddShort
             Dim CMD2 As New SqlCommand
 
             CMD2.Connection = sqlConnection1
-            ' This deletes every row of Bancos_Movimientos_Det_Temp, not only those of tTran. Any
-            ' lines other open forms have staged there are lost as well.
-            CMD2.CommandText = "DELETE FROM Bancos_Movimientos_Det_Temp"
+            ' This deletes only the rows of Bancos_Movimientos_Det_Temp staged under tTran, so
+            ' lines other open forms have staged there are kept.
+            CMD2.CommandText = "DELETE FROM Bancos_Movimientos_Det_Temp WHERE transaccion = @transaccion"
             CMD2.CommandType = CommandType.Text
+            CMD2.Parameters.AddWithValue("@transaccion", If(tTran, ""))
 
             CMD2.ExecuteNonQuery()
 
@@ -337,6 +338,7 @@ Public Class frmBancosMovimientosAddShort
             Me.Bancos_Movimientos_Det_TempTableAdapter.FillByTransaccion(Me.GastosDS.Bancos_Movimientos_Det_Temp, tTran)
 
             If f_valida_ingreso_1() = False Then
+                sqlConnection1.Close()
                 Exit Sub
             End If
 
@@ -479,9 +481,10 @@ Public Class frmBancosMovimientosAddShort
                 Dim CMD4 As SqlCommand
 
                 CMD4 = New SqlCommand
-                ' This reads the latest identity of Bancos_Movimientos_Enc. It links the detail
-                ' lines and the printed cheque to the header inserted just above.
-                CMD4.CommandText = "SELECT IDENT_CURRENT('Bancos_Movimientos_Enc')"
+                ' This reads the id of the Bancos_Movimientos_Enc header saved under tTran. It links
+                ' the detail lines and the printed cheque to the header inserted just above.
+                CMD4.CommandText = "SELECT MAX(banco_movimiento_id) FROM Bancos_Movimientos_Enc WHERE transaccion = @transaccion"
+                CMD4.Parameters.AddWithValue("@transaccion", If(tTran, ""))
                 CMD4.Connection = sqlConnection1
                 CMD4.CommandType = CommandType.Text
                 _id = CMD4.ExecuteScalar()
