@@ -38,18 +38,20 @@ Public Class frmBusesTransporte
     End Sub
 
     ''' <summary>
-    ''' HasChanges is checked before the grid and binding source commit, so an edit still open in a
-    ''' cell does not count. With no changes nothing is committed or sent, and no message appears.
+    ''' HasChanges is checked after the grid and binding source commit, so an edit still open in a
+    ''' cell counts. With no changes nothing is sent, and no message appears.
     ''' </summary>
     Private Sub Transporte_BusesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Transporte_BusesBindingNavigatorSaveItem.Click
 
         Try
-            If Not Me.TransporteAlumnosDS.HasChanges() Then Exit Sub
-            Me.Transporte_BusesBindingSource.CancelEdit()
             Me.Transporte_BusesUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.Transporte_BusesBindingSource.CancelEdit()
 
             Me.Validate()
             Me.Transporte_BusesBindingSource.EndEdit()
+            If Not Me.TransporteAlumnosDS.HasChanges() Then Exit Sub
             Me.TableAdapterManager.UpdateAll(Me.TransporteAlumnosDS)
             MsgBox("¡Datos Guardados!", MsgBoxStyle.Information, "Mensaje Sistema")
 
@@ -90,6 +92,7 @@ Public Class frmBusesTransporte
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
 
     End Sub
@@ -113,6 +116,7 @@ Public Class frmBusesTransporte
 
     Private Sub Transporte_BusesUltraGrid_BeforeRowsDeleted(sender As Object, e As BeforeRowsDeletedEventArgs) Handles Transporte_BusesUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             ' The whole selection is confirmed at once, for example "Borrando 3 registro(s).
             ' Continuar ?". No cancels every row.
             Dim msg As Windows.Forms.DialogResult = MessageBox.Show("Borrando " + e.Rows.Length.ToString + " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -130,11 +134,12 @@ Public Class frmBusesTransporte
     End Sub
     Private Sub Transporte_BusesBindingNavigator_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles Transporte_BusesBindingNavigator.ItemClicked
         ' Commits the open row before moving back or adding a new one. If the commit throws, the
-        ' edit is discarded so the move still happens.
+        ' error is shown and the edit is discarded so the move still happens.
         If e.ClickedItem.Equals(Transporte_BusesBindingNavigator.MoveFirstItem) Or e.ClickedItem.Equals(Transporte_BusesBindingNavigator.MovePreviousItem) Or e.ClickedItem.Equals(Transporte_BusesBindingNavigator.AddNewItem) Then
             Try
                 Me.Transporte_BusesBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.Transporte_BusesBindingSource.CancelEdit()
             End Try
         End If
