@@ -31,6 +31,7 @@ Public Class frmCambiosdeGrupo
 
 
         Catch ex As Exception
+            btnAgregar.Enabled = False
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -42,6 +43,7 @@ Public Class frmCambiosdeGrupo
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 
@@ -51,11 +53,13 @@ Public Class frmCambiosdeGrupo
             Dim _newshort As New frmCambiosdeGrupoAddShort
             _newshort.lblAccion.Text = "AGREGAR"
             _newshort.ShowDialog()
+            _newshort.Dispose()
             ' Reloads after the dialog closes, whatever its result. ClearBeforeFill is True, so
             ' rows are replaced, not appended.
             Me.Vw_Consulta_Cambios_GrupoTableAdapter.Fill(Me.ConsultasDS.Vw_Consulta_Cambios_Grupo)
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -72,6 +76,7 @@ Public Class frmCambiosdeGrupo
             ' The change's ID reaches the edit dialog as lblId's text.
             _newshort.lblId.Text = e.Row.Cells("cambio_id").Value
             _newshort.ShowDialog()
+            _newshort.Dispose()
             Me.Vw_Consulta_Cambios_GrupoTableAdapter.Fill(Me.ConsultasDS.Vw_Consulta_Cambios_Grupo)
             Me.Cursor = Cursors.Default
         Catch ex As Exception
