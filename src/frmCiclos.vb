@@ -20,8 +20,16 @@ Public Class frmCiclos
                 End If
                 If TypeOf chilControl Is System.Windows.Forms.BindingNavigator Then
                     chilControlB = chilControl
-                    If Not g_Deja_Eliminar Then chilControlB.DeleteItem.Enabled = False
-                    If Not g_Deja_Agregar Then chilControlB.AddNewItem.Enabled = False
+                    ' The items are also taken from the navigator, which would otherwise enable
+                    ' them again whenever the position or the list changes.
+                    If Not g_Deja_Eliminar Then
+                        chilControlB.DeleteItem.Enabled = False
+                        chilControlB.DeleteItem = Nothing
+                    End If
+                    If Not g_Deja_Agregar Then
+                        chilControlB.AddNewItem.Enabled = False
+                        chilControlB.AddNewItem = Nothing
+                    End If
                 End If
             Next
         Catch ex As Exception
@@ -31,11 +39,13 @@ Public Class frmCiclos
 
     Private Sub CiclosBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CiclosBindingNavigatorSaveItem.Click
         Try
-            If ConfiguracionGeneralDS.HasChanges = False Then Exit Sub
-            CiclosBindingSource.CancelEdit()
             CiclosUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            CiclosBindingSource.CancelEdit()
             Validate()
             CiclosBindingSource.EndEdit()
+            If ConfiguracionGeneralDS.HasChanges = False Then Exit Sub
             TableAdapterManager.UpdateAll(ConfiguracionGeneralDS)
             MsgBox("¡Datos Guardados!", MsgBoxStyle.Information, "Mensaje Sistema")
         Catch ex As Exception
@@ -99,6 +109,7 @@ Public Class frmCiclos
 
     Private Sub CiclosUltraGrid_BeforeRowsDeleted(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles CiclosUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             Dim r As System.Windows.Forms.DialogResult
             ' Answering No cancels the whole delete.
             r = MessageBox.Show("Borrando " & e.Rows.Length.ToString & " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -116,11 +127,12 @@ Public Class frmCiclos
 
     Private Sub CiclosBindingNavigator_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles CiclosBindingNavigator.ItemClicked
         ' Commits the current row before moving back or adding a new one. If the commit throws,
-        ' for example on a constraint, the row's pending edit is discarded instead.
+        ' for example on a constraint, the error is shown and the row's pending edit is discarded.
         If e.ClickedItem.Equals(CiclosBindingNavigator.MoveFirstItem) = True Or e.ClickedItem.Equals(CiclosBindingNavigator.MovePreviousItem) = True Or e.ClickedItem.Equals(CiclosBindingNavigator.AddNewItem) = True Then
             Try
                 CiclosBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 CiclosBindingSource.CancelEdit()
             End Try
         End If
