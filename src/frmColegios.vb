@@ -106,10 +106,11 @@ Public Class frmColegios
             e.ClickedItem.Equals(ColegiosBindingNavigator.AddNewItem) Then
 
             Try
-                ' If the pending row edit cannot be committed, it is discarded rather than
-                ' blocking navigation.
+                ' If the pending row edit cannot be committed, the error is shown and the edit is
+                ' discarded rather than blocking navigation.
                 Me.ColegiosBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.ColegiosBindingSource.CancelEdit()
             End Try
         End If
@@ -134,6 +135,7 @@ Public Class frmColegios
     Private Sub ColegiosUltraGrid_BeforeRowsDeleted(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles ColegiosUltraGrid.BeforeRowsDeleted
         Dim resp As DialogResult
         Try
+            e.DisplayPromptMsg = False
             ' Shows the number of rows in the prompt, for example "Borrando 3 registro(s)".
             resp = MessageBox.Show("Borrando " & e.Rows.Length.ToString & " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If (System.Windows.Forms.DialogResult.No = resp) Then
@@ -191,8 +193,7 @@ Public Class frmColegios
                 ' Only a numeric key reaches the DELETE, and a row without a numeric id is
                 ' rejected here.
                 If IsNumeric(id) Then
-                    ' Checking the state lets a later delete reuse the connection if an earlier
-                    ' one threw before Close.
+                    ' Checking the state avoids opening a connection that is already open.
                     If sqlConnection1.State = ConnectionState.Closed Then
                         sqlConnection1.Open()
                     End If
@@ -211,6 +212,7 @@ Public Class frmColegios
                 End If
             End If
         Catch ex As Exception
+            sqlConnection1.Close()
             ' Every failure, not only a reference violation, is reported with this message.
             MsgBox("Existe un problema para eliminar ese registro es probable que algúna restricción por referencia", MsgBoxStyle.Critical, "Error al Eliminar, consulte soporte técnico")
         End Try
