@@ -38,9 +38,9 @@ Public Class frmColegiosPeriodos
                     Exit Sub
                 End If
 
-                ' The id comes from the active row, while the guard above only checks that some
-                ' row is selected.
-                periodo_id = Soporte_Periodos_AcademicosUltraGrid.ActiveRow.Cells("periodo_id").Value
+                ' The id comes from the first selected row, the same selection the guard above
+                ' checks for.
+                periodo_id = Soporte_Periodos_AcademicosUltraGrid.Selected.Rows(0).Cells("periodo_id").Value
                 If sqlConnection1.State = ConnectionState.Closed Then
                     sqlConnection1.Open()
                 End If
@@ -52,8 +52,8 @@ Public Class frmColegiosPeriodos
                 cmd.Parameters.AddWithValue("@periodo_id", periodo_id)
                 cmd.CommandType = CommandType.Text
                 cmd.ExecuteNonQuery()
-                ' This closes the shared connection. If ExecuteNonQuery throws, the connection
-                ' stays open and the next click reuses it through the state check.
+                ' This closes the shared connection. If ExecuteNonQuery throws, the Catch below
+                ' closes it instead.
                 cmd.Connection.Close()
                 MsgBox("Se ha activado el período", vbInformation, "Verifique")
                 ' The UPDATE bypasses the dataset, so this refill (ClearBeforeFill replaces every
@@ -64,6 +64,7 @@ Public Class frmColegiosPeriodos
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            sqlConnection1.Close()
             ' Errors are sorted by a case-insensitive text match on the message. Anything else is
             ' shown as is.
             If ex.Message.ToString.ToUpper.Contains("DUPLICATE") = True Then
@@ -92,7 +93,7 @@ Public Class frmColegiosPeriodos
                     Exit Sub
                 End If
 
-                periodo_id = Soporte_Periodos_AcademicosUltraGrid.ActiveRow.Cells("periodo_id").Value
+                periodo_id = Soporte_Periodos_AcademicosUltraGrid.Selected.Rows(0).Cells("periodo_id").Value
                 If sqlConnection1.State = ConnectionState.Closed Then
                     sqlConnection1.Open()
                 End If
@@ -110,6 +111,7 @@ Public Class frmColegiosPeriodos
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            sqlConnection1.Close()
             If ex.Message.ToString.ToUpper.Contains("DUPLICATE") = True Then
                 MsgBox("Esta ingresando un registro que ya existe", MsgBoxStyle.Exclamation, "VERIFIQUE")
             ElseIf ex.Message.ToString.ToUpper.Contains("REFERENCE") = True Then
