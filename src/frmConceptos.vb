@@ -28,13 +28,15 @@ Public Class frmConceptos
     End Sub
     Private Sub ConceptosBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConceptosBindingNavigatorSaveItem.Click
         Try
-            If Not Me.ConfiguracionGeneralDS.HasChanges Then Exit Sub
-            Me.ConceptosBindingSource.CancelEdit()
             ' The grid's UpdateMode is OnUpdate, so cell edits reach the DataSet only through this
             ' UpdateData call.
             ConceptosUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.ConceptosBindingSource.CancelEdit()
             Me.Validate()
             Me.ConceptosBindingSource.EndEdit()
+            If Not Me.ConfiguracionGeneralDS.HasChanges Then Exit Sub
             ' Only ConceptosTableAdapter is set on the manager, so only Conceptos changes are
             ' written; the lookup tables are never saved from here.
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
@@ -72,20 +74,22 @@ Public Class frmConceptos
             Me.Tipo_DocumentosTableAdapter.Fill(Me.ConfiguracionGeneralDS.Tipo_Documentos)
             Me.EmpresasTableAdapter.Fill(Me.ConfiguracionGeneralDS.Empresas)
             Me.ConceptosTableAdapter.Fill(Me.ConfiguracionGeneralDS.Conceptos)
-            ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ValidaSeguridad()
         End Try
     End Sub
     Private Sub ConceptosBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ConceptosBindingNavigator.ItemClicked
         ' Only first, previous and add-new commit the current row first. If that commit throws,
-        ' the row's pending edit is discarded.
+        ' the error is shown and the row's pending edit is discarded.
         If e.ClickedItem.Equals(Me.ConceptosBindingNavigator.MoveFirstItem) Or _
             e.ClickedItem.Equals(Me.ConceptosBindingNavigator.MovePreviousItem) Or _
             e.ClickedItem.Equals(Me.ConceptosBindingNavigator.AddNewItem) Then
             Try
                 Me.ConceptosBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.ConceptosBindingSource.CancelEdit()
             End Try
         End If
@@ -107,6 +111,7 @@ Public Class frmConceptos
 
     Private Sub ConceptosUltraGrid_BeforeRowsDeleted(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles ConceptosUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             Dim result As DialogResult = MessageBox.Show("Borrando " & e.Rows.Length.ToString & " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If result = _
     DialogResult.No Then
