@@ -82,12 +82,15 @@ Public Class frmConsultaAlumnos
                 e.Handled = True
             Case Keys.Enter
 
-                Me.Tag = Me.Vw_Consulta_AlumnosUltraGrid.ActiveRow.Cells("alumno_id").Value
-                ' Still comes before Close, so Deactivate keeps the Tag set above.
-                tSeleccionoAlgo = True
-                Me.Close()
+                Dim xFila As UltraGridRow = Me.Vw_Consulta_AlumnosUltraGrid.ActiveRow
+                If xFila IsNot Nothing AndAlso Not xFila.IsFilterRow Then
+                    Me.Tag = xFila.Cells("alumno_id").Value
+                    ' Still comes before Close, so Deactivate keeps the Tag set above.
+                    tSeleccionoAlgo = True
+                    Me.Close()
 
-                e.Handled = True
+                    e.Handled = True
+                End If
 
             Case Keys.Escape
 

@@ -1461,9 +1461,22 @@ Namespace Infragistics.Win.UltraWinGrid
             GridRow = row
         End Sub
 
-        Friend Overridable ReadOnly Property IsFilterRow As Boolean
+        Public Overridable ReadOnly Property IsFilterRow As Boolean
             Get
                 Return False
+            End Get
+        End Property
+
+        Public ReadOnly Property IsDataRow As Boolean
+            Get
+                Return Not IsFilterRow
+            End Get
+        End Property
+
+        ''' <summary>The object of the data source the row shows (a DataRowView).</summary>
+        Public ReadOnly Property ListObject As Object
+            Get
+                Return If(GridRow IsNot Nothing, GridRow.DataBoundItem, Nothing)
             End Get
         End Property
 
@@ -1494,7 +1507,7 @@ Namespace Infragistics.Win.UltraWinGrid
             MyBase.New(grid, Nothing)
         End Sub
 
-        Friend Overrides ReadOnly Property IsFilterRow As Boolean
+        Public Overrides ReadOnly Property IsFilterRow As Boolean
             Get
                 Return True
             End Get
