@@ -86,7 +86,7 @@ Partial Class frmConsultaAlumnosDistinct
         'AlumnosBindingNavigator
         '
         Me.AlumnosBindingNavigator.AddNewItem = Nothing
-        Me.AlumnosBindingNavigator.BindingSource = Me.AlumnosBindingSource
+        Me.AlumnosBindingNavigator.BindingSource = Me.VwConsultaAlumnosDistinctBindingSource
         Me.AlumnosBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.AlumnosBindingNavigator.DeleteItem = Nothing
         Me.AlumnosBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2})
