@@ -38,6 +38,7 @@ Public Class frmConsultaAlumnosDistinct
                 Me.AlumnosUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.PrevCellByTab, False, False)
                 e.Handled = True
             Case Keys.Enter
+                If Me.AlumnosUltraGrid.ActiveRow IsNot Nothing AndAlso Not Me.AlumnosUltraGrid.ActiveRow.IsFilterRow Then
                 ' The "alumno_id" key must match the hidden column defined in the designer.
                 Me.Tag = Me.AlumnosUltraGrid.ActiveRow.Cells("alumno_id").Value
                 ' Set before Close because closing raises Deactivate, which would otherwise clear
@@ -45,6 +46,7 @@ Public Class frmConsultaAlumnosDistinct
                 tSeleccionoAlgo = True
                 Me.Close()
                 e.Handled = True
+                End If
             Case Keys.Escape
                 If tSeleccionoAlgo = False Then
                     Me.Tag = Nothing
