@@ -81,10 +81,12 @@ Public Class frmConsultaCiclos
 
                 ' Tag and the flag must both be set before Close, because closing raises
                 ' Deactivate, which clears Tag while the flag is still False.
-                Me.Tag = CiclosUltraGrid.ActiveRow.Cells("ciclo_id").Value
-                tSeleccionoAlgo = True
-                Me.Close()
-                e.Handled = True
+                If CiclosUltraGrid.ActiveRow IsNot Nothing AndAlso CiclosUltraGrid.ActiveRow.IsDataRow Then
+                    Me.Tag = CiclosUltraGrid.ActiveRow.Cells("ciclo_id").Value
+                    tSeleccionoAlgo = True
+                    Me.Close()
+                    e.Handled = True
+                End If
 
             ' Esc
             Case 27
