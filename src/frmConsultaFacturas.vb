@@ -58,8 +58,8 @@ Public Class frmConsultaFacturas
             g_Monto_Documento = e.Row.Cells("total").Value
             g_Empresa_Id = e.Row.Cells("empresa_id").Value
 
-            Me.Close()
             tSeleccionoAlgo = True
+            Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -98,6 +98,9 @@ Public Class frmConsultaFacturas
                 e.Handled = True
 
             Case Keys.Enter
+                If Vw_Consulta_Facturas_RecibosUltraGrid.ActiveRow Is Nothing OrElse Vw_Consulta_Facturas_RecibosUltraGrid.ActiveRow.IsFilterRow Then
+                    Exit Select
+                End If
                 g_Serie_Documento = Vw_Consulta_Facturas_RecibosUltraGrid.ActiveRow.Cells("serie").Value
                 g_Numero_Documento = Vw_Consulta_Facturas_RecibosUltraGrid.ActiveRow.Cells("no_documento").Value
                 g_Monto_Documento = Vw_Consulta_Facturas_RecibosUltraGrid.ActiveRow.Cells("total").Value
