@@ -92,11 +92,14 @@ Public Class frmConsultaFamilias
                 Me.Vw_Consulta_FamiliasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.PrevCell, False, False)
                 e.Handled = True
             Case 13 : 'enter selecciona
-                Me.Tag = Me.Vw_Consulta_FamiliasUltraGrid.ActiveRow.Cells("familia_id").Value
-                ' Must be True before Close, as in the double-click handler.
-                tSeleccionoAlgo = True
-                Me.Close()
-                e.Handled = True
+                Dim xFila As Infragistics.Win.UltraWinGrid.UltraGridRow = Me.Vw_Consulta_FamiliasUltraGrid.ActiveRow
+                If xFila IsNot Nothing AndAlso Not xFila.IsFilterRow Then
+                    Me.Tag = xFila.Cells("familia_id").Value
+                    ' Must be True before Close, as in the double-click handler.
+                    tSeleccionoAlgo = True
+                    Me.Close()
+                    e.Handled = True
+                End If
             Case 27 : 'escape
                 If Not tSeleccionoAlgo Then
                     Me.Tag = Nothing
