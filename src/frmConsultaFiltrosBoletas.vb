@@ -333,6 +333,8 @@ Public Class frmConsultaFiltrosBoletas
             sqlConnection1.Close()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            ' Closing the connection also closes any data reader still open on it.
+            sqlConnection1.Close()
             Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
         End Try
