@@ -12,6 +12,7 @@ Public Class frmConsultaFiltrosFacturasRecibos
     ''' </summary>
     Dim sqlConnection1 As New SqlConnection(My.Settings.garsazaCS)
     Dim tSeleccionoAlgo As Boolean = False
+    Dim tLimpiandoFiltros As Boolean = False
 
     Private Sub btnSalir_Click(sender As Object, e As EventArgs) Handles btnSalir.Click
         Try
@@ -67,7 +68,13 @@ Public Class frmConsultaFiltrosFacturasRecibos
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
+    End Sub
+
+    Private Sub frmConsultaFiltrosFacturasRecibos_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        sqlConnection1.Dispose()
     End Sub
 
     Private Sub btnBuscarAlumno_Click(sender As Object, e As EventArgs) Handles btnBuscarAlumno.Click
@@ -107,6 +114,8 @@ Public Class frmConsultaFiltrosFacturasRecibos
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
 
     End Sub
@@ -159,6 +168,8 @@ Public Class frmConsultaFiltrosFacturasRecibos
     ''' Choosing a document type clears the family, student, number and date filters.
     ''' </summary>
     Private Sub ListaDocumentos_ValueChanged(sender As Object, e As EventArgs) Handles ListaDocumentos.ValueChanged
+        If tLimpiandoFiltros Then Exit Sub
+        tLimpiandoFiltros = True
         txtAlumno.Text = Nothing
         txtAlumno.Tag = Nothing
         txtCodFamilia.Text = Nothing
@@ -167,9 +178,12 @@ Public Class frmConsultaFiltrosFacturasRecibos
         txtNoRecibo.Value = Nothing
         txtFechaInicio.Value = Nothing
         txtFechaFin.Value = Nothing
+        tLimpiandoFiltros = False
     End Sub
 
     Private Sub txtNoFactura_ValueChanged(sender As Object, e As EventArgs) Handles txtNoFactura.ValueChanged
+        If tLimpiandoFiltros Then Exit Sub
+        tLimpiandoFiltros = True
         txtAlumno.Text = Nothing
         txtAlumno.Tag = Nothing
         txtCodFamilia.Text = Nothing
@@ -178,9 +192,12 @@ Public Class frmConsultaFiltrosFacturasRecibos
         txtNoRecibo.Value = Nothing
         txtFechaInicio.Value = Nothing
         txtFechaFin.Value = Nothing
+        tLimpiandoFiltros = False
     End Sub
 
     Private Sub txtNoRecibo_ValueChanged(sender As Object, e As EventArgs) Handles txtNoRecibo.ValueChanged
+        If tLimpiandoFiltros Then Exit Sub
+        tLimpiandoFiltros = True
         txtAlumno.Text = Nothing
         txtAlumno.Tag = Nothing
         txtCodFamilia.Text = Nothing
@@ -189,6 +206,7 @@ Public Class frmConsultaFiltrosFacturasRecibos
         txtNoFactura.Value = Nothing
         txtFechaInicio.Value = Nothing
         txtFechaFin.Value = Nothing
+        tLimpiandoFiltros = False
     End Sub
 
     ''' <summary>
