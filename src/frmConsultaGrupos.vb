@@ -95,6 +95,7 @@ Public Class frmConsultaGrupos
         e.Handled = True
 
       Case Keys.Enter
+        If Me.Vw_Consulta_GruposUltraGrid.ActiveRow Is Nothing OrElse Me.Vw_Consulta_GruposUltraGrid.ActiveRow.IsFilterRow Then Exit Sub
         Me.Tag = Me.Vw_Consulta_GruposUltraGrid.ActiveRow.Cells("grupo_id").Value
         ' The flag must be set before Close, since closing deactivates the form and would
         ' otherwise clear Tag.
