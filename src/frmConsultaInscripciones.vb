@@ -5,7 +5,7 @@ Public Class frmConsultaInscripciones
 
     ''' <summary>
     ''' One connection serves the whole form. Only the receivables button opens it, and it is closed
-    ''' after a successful run.
+    ''' after each run.
     ''' </summary>
     Dim sqlConnection1 As New SqlConnection(My.Settings.garsazaCS)
     Private Sub frmConsultaInscripciones_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -80,9 +80,12 @@ Public Class frmConsultaInscripciones
                 Me.Vw_Consulta_InscripcionesUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.PrevCellByTab, False, False)
                 e.Handled = True
             Case Keys.Enter
-                Me.Tag = Me.Vw_Consulta_InscripcionesUltraGrid.ActiveRow.Cells("inscripcion_id").Value
-                Me.Close()
-                e.Handled = True
+                Dim filaActiva As UltraWinGrid.UltraGridRow = Me.Vw_Consulta_InscripcionesUltraGrid.ActiveRow
+                If filaActiva IsNot Nothing AndAlso filaActiva.IsDataRow Then
+                    Me.Tag = filaActiva.Cells("inscripcion_id").Value
+                    Me.Close()
+                    e.Handled = True
+                End If
             Case Keys.Escape
                 Me.Close()
 
@@ -110,8 +113,7 @@ Public Class frmConsultaInscripciones
                     Exit Sub
                 End If
 
-                ' Only a closed connection is opened. One left open when an earlier run failed is
-                ' reused.
+                ' Only a closed connection is opened. It is closed again when a run fails.
                 If Me.sqlConnection1.State = ConnectionState.Closed Then
                     sqlConnection1.Open()
                 End If
@@ -139,6 +141,9 @@ Public Class frmConsultaInscripciones
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            If Me.sqlConnection1.State <> ConnectionState.Closed Then
+                sqlConnection1.Close()
+            End If
             ' Errors are sorted by message text: "DUPLICATE" for an existing key, "REFERENCE" for
             ' a reference constraint.
             If ex.Message.ToString.ToUpper.Contains("DUPLICATE") Then
