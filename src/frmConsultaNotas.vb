@@ -59,8 +59,11 @@ Public Class frmConsultaNotas
                 cmd.Parameters("@p_periodo").Value = Me.ListaPeriodos.Value
 
                 cmd.Connection.Open()
-                cmd.ExecuteReader()
-                cmd.Connection.Close()
+                Try
+                    cmd.ExecuteReader()
+                Finally
+                    cmd.Connection.Close()
+                End Try
 
                 da = New SqlDataAdapter(cmd)
 
@@ -90,8 +93,11 @@ Public Class frmConsultaNotas
                 cmd.Parameters("@p_periodo").Value = Me.ListaPeriodos.Value
 
                 cmd.Connection.Open()
-                cmd.ExecuteReader()
-                cmd.Connection.Close()
+                Try
+                    cmd.ExecuteReader()
+                Finally
+                    cmd.Connection.Close()
+                End Try
 
                 da = New SqlDataAdapter(cmd)
 
