@@ -135,6 +135,8 @@ Public Class frmConsultaRangoFechas
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
@@ -160,6 +162,8 @@ Public Class frmConsultaRangoFechas
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
