@@ -71,10 +71,13 @@ Public Class frmConsultaUsuarios
             Case Keys.Enter
                 ' Returns the active row's id, like a double click, with the flag set before Close
                 ' for the same reason.
-                Me.Tag = Vw_Consulta_UsuariosUltraGrid.ActiveRow.Cells("maestro_id").Value
-                tSeleccionoAlgo = True
-                Me.Close()
-                e.Handled = True
+                Dim _Fila As Infragistics.Win.UltraWinGrid.UltraGridRow = Vw_Consulta_UsuariosUltraGrid.ActiveRow
+                If _Fila IsNot Nothing AndAlso Not _Fila.IsFilterRow Then
+                    Me.Tag = _Fila.Cells("maestro_id").Value
+                    tSeleccionoAlgo = True
+                    Me.Close()
+                    e.Handled = True
+                End If
             Case Keys.Escape
                 If tSeleccionoAlgo = False Then Me.Tag = Nothing
                 Me.Close()
