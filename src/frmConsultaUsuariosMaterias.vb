@@ -88,10 +88,13 @@ Public Class frmConsultaUsuariosMaterias
                 e.Handled = True
                 Exit Select
             Case Keys.Enter
-                Me.Tag = Vw_Consulta_Grupos_Materias_MaestrosUltraGrid.ActiveRow.Cells("maestro_asignacion_id").Value
-                tSeleccionoAlgo = True
-                Me.Close()
-                e.Handled = True
+                Dim filaActiva As Infragistics.Win.UltraWinGrid.UltraGridRow = Vw_Consulta_Grupos_Materias_MaestrosUltraGrid.ActiveRow
+                If filaActiva IsNot Nothing AndAlso Not filaActiva.IsFilterRow Then
+                    Me.Tag = filaActiva.Cells("maestro_asignacion_id").Value
+                    tSeleccionoAlgo = True
+                    Me.Close()
+                    e.Handled = True
+                End If
                 Exit Select
             Case Keys.Escape
                 If tSeleccionoAlgo = False Then
