@@ -82,18 +82,23 @@ Public Class frmCoordinadoresMaestros
 
                 ' 6 is the value of MsgBoxResult.Yes; any other answer leaves the record in place.
                 If x = 6 Then
-                    ' Only the active row is deleted, even when several rows are selected.
-                    asignacion_maestro_id = Vw_Consulta_Maestros_CoordinadoresUltraGrid.ActiveRow.Cells("coordinacion_asignacion_id").Value
+                    ' Only the first selected row is deleted, even when several rows are selected.
+                    asignacion_maestro_id = Vw_Consulta_Maestros_CoordinadoresUltraGrid.Selected.Rows(0).Cells("coordinacion_asignacion_id").Value
                     If IsNumeric(asignacion_maestro_id) Then
                         If sqlConnection1.State = ConnectionState.Closed Then : sqlConnection1.Open() : End If
-                        Dim comando As New SqlClient.SqlCommand
+                        Using comando As New SqlClient.SqlCommand
 
-                        comando.Connection = sqlConnection1
-                        comando.CommandText = "DELETE FROM Maestros_Coordinadores WHERE coordinacion_asignacion_id = @coordinacion_asignacion_id"
-                        comando.Parameters.AddWithValue("@coordinacion_asignacion_id", asignacion_maestro_id)
-                        comando.CommandType = CommandType.Text
-                        comando.ExecuteNonQuery()
-                        Me.Vw_Consulta_Maestros_CoordinadoresTableAdapter.FillByCoordinador(Me.SeguridadDS.Vw_Consulta_Maestros_Coordinadores, CInt(Me.Tag))
+                            comando.Connection = sqlConnection1
+                            comando.CommandText = "DELETE FROM Maestros_Coordinadores WHERE coordinacion_asignacion_id = @coordinacion_asignacion_id"
+                            comando.Parameters.AddWithValue("@coordinacion_asignacion_id", asignacion_maestro_id)
+                            comando.CommandType = CommandType.Text
+                            Try
+                                comando.ExecuteNonQuery()
+                            Finally
+                                sqlConnection1.Close()
+                            End Try
+                        End Using
+                        Me.Vw_Consulta_Maestros_CoordinadoresTableAdapter.FillByCoordinador(Me.SeguridadDS.Vw_Consulta_Maestros_Coordinadores, IIf(IsNothing(Me.Tag), appUserCod, CInt(Me.Tag)))
                     Else
                         MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information)
                     End If
@@ -114,14 +119,13 @@ Public Class frmCoordinadoresMaestros
         Try
             Dim m_frmCoordinadoresMaestrosAdd As New frmCoordinadoresMaestrosAdd
             m_frmCoordinadoresMaestrosAdd.lblAccion.Text = "AGREGAR"
-            ' CShort throws OverflowException for ids above 32767, for example 40000; the Catch
-            ' shows the message and the dialog never opens.
-            m_frmCoordinadoresMaestrosAdd.Tag = CShort(Me.Tag)
+            ' With no Tag the dialog receives appUserCod; otherwise the id is passed as an Integer.
+            m_frmCoordinadoresMaestrosAdd.Tag = CInt(IIf(IsNothing(Me.Tag), appUserCod, CInt(Me.Tag)))
             m_frmCoordinadoresMaestrosAdd.ShowDialog()
 
             ' ShowDialog blocks, so this refill runs after the dialog closes, whether or not
             ' anything was added.
-            Me.Vw_Consulta_Maestros_CoordinadoresTableAdapter.FillByCoordinador(Me.SeguridadDS.Vw_Consulta_Maestros_Coordinadores, CInt(Me.Tag))
+            Me.Vw_Consulta_Maestros_CoordinadoresTableAdapter.FillByCoordinador(Me.SeguridadDS.Vw_Consulta_Maestros_Coordinadores, IIf(IsNothing(Me.Tag), appUserCod, CInt(Me.Tag)))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
