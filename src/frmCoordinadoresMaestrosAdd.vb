@@ -73,9 +73,9 @@ Public Class frmCoordinadoresMaestrosAdd
                         command.CommandType = CommandType.StoredProcedure
                         command.Parameters.Add("@coordinador_id", SqlDbType.Int)
                         command.Parameters.Add("@maestro_id", SqlDbType.Int)
-                        ' Tag must convert to Short (-32768 to 32767), or the save fails before
+                        ' Tag must convert to Integer, or the save fails before
                         ' any insert.
-                        command.Parameters.Item("@coordinador_id").Value = CShort(Me.Tag)
+                        command.Parameters.Item("@coordinador_id").Value = CInt(Me.Tag)
                         command.Parameters.Item("@maestro_id").Value = row.Cells("maestro_id").Value
                         command.ExecuteNonQuery()
                     Next
@@ -91,6 +91,8 @@ Public Class frmCoordinadoresMaestrosAdd
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
