@@ -87,6 +87,7 @@ Public Class frmCuentaPorCobrar
             End While
             sqlConnection1.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         Return iGrupoId
     End Function
@@ -102,7 +103,6 @@ Public Class frmCuentaPorCobrar
                 iGrupoId = DevuelvePrimerGrupoCicloActivo()
                 Vw_Consulta_Cuenta_Por_CobrarTableAdapter.FillByGrupo(Me.ConsultasDS.Vw_Consulta_Cuenta_Por_Cobrar, iGrupoId)
             End If
-            ValidaSeguridad()
             Dim m_column As Infragistics.Win.UltraWinGrid.UltraGridColumn
             Dim m_Summary As Infragistics.Win.UltraWinGrid.SummarySettings
             m_column = Vw_Consulta_Cuenta_Por_CobrarUltraGrid.DisplayLayout.Bands(0).Columns("Monto")
@@ -113,6 +113,8 @@ Public Class frmCuentaPorCobrar
             m_Summary.Appearance.TextHAlign = Infragistics.Win.HAlign.Right
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ValidaSeguridad()
         End Try
     End Sub
     Private Sub Vw_Consulta_Cuenta_Por_CobrarUltraGrid_DoubleClickRow(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.DoubleClickRowEventArgs) Handles Vw_Consulta_Cuenta_Por_CobrarUltraGrid.DoubleClickRow
@@ -126,9 +128,13 @@ Public Class frmCuentaPorCobrar
             myForm.ShowDialog()
             Dim iGrupoId As Integer = 0
             iGrupoId = DevuelvePrimerGrupoCicloActivo()
-            ' This refresh always goes through Actualizar and the global filters, even when lblId
-            ' pins an inscription.
-            Actualizar()
+            ' When lblId pins an inscription the grid reloads that inscription; otherwise the
+            ' refresh goes through Actualizar and the global filters.
+            If Len(Me.lblId.Text) <> 0 Then
+                Vw_Consulta_Cuenta_Por_CobrarTableAdapter.FillByInscripcion(Me.ConsultasDS.Vw_Consulta_Cuenta_Por_Cobrar, Val(Me.lblId.Text))
+            Else
+                Actualizar()
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -145,6 +151,7 @@ Public Class frmCuentaPorCobrar
             ' number.
             myForm.Tag = Val(Me.lblId.Text)
             myForm.ShowDialog()
+            myForm.Dispose()
             If Len(Me.lblId.Text) <> 0 Then
                 Vw_Consulta_Cuenta_Por_CobrarTableAdapter.FillByInscripcion(Me.ConsultasDS.Vw_Consulta_Cuenta_Por_Cobrar, Val(Me.lblId.Text))
             Else
@@ -153,6 +160,7 @@ Public Class frmCuentaPorCobrar
                 Actualizar()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub btnEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEliminar.Click
