@@ -80,6 +80,7 @@ Public Class frmCuentaPorCobrarAddShort
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         End Try
     End Function
 
@@ -335,7 +336,7 @@ Public Class frmCuentaPorCobrarAddShort
             txtGrupoId.Text = Nothing
             txtCodFamilia.Text = Nothing
             txtCodFamilia.Tag = Nothing
-            Dim frmConsultaInscripciones As New frmConsultaInscripciones
+            Using frmConsultaInscripciones As New frmConsultaInscripciones
             frmConsultaInscripciones.ShowDialog()
 
             If IsNothing(frmConsultaInscripciones.Tag) Then
@@ -344,6 +345,7 @@ Public Class frmCuentaPorCobrarAddShort
             Else
                 Me.ListaAlumnos.Value = frmConsultaInscripciones.Tag
             End If
+            End Using
 
             sqlConnection1.Close()
         Catch ex As Exception
@@ -359,7 +361,7 @@ Public Class frmCuentaPorCobrarAddShort
             txtGrupoId.Text = Nothing
             ListaAlumnos.Value = Nothing
 
-            Dim frmConsultaFamilias As New frmConsultaFamilias
+            Using frmConsultaFamilias As New frmConsultaFamilias
             frmConsultaFamilias.ShowDialog()
 
             If IsNothing(frmConsultaFamilias.Tag) Then
@@ -367,6 +369,7 @@ Public Class frmCuentaPorCobrarAddShort
             End If
 
             Me.txtCodFamilia.Tag = frmConsultaFamilias.Tag
+            End Using
 
             If sqlConnection1.State = ConnectionState.Closed Then
                 sqlConnection1.Open()
@@ -396,7 +399,7 @@ Public Class frmCuentaPorCobrarAddShort
             txtCodFamilia.Text = Nothing
             ListaAlumnos.Value = Nothing
 
-            Dim infrmConsultaGrupo As New frmConsultaGrupos
+            Using infrmConsultaGrupo As New frmConsultaGrupos
             infrmConsultaGrupo.ShowDialog()
 
             If IsNothing(infrmConsultaGrupo.Tag) Then
@@ -419,6 +422,7 @@ Public Class frmCuentaPorCobrarAddShort
             ' Tag is set only after the description query succeeds, so a failed lookup keeps no
             ' group id.
             Me.txtGrupoId.Tag = infrmConsultaGrupo.Tag
+            End Using
 
             sqlConnection1.Close()
 
