@@ -41,6 +41,8 @@ Public Class frmCuentaPorCobrarCancelaCargo
             End If
 
             If e.KeyCode = Keys.Escape Then
+                g_fecha_pago_cargo = Nothing
+                g_documento_pago_cargo = Nothing
                 Me.Close()
             End If
 
