@@ -99,6 +99,7 @@ Public Class frmCuentaPorCobrarMoras
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            sqlConnection1.Close()
         End Try
     End Sub
 
