@@ -42,14 +42,16 @@ Public Class frmCuentasBancarias
     Private Sub Bancos_CuentasBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Bancos_CuentasBindingNavigatorSaveItem.Click
         
     	Try
+            Me.Bancos_CuentasUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.Bancos_CuentasBindingSource.CancelEdit()
+            Me.Validate()
+            Me.Bancos_CuentasBindingSource.EndEdit()
             ' When nothing has changed, no update runs and no message is shown.
             If Not Me.GastosDS.HasChanges() Then
                 Exit Sub
             End If
-            Me.Bancos_CuentasBindingSource.CancelEdit()
-            Me.Bancos_CuentasUltraGrid.UpdateData()
-            Me.Validate()
-            Me.Bancos_CuentasBindingSource.EndEdit()
             ' Only Bancos_CuentasTableAdapter is set on the manager, so only account rows are
             ' written. Banks and ledger accounts are loaded just as lookup lists and are never
             ' saved from here.
@@ -90,10 +92,11 @@ Public Class frmCuentasBancarias
             Call Me.Bancos_CuentasTableAdapter.Fill(Me.GastosDS.Bancos_Cuentas)
             Call Me.Cuentas_ContablesTableAdapter.FillByDetalle(Me.GastosDS.Cuentas_Contables)
             Call Me.BancosTableAdapter.Fill(Me.GastosDS.Bancos)
-            ' Permissions are applied after the lookup tables are filled.
-            Call Me.ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ' Permissions are applied after the lookup tables are filled, or after a fill fails.
+            Call Me.ValidaSeguridad()
         End Try
     End Sub
 
@@ -143,7 +146,7 @@ Public Class frmCuentasBancarias
 
 	Private Sub Bancos_CuentasBindingNavigator_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles Bancos_CuentasBindingNavigator.ItemClicked
 		' The pending row is committed before moving back or adding a row. If the commit throws,
-		' that row's edits are discarded rather than shown as an error.
+		' the error is shown and that row's edits are discarded.
 		If e.ClickedItem.Equals(Bancos_CuentasBindingNavigator.MoveFirstItem) Or _
 			e.ClickedItem.Equals(Bancos_CuentasBindingNavigator.MovePreviousItem) Or _
 			e.ClickedItem.Equals(Bancos_CuentasBindingNavigator.AddNewItem) Then
@@ -151,6 +154,7 @@ Public Class frmCuentasBancarias
 				Bancos_CuentasBindingSource.EndEdit()
 			Catch ex As Exception
 				' respond to exception
+				MsgBox(ex.Message)
 				Bancos_CuentasBindingSource.CancelEdit()
 
 			End Try
