@@ -50,19 +50,21 @@ Public Class frmCuentasContables
     Private Sub Cuentas_ContablesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cuentas_ContablesBindingNavigatorSaveItem.Click
         Try
 
+            ' Pushes any value still being edited in the grid into the DataSet so UpdateAll
+            ' sends it.
+            Me.Cuentas_ContablesUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.Cuentas_ContablesBindingSource.CancelEdit()
+
+
+            Me.Validate()
+            Me.Cuentas_ContablesBindingSource.EndEdit()
+
             ' HasChanges counts only rows already committed to the DataSet; with nothing committed
             ' the method returns without touching the database.
             If Me.GastosDS.HasChanges Then
 
-                Me.Cuentas_ContablesBindingSource.CancelEdit()
-
-                ' Pushes any value still being edited in the grid into the DataSet so UpdateAll
-                ' sends it.
-                Me.Cuentas_ContablesUltraGrid.UpdateData()
-
-
-                Me.Validate()
-                Me.Cuentas_ContablesBindingSource.EndEdit()
                 ' Rows are sent in insert, update, delete order, as set on TableAdapterManager in
                 ' the designer.
                 Me.TableAdapterManager.UpdateAll(Me.GastosDS)
@@ -107,9 +109,10 @@ Public Class frmCuentasContables
             ' Fill runs before the permission checks, so rows are visible whatever the permissions
             ' are.
             Me.Cuentas_ContablesTableAdapter.Fill(Me.GastosDS.Cuentas_Contables)
-            ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ValidaSeguridad()
         End Try
 
     End Sub
@@ -165,9 +168,11 @@ Public Class frmCuentasContables
             e.ClickedItem.Equals(Cuentas_ContablesBindingNavigator.AddNewItem) Then
 
             Try
-                ' If the current row cannot be committed, its pending edit is discarded instead.
+                ' If the current row cannot be committed, the error is shown and its pending edit
+                ' is discarded instead.
                 Me.Cuentas_ContablesBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.Cuentas_ContablesBindingSource.CancelEdit()
             End Try
 
