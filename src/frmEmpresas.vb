@@ -45,20 +45,27 @@ Public Class frmEmpresas
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
+            Me.EmpresasUltraGrid.DisplayLayout.Bands(0).Override.AllowDelete = DefaultableBoolean.False
+            Me.EmpresasUltraGrid.DisplayLayout.Bands(0).Override.AllowAddNew = UltraWinGrid.AllowAddNew.No
+            Me.EmpresasUltraGrid.DisplayLayout.Bands(0).Override.AllowUpdate = DefaultableBoolean.False
+            Me.EmpresasBindingNavigator.DeleteItem.Enabled = False
+            Me.EmpresasBindingNavigator.AddNewItem.Enabled = False
         End Try
     End Sub
 
     Private Sub EmpresasBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles EmpresasBindingNavigatorSaveItem.Click
         Try
-            If Me.ConfiguracionGeneralDS.HasChanges = False Then
-                Exit Sub
-            End If
-            Me.EmpresasBindingSource.CancelEdit()
             ' The grid's UpdateMode is OnUpdate, so its edits reach the DataSet only through
             ' UpdateData, which must run before UpdateAll.
             Me.EmpresasUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.EmpresasBindingSource.CancelEdit()
             Me.Validate()
             Me.EmpresasBindingSource.EndEdit()
+            If Me.ConfiguracionGeneralDS.HasChanges = False Then
+                Exit Sub
+            End If
             ' Only EmpresasTableAdapter is assigned to the manager, so only the Empresas table is
             ' written, in insert, update, delete order.
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
@@ -91,9 +98,10 @@ Public Class frmEmpresas
     Private Sub frmEmpresas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.EmpresasTableAdapter.Fill(Me.ConfiguracionGeneralDS.Empresas)
-            ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ValidaSeguridad()
         End Try
     End Sub
 
@@ -115,6 +123,7 @@ Public Class frmEmpresas
 
     Private Sub EmpresasUltraGrid_BeforeRowsDeleted(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles EmpresasUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             ' The count covers the whole batch, for example "Borrando 3 registro(s)".
             Dim result As DialogResult = MessageBox.Show("Borrando " & e.Rows.Length.ToString & " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If DialogResult.No = result Then
@@ -140,9 +149,10 @@ Public Class frmEmpresas
             ' Ejecuta el EndEdit en el dataset para forzar la actualización
             Try
                 ' Commits the current row before moving first, moving back or adding. If the
-                ' commit fails, that row's edits are discarded.
+                ' commit fails, the error is shown and that row's edits are discarded.
                 Me.EmpresasBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.EmpresasBindingSource.CancelEdit()
             End Try
         End If
