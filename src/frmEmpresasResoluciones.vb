@@ -39,16 +39,18 @@ Public Class frmEmpresasResoluciones
     Private Sub Empresas_ResolucionesBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Empresas_ResolucionesBindingNavigatorSaveItem.Click
         Try
 
-            If Me.ConfiguracionGeneralDS.HasChanges() = False Then
-                Exit Sub
-            End If
-
-            Me.Empresas_ResolucionesBindingSource.CancelEdit()
             ' Pushes the grid's pending cell value into the binding source before the save.
             Me.Empresas_ResolucionesUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.Empresas_ResolucionesBindingSource.CancelEdit()
 
             Me.Validate()
             Me.Empresas_ResolucionesBindingSource.EndEdit()
+
+            If Me.ConfiguracionGeneralDS.HasChanges() = False Then
+                Exit Sub
+            End If
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
             MsgBox("¡Datos Guardados!", vbInformation, "Mensaje Sistema")
         Catch ex As Exception
@@ -91,10 +93,10 @@ Public Class frmEmpresasResoluciones
             Me.Tipo_DocumentosTableAdapter.Fill(Me.ConfiguracionGeneralDS.Tipo_Documentos)
             Me.EmpresasTableAdapter.Fill(Me.ConfiguracionGeneralDS.Empresas)
             Me.Empresas_ResolucionesTableAdapter.Fill(Me.ConfiguracionGeneralDS.Empresas_Resoluciones)
-            ' Runs only after every fill succeeds.
-            ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ValidaSeguridad()
         End Try
 
     End Sub
@@ -114,6 +116,7 @@ Public Class frmEmpresasResoluciones
     End Sub
 
     Private Sub Empresas_ResolucionesUltraGrid_BeforeRowsDeleted(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles Empresas_ResolucionesUltraGrid.BeforeRowsDeleted
+        e.DisplayPromptMsg = False
         Dim seguro As DialogResult = System.Windows.Forms.MessageBox.Show("Borrando " + e.Rows.Length.ToString() + " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         ' Answering No cancels the deletion of every selected row, not only one.
         If (DialogResult.No = seguro) Then
@@ -173,6 +176,7 @@ Public Class frmEmpresasResoluciones
             Try
                 Me.Empresas_ResolucionesBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.Empresas_ResolucionesBindingSource.CancelEdit()
             End Try
 
