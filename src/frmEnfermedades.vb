@@ -49,16 +49,17 @@ Public Class frmEnfermedades
 
     Private Sub EnfermedadesBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles EnfermedadesBindingNavigatorSaveItem.Click
         Try
+            ' The grid's pending cell edit is pushed by UpdateData, then Validate and EndEdit
+            ' commit it to the DataSet so UpdateAll sends it.
+            EnfermedadesUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            EnfermedadesBindingSource.CancelEdit()
+            Me.Validate()
+            EnfermedadesBindingSource.EndEdit()
+
             If ConfiguracionGeneralDS.HasChanges() = False Then
                 Return
             End If
-
-            ' The grid's pending cell edit is pushed by UpdateData, then Validate and EndEdit
-            ' commit it to the DataSet so UpdateAll sends it.
-            EnfermedadesBindingSource.CancelEdit()
-            EnfermedadesUltraGrid.UpdateData()
-            Me.Validate()
-            EnfermedadesBindingSource.EndEdit()
 
             ' Only the Enfermedades adapter is set on this manager; rows go out as inserts, then
             ' updates, then deletes.
@@ -120,6 +121,7 @@ Public Class frmEnfermedades
 
     Private Sub EnfermedadesUltraGrid_BeforeRowsDeleted(sender As System.Object, e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles EnfermedadesUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             Dim msg As DialogResult
             ' Answering No cancels the whole batch of selected rows.
             msg = MessageBox.Show("Borrando " & e.Rows.Length.ToString() & " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -143,6 +145,7 @@ Public Class frmEnfermedades
             Try
                 EnfermedadesBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 EnfermedadesBindingSource.CancelEdit()
             End Try
         End If
