@@ -68,9 +68,6 @@ Public Class frmFacturasRecibos
             ' Dates go to the adapter as eight-character yyyyMMdd strings. The form opens showing
             ' only today's documents.
             Me.Vw_Consulta_Facturas_RecibosTableAdapter.FillByFecha(Me.CobrosDS.Vw_Consulta_Facturas_Recibos, Strings.Format(Date.Now, "yyyyMMdd"))
-            ' Runs after the fill, so a permission error is reported only once the grid already
-            ' holds data.
-            ValidaSeguridad()
 
             ' Summary Row "add"
             Dim totalCol As UltraGridColumn = Vw_Consulta_Facturas_RecibosUltraGrid.DisplayLayout.Bands(0).Columns("Total")
@@ -83,6 +80,9 @@ Public Class frmFacturasRecibos
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ' Runs after the fill, whether or not it succeeded.
+            ValidaSeguridad()
         End Try
     End Sub
 
@@ -192,8 +192,8 @@ Public Class frmFacturasRecibos
                         Dim cmdSQL1 As New SqlCommand
                         cmdSQL1.Connection = sqlConnection1
                         ' The row is marked AN before SP_FEL_ANREQUEST runs. If the procedure
-                        ' throws, the outer Catch ends the loop with this row already marked and
-                        ' the later rows untouched.
+                        ' throws, the row's status is restored and the outer Catch ends the loop
+                        ' with the later rows untouched.
                         cmdSQL1.CommandText = "UPDATE Facturas_Recibos_Encabezado SET estatus_id = 'AN' WHERE transaccion_id = @transaccion_id"
                         cmdSQL1.Parameters.AddWithValue("@transaccion_id", row.Cells("transaccion_id").Value)
                         cmdSQL1.CommandType = CommandType.Text
@@ -202,8 +202,8 @@ Public Class frmFacturasRecibos
                         If sqlConnection2.State = ConnectionState.Closed Then sqlConnection2.Open()
 
                         ' The join to Empresas_Resoluciones supplies the company. A document whose
-                        ' resolution has no match returns no row, and the defaults below go to the
-                        ' procedure.
+                        ' resolution has no match returns no row, so its status is restored and
+                        ' the procedure is not called.
                         Dim oSQLCmd As New SqlCommand("select a.no_documento,a.serie, b.empresa_id, a.tipo_doc_id from Facturas_Recibos_Encabezado a inner join Empresas_Resoluciones b on a.resolucion_id = b.resolucion_id  where a.transaccion_id = @transaccion_id", sqlConnection2)
                         oSQLCmd.Parameters.AddWithValue("@transaccion_id", row.Cells("transaccion_id").Value)
                         Dim regRecibos As SqlDataReader = oSQLCmd.ExecuteReader()
@@ -211,8 +211,10 @@ Public Class frmFacturasRecibos
                         Dim xDbl_NoDocumento As Double = 0
                         Dim xStr_Serie As String = Nothing
                         Dim xStr_Tipo_Documento As String = Nothing
+                        Dim blnResolucion As Boolean = False
 
                         Do While regRecibos.Read
+                            blnResolucion = True
                             ' Null columns become Nothing, so numbers read as 0. If several rows
                             ' come back, the last one wins.
                             xDbl_NoDocumento = IIf(IsDBNull(regRecibos(0)), Nothing, regRecibos(0))
@@ -224,6 +226,12 @@ Public Class frmFacturasRecibos
                         ' Closing the connection also ends the reader, so the next selected row
                         ' can open a new reader.
                         sqlConnection2.Close()
+
+                        If Not blnResolucion Then
+                            RestauraEstatus(row)
+                            MsgBox("No se encontró la resolución del registro " & row.Cells("transaccion_id").Value.ToString, MsgBoxStyle.Information, "Verifique")
+                            Continue For
+                        End If
 
                         Dim sqlCommand2 As New SqlCommand
                         sqlCommand2.Connection = sqlConnection1
@@ -240,7 +248,12 @@ Public Class frmFacturasRecibos
                         ' A timeout of 0 waits with no limit, and the form stays blocked until the
                         ' procedure returns.
                         sqlCommand2.CommandTimeout = 0
-                        sqlCommand2.ExecuteNonQuery()
+                        Try
+                            sqlCommand2.ExecuteNonQuery()
+                        Catch
+                            RestauraEstatus(row)
+                            Throw
+                        End Try
                         MsgBox("Se ha certificado la Anulación", MsgBoxStyle.Information, "Notas de Crédito")
                     End If
                 Next
@@ -253,6 +266,13 @@ Public Class frmFacturasRecibos
         End Try
     End Sub
 
+    Private Sub RestauraEstatus(ByVal row As UltraGridRow)
+        Dim cmdSQLRestaura As New SqlCommand("UPDATE Facturas_Recibos_Encabezado SET estatus_id = @estatus_id WHERE transaccion_id = @transaccion_id", sqlConnection1)
+        cmdSQLRestaura.Parameters.AddWithValue("@estatus_id", row.Cells("estatus_id").Value)
+        cmdSQLRestaura.Parameters.AddWithValue("@transaccion_id", row.Cells("transaccion_id").Value)
+        cmdSQLRestaura.ExecuteNonQuery()
+    End Sub
+
     Private Sub btnAgregar_Click(sender As Object, e As EventArgs) Handles btnAgregar.Click
         Try
             Me.Cursor = Cursors.WaitCursor
@@ -260,6 +280,7 @@ Public Class frmFacturasRecibos
             objParametros.lblAccion.Text = "AGREGAR"
           
             objParametros.ShowDialog()
+            objParametros.Dispose()
 
             ' The list reloads after the dialog closes, whether or not a document was added.
             Me.Vw_Consulta_Facturas_RecibosTableAdapter.FillByFecha(Me.CobrosDS.Vw_Consulta_Facturas_Recibos, Strings.Format(Date.Now, "yyyyMMdd"))
@@ -344,6 +365,7 @@ Public Class frmFacturasRecibos
                 Dim xStrNit As String = Nothing
                 ' One NIT value is applied to every selected row that is not voided.
                 xStrNit = InputBox("Ingrese el número de Nit", "Actualización de Nit", "")
+                If xStrNit = "" Then Return
                 If sqlConnection1.State = ConnectionState.Closed Then sqlConnection1.Open()
                 For Each row As UltraGridRow In Me.Vw_Consulta_Facturas_RecibosUltraGrid.Selected.Rows
                     If row.Cells("estatus_id").Value = "AN" Then
