@@ -234,6 +234,9 @@ Partial Public Class frmFacturasRecibosAddShort
             forma1.Show()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 End Class
