@@ -99,6 +99,8 @@ Partial Public Class frmFamilasAddShort
             sqlConnection1.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
