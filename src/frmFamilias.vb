@@ -48,6 +48,8 @@ Public Class frmFamilias
             Next obj
 
         Catch ex As Exception
+            Me.btnEliminar.Enabled = False
+            Me.btnAgregar.Enabled = False
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -63,6 +65,7 @@ Public Class frmFamilias
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
     'agrega un registro
@@ -100,23 +103,26 @@ Public Class frmFamilias
                     Exit Sub
                 End If
 
-                sRespuesta = Me.FamiliasUltraGrid.ActiveRow.Cells("familia_id").Value
+                sRespuesta = Me.FamiliasUltraGrid.Selected.Rows(0).Cells("familia_id").Value
 
-                ' The open only happens when the connection is closed. A delete that threw leaves
-                ' it open, because the Close below is skipped, and opening an already open
-                ' SqlConnection throws.
+                ' The open only happens when the connection is closed. The Close below runs even
+                ' when the delete throws, and opening an already open SqlConnection throws.
                 If sqlConnection1.State = ConnectionState.Closed Then
                     sqlConnection1.Open()
 
                 End If
 
-                Dim newdataset As New SqlCommand
-                newdataset.Connection = sqlConnection1
-                newdataset.CommandText = "DELETE FROM Familias WHERE familia_id = @familia_id"
-                newdataset.Parameters.AddWithValue("@familia_id", sRespuesta)
-                newdataset.CommandType = CommandType.Text
-                newdataset.ExecuteNonQuery()
-                sqlConnection1.Close()
+                Try
+                    Using newdataset As New SqlCommand
+                        newdataset.Connection = sqlConnection1
+                        newdataset.CommandText = "DELETE FROM Familias WHERE familia_id = @familia_id"
+                        newdataset.Parameters.AddWithValue("@familia_id", sRespuesta)
+                        newdataset.CommandType = CommandType.Text
+                        newdataset.ExecuteNonQuery()
+                    End Using
+                Finally
+                    sqlConnection1.Close()
+                End Try
 
                 MsgBox("Se ha eliminado el registro", MsgBoxStyle.Information, "Verifique")
 
