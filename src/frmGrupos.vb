@@ -30,9 +30,11 @@ Public Class frmGrupos
                     BindingNavigator1 = ctrl
                     If Not g_Deja_Eliminar Then
                         BindingNavigator1.DeleteItem.Enabled = False
+                        BindingNavigator1.DeleteItem = Nothing
                     End If
                     If Not g_Deja_Agregar Then
                         BindingNavigator1.AddNewItem.Enabled = False
+                        BindingNavigator1.AddNewItem = Nothing
                     End If
                 End If
             Next
@@ -44,15 +46,17 @@ Public Class frmGrupos
 
     Private Sub GruposBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles GruposBindingNavigatorSaveItem.Click
         Try
-            If Not Me.ConfiguracionGeneralDS.HasChanges() Then
-                Exit Sub
-            End If
-            Me.GruposBindingSource.CancelEdit()
             ' The grid's UpdateMode is OnUpdate, so edits in the active row reach the DataSet only
             ' when committed here or when the row is left.
             GruposUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.GruposBindingSource.CancelEdit()
             Me.Validate()
             Me.GruposBindingSource.EndEdit()
+            If Not Me.ConfiguracionGeneralDS.HasChanges() Then
+                Exit Sub
+            End If
             ' The manager writes only Grupos, Ciclos and Colegios, inserts first and deletes last,
             ' so every pending change in those three tables is saved, not only group rows.
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
@@ -108,13 +112,14 @@ Public Class frmGrupos
     End Sub
 
     Private Sub GruposBindingNavigator_ItemClicked(sender As System.Object, e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles GruposBindingNavigator.ItemClicked
-        ' Only these three buttons commit the current edit first. If the commit fails, the edit is
-        ' dropped.
+        ' Only these three buttons commit the current edit first. If the commit fails, the error is
+        ' shown and the edit is dropped.
         If e.ClickedItem.Equals(GruposBindingNavigator.MoveFirstItem) Or e.ClickedItem.Equals(GruposBindingNavigator.MovePreviousItem) Or e.ClickedItem.Equals(GruposBindingNavigator.AddNewItem) Then
             'Validacion para los botones del BindingNavigator
             Try
                 Me.GruposBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.GruposBindingSource.CancelEdit()
             End Try
         End If
