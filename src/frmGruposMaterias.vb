@@ -107,12 +107,13 @@ Public Class frmGruposMaterias
                 opcion = MsgBox("Confirma la eliminación de registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
                 ' 6 is the value MsgBox returns for Yes.
                 If opcion = 6 Then
-                    ' Only the active row is deleted, even when several rows are selected. The
-                    ' selection count only checks that something is selected.
-                    Strval = Vw_Consulta_Grupos_MateriasUltraGrid.ActiveRow.Cells("asignacion_id").Value
+                    ' Only the first selected row is deleted, even when several rows are selected.
+                    ' It is the selection the count above checks.
+                    Strval = Vw_Consulta_Grupos_MateriasUltraGrid.Selected.Rows(0).Cells("asignacion_id").Value
                     ' Guards the conversion into the Int parameter. A non-numeric id shows a
                     ' message and deletes nothing.
                     If IsNumeric(Strval) = True Then
+                        Try
                         If sqlConnection1.State = ConnectionState.Closed Then
                             sqlConnection1.Open()
                         End If
@@ -123,7 +124,9 @@ Public Class frmGruposMaterias
                         command.CommandType = CommandType.Text
                         command.Parameters.Add("@asignacion_id", SqlDbType.Int).Value = Strval
                         command.ExecuteNonQuery()
+                        Finally
                         sqlConnection1.Close()
+                        End Try
                         Me.Vw_Consulta_Grupos_MateriasTableAdapter.Fill(Me.ConsultasDS.Vw_Consulta_Grupos_Materias)
                     Else
                         MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information, Nothing)
@@ -148,7 +151,7 @@ Public Class frmGruposMaterias
                 Me.Cursor = Cursors.Default
                 Exit Sub
             Else
-                Strval = Vw_Consulta_Grupos_MateriasUltraGrid.ActiveRow.Cells("asignacion_id").Value
+                Strval = Vw_Consulta_Grupos_MateriasUltraGrid.Selected.Rows(0).Cells("asignacion_id").Value
                 If IsNumeric(Strval) = True Then
                     Dim f As New frmConsultaUsuariosMaterias
                     ' The assignment id reaches the teacher dialog as a string in Tag.
@@ -188,6 +191,7 @@ Public Class frmGruposMaterias
                 If IsNothing(g_pct4) Then
                     Exit Sub
                 End If
+                Try
                 If sqlConnection1.State = ConnectionState.Closed Then
                     sqlConnection1.Open()
                 End If
@@ -196,8 +200,7 @@ Public Class frmGruposMaterias
                 ' with no transaction. If one call fails, rows already processed keep their new
                 ' values and the rest are left unchanged.
                 For Each datarow In Vw_Consulta_Grupos_MateriasUltraGrid.Selected.Rows
-                    Dim command As SqlCommand
-                    command = New SqlCommand
+                    Using command As New SqlCommand
                     command.Connection = sqlConnection1
                     command.CommandText = "sp_grupo_materia_actualiza"
                     command.CommandType = CommandType.StoredProcedure
@@ -213,8 +216,11 @@ Public Class frmGruposMaterias
                     command.Parameters("@p3").Value = g_pct3
                     command.Parameters("@p4").Value = g_pct4
                     command.ExecuteNonQuery()
+                    End Using
                 Next
+                Finally
                 sqlConnection1.Close()
+                End Try
                 MsgBox("Se ha realizado el proceso de asignación", MsgBoxStyle.Information, "ALTA DE REGISTROS")
                 Me.Vw_Consulta_Grupos_MateriasTableAdapter.Fill(Me.ConsultasDS.Vw_Consulta_Grupos_Materias)
             End If
