@@ -37,8 +37,8 @@ Public Class frmGruposMateriasAddShortPct
             End If
 
             If e.KeyCode = Keys.Escape Then
-                ' Escape only closes; unlike btnSalir it leaves g_pct1 to g_pct4 as they were.
-                Me.Close()
+                ' Escape closes like btnSalir, clearing g_pct1 to g_pct4.
+                btnSalir.PerformClick()
             End If
 
             If e.KeyCode = Keys.Enter Then
@@ -68,20 +68,29 @@ Public Class frmGruposMateriasAddShortPct
     Private Sub txtPctP1_ValueChanged(sender As Object, e As EventArgs) Handles txtPctP1.ValueChanged
         ' Each handler sums all four editors, e.g. 25 + 25 + 30 + 20 = 100; txtPctFinal is
         ' disabled, so only these sums set it.
-        txtPctFinal.Value = txtPctP1.Value + txtPctP2.Value + txtPctP3.Value + txtPctP4.Value
+        txtPctFinal.Value = SumaPct()
     End Sub
 
     Private Sub txtPctP2_ValueChanged(sender As Object, e As EventArgs) Handles txtPctP2.ValueChanged
-        txtPctFinal.Value = txtPctP1.Value + txtPctP2.Value + txtPctP3.Value + txtPctP4.Value
+        txtPctFinal.Value = SumaPct()
     End Sub
 
     Private Sub txtPctP3_ValueChanged(sender As Object, e As EventArgs) Handles txtPctP3.ValueChanged
-        txtPctFinal.Value = txtPctP1.Value + txtPctP2.Value + txtPctP3.Value + txtPctP4.Value
+        txtPctFinal.Value = SumaPct()
     End Sub
 
     Private Sub txtPctP4_ValueChanged(sender As Object, e As EventArgs) Handles txtPctP4.ValueChanged
-        txtPctFinal.Value = txtPctP1.Value + txtPctP2.Value + txtPctP3.Value + txtPctP4.Value
+        txtPctFinal.Value = SumaPct()
     End Sub
+
+    Private Function SumaPct() As Decimal
+        Return PctOrZero(txtPctP1.Value) + PctOrZero(txtPctP2.Value) + PctOrZero(txtPctP3.Value) + PctOrZero(txtPctP4.Value)
+    End Function
+
+    Private Function PctOrZero(v As Object) As Decimal
+        If v Is Nothing OrElse IsDBNull(v) Then Return 0
+        Return CDec(v)
+    End Function
 
     Private Sub txtPctFinal_ValueChanged(sender As Object, e As EventArgs) Handles txtPctFinal.ValueChanged
 
