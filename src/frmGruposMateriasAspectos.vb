@@ -53,12 +53,11 @@ Public Class frmGruposMateriasAspectos
     Private Sub frmGruposMateriasAspectos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.Vw_Consulta_Grupos_Materias_AspectosTableAdapter.Fill(Me.ConsultasDS.Vw_Consulta_Grupos_Materias_Aspectos)
-            ' If Fill throws, this call is skipped and the toolbar and grid keep their designer
-            ' settings.
-            ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message())
         End Try
+        ' Runs even if Fill throws, so the toolbar and grid always get the user's permissions.
+        ValidaSeguridad()
     End Sub
 
     Private Sub btnAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAgregar.Click
@@ -105,6 +104,9 @@ Public Class frmGruposMateriasAspectos
     Private Sub btnEliminar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnEliminar.Click
         '--- SE ELIMINA REGISTRO SELECCIONADO
         Try
+            If g_Deja_Eliminar = False Then
+                Exit Sub
+            End If
             ' Works on the selected rows, not the active row. CellClickAction is RowSelect, so a
             ' click selects the whole row.
             If Me.Vw_Consulta_Grupos_Materias_AspectosUltraGrid.Selected.Rows.Count = 0 Then
@@ -139,14 +141,20 @@ Public Class frmGruposMateriasAspectos
             End If
         Catch ex As Exception
             MsgBox(ex.Message())
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
     Private Sub btnAsignarPeriodos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAsignarPeriodos.Click
         Try
 
-            ' Unlike the other batch actions, no selection check comes before the prompt.
+            ' Like the other batch actions, the selection is checked before the prompt.
             If g_Deja_Modificar = False Then
+                Exit Sub
+            End If
+            If Me.Vw_Consulta_Grupos_Materias_AspectosUltraGrid.Selected.Rows.Count = 0 Then
+                MsgBox("Debe seleccionar un registro", MsgBoxStyle.Information, "Verifique")
                 Exit Sub
             End If
             Dim valor As MsgBoxResult
@@ -175,8 +183,8 @@ Public Class frmGruposMateriasAspectos
                     sqlConnection1.Open()
                 End If
 
-                ' With no rows selected this loop runs zero times, yet the completion message
-                ' below still appears.
+                ' The selection was checked before the prompt, so the completion message
+                ' below follows at least one row.
                 For Each row As Infragistics.Win.UltraWinGrid.UltraGridRow In (Me.Vw_Consulta_Grupos_Materias_AspectosUltraGrid.Selected.Rows)
 
                     Dim sqlCommand1 As New SqlCommand
@@ -208,6 +216,8 @@ Public Class frmGruposMateriasAspectos
             End If
         Catch ex As Exception
             MsgBox(ex.Message())
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
@@ -266,6 +276,8 @@ Public Class frmGruposMateriasAspectos
             End If
         Catch ex As Exception
             MsgBox(ex.Message())
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
@@ -300,6 +312,8 @@ Public Class frmGruposMateriasAspectos
             End If
         Catch ex As Exception
             MsgBox(ex.Message())
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
@@ -335,6 +349,8 @@ Public Class frmGruposMateriasAspectos
             End If
         Catch ex As Exception
             MsgBox(ex.Message())
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
@@ -368,6 +384,8 @@ Public Class frmGruposMateriasAspectos
             End If
         Catch ex As Exception
             MsgBox(ex.Message())
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 End Class
