@@ -35,9 +35,9 @@ Public Class frmGruposMateriasAspectosAddShortPct
     Private Sub frmGruposMateriasAddShortPct_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             If e.KeyCode = Keys.F2 Then btnGuardar.PerformClick()
-            ' Escape closes directly rather than through btnSalir, so g_pct1 to g_pct4 keep
-            ' whatever they held before.
-            If e.KeyCode = Keys.Escape Then Me.Close()
+            ' Escape closes through btnSalir, so g_pct1 to g_pct4 are cleared as with the
+            ' Exit button.
+            If e.KeyCode = Keys.Escape Then btnSalir.PerformClick()
             ' Enter moves on like Tab; the form sees the key first only because KeyPreview is set.
             If e.KeyCode = Keys.Enter Then SendKeys.SendWait("{TAB}")
         Catch ex As Exception
