@@ -120,12 +120,13 @@ Public Class frmGruposMateriasAspectosMaestros
             Me.Cursor = Cursors.WaitCursor
             Me.Tag = e.Row.Cells("aspecto_mat_id").Value
 
-            Dim tForms As New frmNotas
-            ' Copy Tag to the grade form before ShowDialog. Opening the dialog deactivates this
-            ' form, and Deactivate clears Me.Tag because tSeleccionoAlgo is still false here.
-            tForms.Tag = Me.Tag
-            tForms.lblSeccion2.Text = e.Row.Cells("seccion").Value.ToString
-            tForms.ShowDialog()
+            Using tForms As New frmNotas
+                ' Copy Tag to the grade form before ShowDialog. Opening the dialog deactivates this
+                ' form, and Deactivate clears Me.Tag because tSeleccionoAlgo is still false here.
+                tForms.Tag = Me.Tag
+                tForms.lblSeccion2.Text = e.Row.Cells("seccion").Value.ToString
+                tForms.ShowDialog()
+            End Using
 
             Me.Cursor = Cursors.Default
 
@@ -162,6 +163,7 @@ Public Class frmGruposMateriasAspectosMaestros
                 Vw_Consulta_Grupos_Materias_Aspectos_MaestrosUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.BelowCell)
                 e.Handled = True
             Case Keys.Enter
+                If Vw_Consulta_Grupos_Materias_Aspectos_MaestrosUltraGrid.ActiveRow Is Nothing OrElse Not Vw_Consulta_Grupos_Materias_Aspectos_MaestrosUltraGrid.ActiveRow.IsDataRow Then Exit Sub
                 Me.Tag = Vw_Consulta_Grupos_Materias_Aspectos_MaestrosUltraGrid.ActiveRow.Cells("aspecto_mat_id").Value
                 tSeleccionoAlgo = True
                 Close()
@@ -256,7 +258,7 @@ Public Class frmGruposMateriasAspectosMaestros
                 Dim vid As Integer = 0
                 ' The assignment id goes to the planning form as a string in Tag. Only numeric
                 ' values open it.
-                vValor = Me.Vw_Consulta_Grupos_Materias_Aspectos_MaestrosUltraGrid.ActiveRow.Cells("asignacion_id").Value
+                vValor = Me.Vw_Consulta_Grupos_Materias_Aspectos_MaestrosUltraGrid.Selected.Rows(0).Cells("asignacion_id").Value
 
 
                 If IsNumeric(vValor) Then
