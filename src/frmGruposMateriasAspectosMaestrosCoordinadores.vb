@@ -68,12 +68,13 @@ Public Class frmGruposMateriasAspectosMaestrosCoordinadores
             ' The aspect id travels to the grade form in Tag. It is also kept on this form's Tag,
             ' where a caller could read it after closing.
             Me.Tag = e.Row.Cells("aspecto_mat_id").Value
-            Dim tfrmNotas As New frmNotas
-            tfrmNotas.Tag = Me.Tag
-            ' A null section becomes an empty string, because DBNull.ToString returns
-            ' String.Empty.
-            tfrmNotas.lblSeccion2.Text = e.Row.Cells("seccion").Value.ToString()
-            tfrmNotas.ShowDialog()
+            Using tfrmNotas As New frmNotas
+                tfrmNotas.Tag = Me.Tag
+                ' A null section becomes an empty string, because DBNull.ToString returns
+                ' String.Empty.
+                tfrmNotas.lblSeccion2.Text = e.Row.Cells("seccion").Value.ToString()
+                tfrmNotas.ShowDialog()
+            End Using
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -107,11 +108,14 @@ Public Class frmGruposMateriasAspectosMaestrosCoordinadores
             Case Keys.Enter
                 ' Enter picks the active row's aspect as the result and marks it chosen, so the
                 ' Escape branch will not clear it.
-                Tag = Vw_Consulta_Grupos_Materias_Aspectos_MaestrosUltraGrid.ActiveRow.Cells("aspecto_mat_id").Value
-                tSeleccionoAlgo = True
+                Dim tFila As UltraGridRow = Vw_Consulta_Grupos_Materias_Aspectos_MaestrosUltraGrid.ActiveRow
+                If tFila IsNot Nothing AndAlso Not tFila.IsFilterRow Then
+                    Tag = tFila.Cells("aspecto_mat_id").Value
+                    tSeleccionoAlgo = True
 
-                Me.Close()
-                e.Handled = True
+                    Me.Close()
+                    e.Handled = True
+                End If
             Case Keys.Escape
                 ' Escape clears Tag only when nothing was chosen with Enter. Tag set by a
                 ' double-click is still cleared, because double-click never sets tSeleccionoAlgo.
