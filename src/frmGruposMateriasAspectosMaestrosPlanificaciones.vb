@@ -4,8 +4,8 @@ Imports Infragistics.Win.Misc
 
 Public Class frmGruposMateriasAspectosMaestrosPlanificaciones
     ''' <summary>
-    ''' One connection per form instance, used only by the delete. It is opened on demand and left
-    ''' open between deletes.
+    ''' One connection per form instance, used only by the delete. It is opened on demand, left
+    ''' open between deletes and closed when the form closes.
     ''' </summary>
     Dim sqlConnection1 As New SqlConnection(My.Settings.garsazaCS)
     Public Sub ValidaSeguridad()
@@ -96,8 +96,9 @@ Public Class frmGruposMateriasAspectosMaestrosPlanificaciones
             intResp = MsgBox("Confirma la eliminación de registro(s)", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Verifique")
 
             If intResp = vbYes Then
-                ' The id is taken from the active row, so only that one plan is deleted.
-                strMssg = CStr(Me.Vw_Consulta_Grupos_Materias_PlaniUltraGrid.ActiveRow.Cells.Item("planifiacion_id").Value)
+                ' The ids are taken from the selected rows, so every selected plan is deleted.
+                For Each selRow As Infragistics.Win.UltraWinGrid.UltraGridRow In Me.Vw_Consulta_Grupos_Materias_PlaniUltraGrid.Selected.Rows
+                strMssg = CStr(selRow.Cells.Item("planifiacion_id").Value)
                 ' A missing or non-numeric id cancels the delete with a message instead of sending
                 ' a query.
                 If IsNumeric(strMssg) Then
@@ -111,15 +112,20 @@ Public Class frmGruposMateriasAspectosMaestrosPlanificaciones
                     cmd.Parameters.AddWithValue("@planifiacion_id", strMssg)
                     cmd.CommandType = CommandType.Text
                     cmd.ExecuteNonQuery()
-                    ' ClearBeforeFill is True, so the deleted row disappears from the grid rather
-                    ' than lingering.
-                    Me.Vw_Consulta_Grupos_Materias_PlaniTableAdapter.FillByAsignacion(Me.TareasAlumnosDS.Vw_Consulta_Grupos_Materias_Plani, CInt(Me.Tag))
                 Else
                     MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information)
                 End If
+                Next
+                ' ClearBeforeFill is True, so the deleted rows disappear from the grid rather
+                ' than lingering.
+                Me.Vw_Consulta_Grupos_Materias_PlaniTableAdapter.FillByAsignacion(Me.TareasAlumnosDS.Vw_Consulta_Grupos_Materias_Plani, CInt(Me.Tag))
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Private Sub frmGruposMateriasAspectosMaestrosPlanificaciones_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        sqlConnection1.Close()
     End Sub
 End Class
