@@ -7,8 +7,8 @@ Imports System.Data.SqlClient
 Public Class frmGruposMateriasAspectosUpdShort
 
     ''' <summary>
-    ''' One connection serves both the load and the save. Each opens it only when closed, so a
-    ''' connection left open after an exception is reused.
+    ''' One connection serves both the load and the save. Each opens it only when closed and
+    ''' closes it again when done, even after an exception.
     ''' </summary>
     Dim sqlConnection1 As New SqlConnection(My.Settings.garsazaCS)
 
@@ -29,7 +29,7 @@ Public Class frmGruposMateriasAspectosUpdShort
     Public Sub CargarDatos()
 
         Dim tmp As SqlCommand
-        Dim lector As SqlDataReader
+        Dim lector As SqlDataReader = Nothing
 
 
         Try
@@ -70,13 +70,16 @@ Public Class frmGruposMateriasAspectosUpdShort
             sqlConnection1.Close()
 
             ' A stored zero weight is shown as an empty editor rather than 0.
-            If txtPctP1.Value = 0 Then txtPctP1.Value = Nothing
-            If txtPctP2.Value = 0 Then txtPctP2.Value = Nothing
-            If txtPctP3.Value = 0 Then txtPctP3.Value = Nothing
-            If txtPctP4.Value = 0 Then txtPctP4.Value = Nothing
+            If IsDBNull(txtPctP1.Value) OrElse txtPctP1.Value = 0 Then txtPctP1.Value = Nothing
+            If IsDBNull(txtPctP2.Value) OrElse txtPctP2.Value = 0 Then txtPctP2.Value = Nothing
+            If IsDBNull(txtPctP3.Value) OrElse txtPctP3.Value = 0 Then txtPctP3.Value = Nothing
+            If IsDBNull(txtPctP4.Value) OrElse txtPctP4.Value = 0 Then txtPctP4.Value = Nothing
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If lector IsNot Nothing Then lector.Close()
+            sqlConnection1.Close()
         End Try
 
     End Sub
@@ -195,6 +198,8 @@ Public Class frmGruposMateriasAspectosUpdShort
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 End Class
