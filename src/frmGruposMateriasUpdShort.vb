@@ -51,22 +51,23 @@ Public Class frmGruposMateriasUpdShort
                 ListaGrupos.Value = IIf(IsDBNull(objReader(3)), Nothing, objReader(3))
                 ' Weights are read as fractions and shown as percentages, for example 0.25 becomes
                 ' 25.
-                txtPctP1.Value = IIf(IsDBNull(objReader(7)), Nothing, objReader(7) * 100)
-                txtPctP2.Value = IIf(IsDBNull(objReader(8)), Nothing, objReader(8) * 100)
-                txtPctP3.Value = IIf(IsDBNull(objReader(9)), Nothing, objReader(9) * 100)
-                txtPctP4.Value = IIf(IsDBNull(objReader(10)), Nothing, objReader(10) * 100)
+                txtPctP1.Value = If(IsDBNull(objReader(7)), Nothing, objReader(7) * 100)
+                txtPctP2.Value = If(IsDBNull(objReader(8)), Nothing, objReader(8) * 100)
+                txtPctP3.Value = If(IsDBNull(objReader(9)), Nothing, objReader(9) * 100)
+                txtPctP4.Value = If(IsDBNull(objReader(10)), Nothing, objReader(10) * 100)
 
             Loop
 
             sqlConnection1.Close()
 
             ' A stored weight of zero is shown as an empty editor.
-            If txtPctP1.Value = 0 Then txtPctP1.Value = Nothing
-            If txtPctP2.Value = 0 Then txtPctP2.Value = Nothing
-            If txtPctP3.Value = 0 Then txtPctP3.Value = Nothing
-            If txtPctP4.Value = 0 Then txtPctP4.Value = Nothing
+            If PctOrZero(txtPctP1.Value) = 0 Then txtPctP1.Value = Nothing
+            If PctOrZero(txtPctP2.Value) = 0 Then txtPctP2.Value = Nothing
+            If PctOrZero(txtPctP3.Value) = 0 Then txtPctP3.Value = Nothing
+            If PctOrZero(txtPctP4.Value) = 0 Then txtPctP4.Value = Nothing
 
         Catch ex As Exception
+            sqlConnection1.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -177,20 +178,29 @@ Public Class frmGruposMateriasUpdShort
     Private Sub txtPctP1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPctP1.ValueChanged
         ' The total is refreshed from all four editors whenever any one changes, for example 25 +
         ' 25 + 30 + 20 gives 100.
-        txtPctFinal.Value = txtPctP1.Value + txtPctP2.Value + txtPctP3.Value + txtPctP4.Value
+        txtPctFinal.Value = SumaPct()
     End Sub
 
     Private Sub txtPctP2_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPctP2.ValueChanged
-        txtPctFinal.Value = txtPctP1.Value + txtPctP2.Value + txtPctP3.Value + txtPctP4.Value
+        txtPctFinal.Value = SumaPct()
     End Sub
 
     Private Sub txtPctP3_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPctP3.ValueChanged
-        txtPctFinal.Value = txtPctP1.Value + txtPctP2.Value + txtPctP3.Value + txtPctP4.Value
+        txtPctFinal.Value = SumaPct()
     End Sub
 
     Private Sub txtPctP4_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPctP4.ValueChanged
-        txtPctFinal.Value = txtPctP1.Value + txtPctP2.Value + txtPctP3.Value + txtPctP4.Value
+        txtPctFinal.Value = SumaPct()
     End Sub
+
+    Private Function SumaPct() As Decimal
+        Return PctOrZero(txtPctP1.Value) + PctOrZero(txtPctP2.Value) + PctOrZero(txtPctP3.Value) + PctOrZero(txtPctP4.Value)
+    End Function
+
+    Private Function PctOrZero(v As Object) As Decimal
+        If v Is Nothing OrElse IsDBNull(v) Then Return 0
+        Return CDec(v)
+    End Function
 
     Private Sub btnMaestros_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMaestros.Click
         Try
