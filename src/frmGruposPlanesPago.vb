@@ -72,13 +72,12 @@ Public Class frmGruposPlanesPago
 
     Private Sub Grupos_Planes_PagoBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
         Try
-            If Not Me.ConfiguracionGeneralDS.HasChanges() Then
-                Return
-            End If
-            Me.Grupos_Planes_PagoBindingSource.CancelEdit()
             Me.Grupos_Planes_PagoUltraGrid.UpdateData()
             Me.Validate()
             Me.Grupos_Planes_PagoBindingSource.EndEdit()
+            If Not Me.ConfiguracionGeneralDS.HasChanges() Then
+                Return
+            End If
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
             MsgBox("¡Datos Guardados!", MsgBoxStyle.Information, "Mensaje Sistema")
         Catch ex As Exception
@@ -122,6 +121,7 @@ Public Class frmGruposPlanesPago
 
     Private Sub Grupos_Planes_PagoUltraGrid_BeforeRowsDeleted(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles Grupos_Planes_PagoUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             ' Shows how many rows the grid is about to delete. Choosing No cancels the whole
             ' batch.
             Dim result As DialogResult = MessageBox.Show("Borrando " & e.Rows.Length.ToString & " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -234,15 +234,19 @@ Public Class frmGruposPlanesPago
                 End If
                 ' Each selected row is deleted by its own command. If one fails, rows already
                 ' deleted stay deleted and the remaining ones are skipped.
-                For Each row As Infragistics.Win.UltraWinGrid.UltraGridRow In Me.Grupos_Planes_PagoUltraGrid.Selected.Rows
-                    Dim sqlComand1 As New SqlCommand
-                    sqlComand1.Connection = sqlConnection1
-                    sqlComand1.CommandText = "DELETE FROM Grupos_Planes_Pago WHERE plan_pago_id = @plan_pago_id"
-                    sqlComand1.Parameters.AddWithValue("@plan_pago_id", row.Cells("plan_pago_id").Value)
-                    sqlComand1.CommandType = CommandType.Text
-                    sqlComand1.ExecuteNonQuery()
-                Next
-                sqlConnection1.Close()
+                Try
+                    For Each row As Infragistics.Win.UltraWinGrid.UltraGridRow In Me.Grupos_Planes_PagoUltraGrid.Selected.Rows
+                        Using sqlComand1 As New SqlCommand
+                            sqlComand1.Connection = sqlConnection1
+                            sqlComand1.CommandText = "DELETE FROM Grupos_Planes_Pago WHERE plan_pago_id = @plan_pago_id"
+                            sqlComand1.Parameters.AddWithValue("@plan_pago_id", row.Cells("plan_pago_id").Value)
+                            sqlComand1.CommandType = CommandType.Text
+                            sqlComand1.ExecuteNonQuery()
+                        End Using
+                    Next
+                Finally
+                    sqlConnection1.Close()
+                End Try
                 Dim PrimerGrupoCiclo As Integer = 0
                 PrimerGrupoCiclo = DevuelvePrimerGrupoCicloActivo()
                 ' After deleting, the list shows the active term's first group, whatever group was
