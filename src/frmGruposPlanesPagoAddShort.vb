@@ -108,6 +108,7 @@ Public Class frmGruposPlanesPagoAddShort
     ''' </summary>
     Dim sqlConnection1 As New SqlConnection(My.Settings.garsazaCS)
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
+        Dim transaccion As SqlTransaction = Nothing
         Try
             If lblAccion.Text = "AGREGAR" Then
                 If Not f_valida_ingreso() Then
@@ -120,12 +121,14 @@ Public Class frmGruposPlanesPagoAddShort
 
                 Dim row As UltraGridRow
 
-                ' Each selected group is inserted by its own call with no enclosing transaction.
-                ' If one call fails, groups already sent stay saved and the form stays open.
+                ' Each selected group is inserted by its own call inside one enclosing transaction.
+                ' If one call fails, no group stays saved and the form stays open.
+                transaccion = sqlConnection1.BeginTransaction()
                 For Each row In Vw_Consulta_GruposUltraGrid.Selected.Rows
                     Dim command As SqlCommand
                     command = New SqlCommand()
                     command.Connection = sqlConnection1
+                    command.Transaction = transaccion
                     command.CommandText = "sp_grupo_plan_pago_inserta"
                     command.CommandType = CommandType.StoredProcedure
                     command.Parameters.Clear()
@@ -149,6 +152,7 @@ Public Class frmGruposPlanesPagoAddShort
                     command.ExecuteNonQuery()
 
                 Next row
+                transaccion.Commit()
                 sqlConnection1.Close()
                 MsgBox("Se ha realizado el proceso de asignación", MsgBoxStyle.Information, "ALTA DE REGISTROS")
                 Me.Close()
@@ -158,6 +162,9 @@ Public Class frmGruposPlanesPagoAddShort
 
         Catch ex As Exception
             If sqlConnection1.State = ConnectionState.Open Then
+                If transaccion IsNot Nothing AndAlso transaccion.Connection IsNot Nothing Then
+                    transaccion.Rollback()
+                End If
                 sqlConnection1.Close()
             End If
             MsgBox(ex.Message)
