@@ -86,6 +86,9 @@ Public Class frmGruposPlanesPagoAddShortModifica
             End While
             sqlConnection1.Close()
         Catch ex As Exception
+            If sqlConnection1.State = ConnectionState.Open Then
+                sqlConnection1.Close()
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub
