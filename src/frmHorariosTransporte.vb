@@ -48,16 +48,18 @@ Public Class frmHorariosTransporte
     Private Sub Transporte_HorariosBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Transporte_HorariosBindingNavigatorSaveItem.Click
         Try
 
+            Me.Transporte_HorariosUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.Transporte_HorariosBindingSource.CancelEdit()
+            Me.Validate()
+            Me.Transporte_HorariosBindingSource.EndEdit()
+
             ' With nothing pending, the save ends here without a message.
             If Not Me.TransporteAlumnosDS.HasChanges Then
                 Exit Sub
             End If
 
-            Me.Transporte_HorariosBindingSource.CancelEdit()
-            Me.Transporte_HorariosUltraGrid.UpdateData()
-            Me.Validate()
-
-            Me.Transporte_HorariosBindingSource.EndEdit()
             ' Inserts run first, then updates, then deletes (UpdateOrder set in the designer);
             ' only the timetables adapter is assigned.
             Me.TableAdapterManager.UpdateAll(Me.TransporteAlumnosDS)
@@ -96,6 +98,7 @@ Public Class frmHorariosTransporte
             ValidaSeguridad()                                                               '   <--------- Seguridad
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 
@@ -118,6 +121,7 @@ Public Class frmHorariosTransporte
 
     Private Sub Transporte_HorariosUltraGrid_BeforeRowsDeleted(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles Transporte_HorariosUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             ' e.Rows.Length counts the selected rows, e.g. 3 gives "Borrando 3 registro(s)"; only
             ' No cancels.
             Dim DR As DialogResult = MessageBox.Show("Borrando " & e.Rows.Length.ToString & " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -140,13 +144,14 @@ Public Class frmHorariosTransporte
         ' en caso de que agregue un nuevo registro y se le de click a alguno de los botones de moverse
         ' el bindingsource se salta los errores
         ' para ello se fuerza al grid que termine de ejecutarse el endedit y se genera un error
-        ' capturo el error y hago un cancel.
+        ' capturo el error, lo muestro y hago un cancel.
         If e.ClickedItem.Equals(Me.Transporte_HorariosBindingNavigator.MoveFirstItem) _
                Or e.ClickedItem.Equals(Me.Transporte_HorariosBindingNavigator.MovePreviousItem) _
          Or e.ClickedItem.Equals(Me.Transporte_HorariosBindingNavigator.AddNewItem) Then
             Try
                 Me.Transporte_HorariosBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.Transporte_HorariosBindingSource.CancelEdit()
             End Try
         End If
