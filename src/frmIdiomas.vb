@@ -34,13 +34,14 @@ Public Class frmIdiomas
 #Region "GUARDAR"
     Private Sub IdiomasBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles IdiomasBindingNavigatorSaveItem.Click
         Try
-            If Me.ConfiguracionGeneralDS.HasChanges = False Then Exit Sub
-            Me.IdiomasBindingSource.CancelEdit()
             ' UpdateMode is OnUpdate, so grid edits reach the DataSet only through UpdateData;
             ' this must run before UpdateAll.
             Me.IdiomasUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            Me.IdiomasBindingSource.CancelEdit()
             Me.Validate()
             Me.IdiomasBindingSource.EndEdit()
+            If Me.ConfiguracionGeneralDS.HasChanges = False Then Exit Sub
             ' Only IdiomasTableAdapter is set on the manager, so only the Idiomas table is
             ' written, in insert, update, delete order.
             TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
@@ -140,6 +141,7 @@ Public Class frmIdiomas
             Try
                 Me.IdiomasBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.IdiomasBindingSource.CancelEdit()
             End Try
         End If
