@@ -39,6 +39,8 @@ Public Class frmInscripciones
                 End If
             Next
         Catch ex As Exception
+            btnEliminar.Enabled = False
+            btnAgregar.Enabled = False
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -47,10 +49,9 @@ Public Class frmInscripciones
 
     Private Sub frmInscripciones_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Me.Vw_Consulta_InscripcionesTableAdapter.FillByCiclo(Me.ConsultasDS.Vw_Consulta_Inscripciones, g_ciclo_activo)
-            ' Permissions are applied only after the fill, and this step is skipped when the fill
-            ' throws.
+            ' Permissions are applied before the fill, so they hold even when the fill throws.
             Me.ValidaSeguridad()
+            Me.Vw_Consulta_InscripcionesTableAdapter.FillByCiclo(Me.ConsultasDS.Vw_Consulta_Inscripciones, g_ciclo_activo)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -111,6 +112,7 @@ Public Class frmInscripciones
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            sqlConnection1.Close()
             ' ToUpper makes the match case-insensitive. Messages containing DUPLICATE or REFERENCE
             ' get a friendlier text, and any other error is shown as raised.
             If ex.Message.ToString.ToUpper.Contains("DUPLICATE") Then
@@ -179,6 +181,7 @@ Public Class frmInscripciones
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            sqlConnection1.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
