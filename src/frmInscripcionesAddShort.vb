@@ -61,6 +61,7 @@ Public Class frmInscripcionesAddShort
 
             sqlConnection1.Close()
         Catch ex As Exception
+            sqlConnection1.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -191,6 +192,7 @@ Public Class frmInscripcionesAddShort
                 cantidad = myCommand3.ExecuteScalar
 
                 If cantidad > 0 Then
+                    sqlConnection1.Close()
                     MsgBox("Al parecer ya existe una inscripción activa para ese alumno en ese grupo", vbInformation, "Verifique")
                     Exit Sub
                 End If
@@ -229,10 +231,10 @@ Public Class frmInscripcionesAddShort
                     Dim myCommand4 As New SqlCommand
                     Dim Inscripcion_id As Double = 0
 
-                    ' The new enrolment's id is read as the table's current identity value, on the
-                    ' still-open connection, after the insert above; the receivable procedure is
-                    ' created for that id.
-                    myCommand4.CommandText = "SELECT IDENT_CURRENT('Alumnos_Inscripciones')"
+                    ' The new enrolment's id is read as the last identity value generated in this
+                    ' connection's session, on the still-open connection, after the insert above;
+                    ' the receivable procedure is created for that id.
+                    myCommand4.CommandText = "SELECT @@IDENTITY"
                     myCommand4.Connection = sqlConnection1
                     myCommand4.CommandType = CommandType.Text
                     Inscripcion_id = myCommand4.ExecuteScalar
