@@ -275,6 +275,11 @@ Public Class frmInscripcionesPromocion
 
                         sqlCmd.Connection.Close()
 
+                        If grupoActual = 0 Or grupoNuevo = 0 Then
+                            MsgBox("El alumno no tiene inscripción en el ciclo activo o su grupo no tiene grupo siguiente", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Verifique")
+                            Exit Sub
+                        End If
+
 
                         'SI LAS VALIDACIONES ANTERIORES SE PASARON, CORRE EL SP
                         If sqlConnection1.State = ConnectionState.Closed Then sqlConnection1.Open()
