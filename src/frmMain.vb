@@ -112,9 +112,10 @@ Public Class frmMain
             cmdFormulariosMenu.Parameters.AddWithValue("@llave", e.Tool.Key.ToString())
             cmdFormulariosMenu.Connection = sqlConnection1
             cmdFormulariosMenu.CommandType = CommandType.Text
-            ' The query runs a second time to read its value. A DBNull result becomes Nothing, and
-            ' the handler then exits without opening a form.
-            formBD = IIf(IsDBNull(cmdFormulariosMenu.ExecuteScalar), Nothing, cmdFormulariosMenu.ExecuteScalar.ToString())
+            ' A missing row or a DBNull result becomes Nothing, and the handler then exits without
+            ' opening a form.
+            Dim resultadoFormulario As Object = cmdFormulariosMenu.ExecuteScalar()
+            formBD = If(resultadoFormulario Is Nothing OrElse IsDBNull(resultadoFormulario), Nothing, resultadoFormulario.ToString())
             sqlConnection1.Close()
 
             If IsNothing(formBD) Then Exit Sub
@@ -266,6 +267,7 @@ Public Class frmMain
             Cursor = Cursors.Default
 
         Catch ex As Exception
+            sqlConnection1.Close()
             MsgBox(ex.Message)
             Cursor = Cursors.Default
         End Try
@@ -278,7 +280,6 @@ Public Class frmMain
     Private Sub btnIngresar_Click(sender As Object, e As EventArgs) Handles btnIngresar.Click
         Try
             Cursor = Cursors.WaitCursor
-            cpanelAcceso.Visible = False
 
             'Consultar Ciclo Escolar Activo
             Dim cmdCicloEscolarActivo As New SqlClient.SqlCommand
@@ -327,6 +328,7 @@ Public Class frmMain
             ' ListaColegios.Value is the colegio_id, because ValueMember is bound to it.
             g_colegio_id = ListaColegios.Value
 
+            cpanelAcceso.Visible = False
             backPanel.Visible = False
 
             ' The comparison is against the profile description, not its id. Teachers get their
@@ -341,6 +343,7 @@ Public Class frmMain
             Cursor = Cursors.Default
 
         Catch ex As Exception
+            sqlConnection1.Close()
             MsgBox(ex.Message)
             Cursor = Cursors.Default
         End Try
