@@ -31,16 +31,16 @@ Public Class frmMateriales
     End Sub
     Private Sub MaterialesBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles MaterialesBindingNavigatorSaveItem.Click
         Try
-            ' Saving quits with no message when the DataSet reports no pending changes.
-            If Not MaterialesDS.HasChanges Then Exit Sub
-            ' Primero hace un cancel del bindingNavigator para
-            ' generar el evento Position changed para hacer el update
-            MaterialesBindingSource.CancelEdit()
             ' Pushes the grid's pending cell and row edits into the binding source before EndEdit
             ' and UpdateAll.
             MaterialesUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            MaterialesBindingSource.CancelEdit()
             Me.Validate()
             MaterialesBindingSource.EndEdit()
+            ' Saving quits with no message when the DataSet reports no pending changes.
+            If Not MaterialesDS.HasChanges Then Exit Sub
             TableAdapterManager.UpdateAll(MaterialesDS)
             MsgBox("¡Datos Guardados!", MsgBoxStyle.Information, "Mensaje Sistema")
         Catch ex As Exception
@@ -95,6 +95,7 @@ Public Class frmMateriales
             Try
                 MaterialesBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 MaterialesBindingSource.CancelEdit()
             End Try
         End If
@@ -116,6 +117,7 @@ Public Class frmMateriales
 
     Private Sub MaterialesUltraGrid_BeforeRowsDeleted(sender As System.Object, e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles MaterialesUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             'Muestra un mensaje de confirmacion siempre que se borre una fila de registro
             Dim mensaje As DialogResult
 
