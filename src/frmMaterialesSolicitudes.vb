@@ -12,7 +12,7 @@ Public Class frmMaterialesSolicitudes
     Dim sqlConnection1 As New System.Data.SqlClient.SqlConnection(My.Settings.garsazaCS) 'Creando un objeto de conexión a la base de datos y pasándole el connectionstring de setings
     ''' <summary>
     ''' Set by the add-new button and cleared only after a successful save. While it is set,
-    ''' BeforeRowUpdate stamps every committed row, not only the new one.
+    ''' BeforeRowUpdate stamps the new rows as they are committed.
     ''' </summary>
     Dim estaAgregando As Boolean = False
 
@@ -66,16 +66,18 @@ Public Class frmMaterialesSolicitudes
     End Sub
     Private Sub Maestros_Solicitudes_MaterialBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles Maestros_Solicitudes_MaterialBindingNavigatorSaveItem.Click
         Try
-            ' Nothing is written when the dataset reports no changes.
-            If Not Me.MaterialesDS.HasChanges Then Exit Sub
-
             'Asegura que toda la informacion este validada
-            Me.Maestros_Solicitudes_MaterialBindingSource.CancelEdit()
             Me.Maestros_Solicitudes_MaterialUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.Maestros_Solicitudes_MaterialBindingSource.CancelEdit()
             Me.Validate()
 
             'salva toda la data 
             Me.Maestros_Solicitudes_MaterialBindingSource.EndEdit()
+
+            ' Nothing is written when the dataset reports no changes.
+            If Not Me.MaterialesDS.HasChanges Then Exit Sub
 
             'grabando todo lo del data set.
             Me.TableAdapterManager.UpdateAll(Me.MaterialesDS)
@@ -143,6 +145,7 @@ Public Class frmMaterialesSolicitudes
             Try
                 Me.Maestros_Solicitudes_MaterialBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.Maestros_Solicitudes_MaterialBindingSource.CancelEdit()
             End Try
         End If
@@ -179,6 +182,7 @@ Public Class frmMaterialesSolicitudes
 
     Private Sub Maestros_Solicitudes_MaterialUltraGrid_BeforeRowsDeleted(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles Maestros_Solicitudes_MaterialUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
 
             ' Confirms deletes started from the grid itself. btnEliminar asks its own question and
             ' deletes through SQL.
@@ -197,7 +201,8 @@ Public Class frmMaterialesSolicitudes
         Try
             ' Insert stamping. The date becomes the moment of commit, and the status is forced to
             ' "SO".
-            If estaAgregando Then
+            Dim drv As DataRowView = TryCast(e.Row.ListObject, DataRowView)
+            If estaAgregando AndAlso drv IsNot Nothing AndAlso (drv.IsNew OrElse drv.Row.RowState = DataRowState.Added) Then
                 If appUserPerfil = "ADMINISTRADOR" Or appUserPerfil = "DIRECTOR ACADEMICO" Then
                     e.Row.Cells.Item("fecha").Value = DateAndTime.Now
                     e.Row.Cells.Item("estatus_id").Value = "SO"
@@ -250,8 +255,8 @@ Public Class frmMaterialesSolicitudes
             opt = MsgBox("Confirma la eliminación de registro(s)", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Verifique")
 
             If opt = MsgBoxResult.Yes Then
-                ' If a command throws, Close is skipped and the connection stays open. The state
-                ' check lets the next click reuse it.
+                ' If a command throws, the Catch closes the connection. The state check opens it
+                ' only when it is closed.
                 If sqlConnection1.State = ConnectionState.Closed Then
                     sqlConnection1.Open()
                 End If
@@ -291,6 +296,7 @@ Public Class frmMaterialesSolicitudes
             End If
 
         Catch ex As Exception
+            sqlConnection1.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -335,6 +341,7 @@ Public Class frmMaterialesSolicitudes
             End If
 
         Catch ex As Exception
+            sqlConnection1.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

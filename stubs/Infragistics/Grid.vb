@@ -1473,10 +1473,10 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
 
-        ''' <summary>The object of the data source the row shows (a DataRowView).</summary>
+        ''' <summary>The object of the data source the row shows (a DataRowView); Nothing for a row typed into the add row until it is committed.</summary>
         Public ReadOnly Property ListObject As Object
             Get
-                Return If(GridRow IsNot Nothing, GridRow.DataBoundItem, Nothing)
+                Return If(GridRow IsNot Nothing, GridRow.Tag, Nothing)
             End Get
         End Property
 
