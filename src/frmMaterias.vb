@@ -35,15 +35,15 @@ Public Class frmMaterias
 
     Private Sub MateriasBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MateriasBindingNavigatorSaveItem.Click
         Try
-            ' HasChanges is checked before UpdateData commits the grid's pending cell edit, so
-            ' only rows the grid has already committed count here.
-            If Not Me.ConfiguracionGeneralDS.HasChanges() Then Exit Sub
-
-            Me.MateriasBindingSource.CancelEdit()
+            ' HasChanges is checked after UpdateData commits the grid's pending cell edit, so
+            ' edits still open in the grid count here. CancelEdit then drops only a row the
+            ' navigator added that nobody typed into.
             Me.MateriasUltraGrid.UpdateData()
+            Me.MateriasBindingSource.CancelEdit()
 
             Me.Validate()
             Me.MateriasBindingSource.EndEdit()
+            If Not Me.ConfiguracionGeneralDS.HasChanges() Then Exit Sub
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
             MsgBox("¡Datos Guardados!", MsgBoxStyle.Information, "Mensaje Sistema")
         Catch ex As Exception
@@ -78,8 +78,8 @@ Public Class frmMaterias
     End Sub
 
     Private Sub MateriasBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MateriasBindingNavigator.ItemClicked
-        ' Commits the current row before moving back or adding; if the commit throws, that row's
-        ' pending edit is cancelled and lost.
+        ' Commits the current row before moving back or adding; if the commit throws, the error
+        ' is shown and that row's pending edit is cancelled.
         If (e.ClickedItem.Equals(Me.MateriasBindingNavigator.MoveFirstItem) _
             Or e.ClickedItem.Equals(Me.MateriasBindingNavigator.MovePreviousItem) _
             Or e.ClickedItem.Equals(Me.MateriasBindingNavigator.AddNewItem)) Then
@@ -87,6 +87,7 @@ Public Class frmMaterias
                 Me.MateriasBindingSource.EndEdit()
 
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.MateriasBindingSource.CancelEdit()
 
             End Try
