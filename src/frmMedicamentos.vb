@@ -59,13 +59,14 @@ Public Class frmMedicamentos
     ''' </summary>
     Private Sub MedicamentosBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles MedicamentosBindingNavigatorSaveItem.Click
         Try
+            Me.MedicamentosUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            Me.MedicamentosBindingSource.CancelEdit()
+            Me.Validate()
+            Me.MedicamentosBindingSource.EndEdit()
             If ConfiguracionGeneralDS.HasChanges = False Then
                 Exit Sub
             End If
-            Me.MedicamentosBindingSource.CancelEdit()
-            Me.MedicamentosUltraGrid.UpdateData()
-            Me.Validate()
-            Me.MedicamentosBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
             MsgBox("¡Datos Guardados!", vbInformation + vbOKOnly, "Mensaje Sistema")
         Catch ex As Exception
@@ -124,6 +125,7 @@ Public Class frmMedicamentos
 
     Private Sub MedicamentosUltraGrid_BeforeRowsDeleted(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles MedicamentosUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             ' With 3 selected rows this reads "Borrando 3 registro(s)". If showing the dialog
             ' throws, the deletion is not cancelled.
             Dim result As DialogResult = MessageBox.Show("Borrando " & e.Rows.Length.ToString & " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -145,6 +147,7 @@ Public Class frmMedicamentos
             Try
                 MedicamentosBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 MedicamentosBindingSource.CancelEdit()
             End Try
         End If
