@@ -38,14 +38,14 @@ Public Class frmMensajes
     Private Sub MensajesBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles MensajesBindingNavigatorSaveItem.Click
         Try
 
-            ' HasChanges only sees values already pushed into the DataSet. The grid pushes them on
-            ' each cell change or lost focus.
-            If ConfiguracionGeneralDS.HasChanges = False Then Exit Sub
-
-            Me.MensajesBindingSource.CancelEdit()
+            ' HasChanges only sees values already pushed into the DataSet, so it is checked after
+            ' UpdateData and EndEdit push the grid's pending edits.
             Me.MensajesUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            Me.MensajesBindingSource.CancelEdit()
             Me.Validate()
             Me.MensajesBindingSource.EndEdit()
+            If ConfiguracionGeneralDS.HasChanges = False Then Exit Sub
             ' Only MensajesTableAdapter is set on the manager, so only Mensajes is written, in
             ' insert, update, delete order.
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
@@ -142,6 +142,7 @@ Public Class frmMensajes
                 ' edit is discarded.
                 Me.MensajesBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.MensajesBindingSource.CancelEdit()
             End Try
         End If
