@@ -41,15 +41,16 @@ Public Class frmNacionalidades
 
     Private Sub NacionalidadesBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles NacionalidadesBindingNavigatorSaveItem.Click
         Try
-            If Not Me.ConfiguracionGeneralDS.HasChanges() Then
-                Exit Sub
-            End If
-            Me.NacionalidadesBindingSource.CancelEdit()
             ' The grid's UpdateMode is OnUpdate, so cell and row edits stay in the grid until this
             ' call pushes them into the binding source.
             Me.NacionalidadesUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            Me.NacionalidadesBindingSource.CancelEdit()
             Me.Validate()
             Me.NacionalidadesBindingSource.EndEdit()
+            If Not Me.ConfiguracionGeneralDS.HasChanges() Then
+                Exit Sub
+            End If
             ' UpdateAll only reaches NacionalidadesTableAdapter; every other adapter on the
             ' manager is Nothing. Rows go out in insert, update, delete order.
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
@@ -133,6 +134,7 @@ Public Class frmNacionalidades
             Try
                 NacionalidadesBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 NacionalidadesBindingSource.CancelEdit()
             End Try
         End If
