@@ -67,11 +67,11 @@ Public Class frmNotas
     Private Sub Alumnos_NotasBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Alumnos_NotasBindingNavigatorSaveItem.Click
         Try
             Me.Cursor = Cursors.WaitCursor
-            ' Any pending binding-source edit is dropped before the grid pushes its own cell
-            ' edits. Then EndEdit closes the row and UpdateAll writes inserts, then updates, then
-            ' deletes.
-            Me.Alumnos_NotasBindingSource.CancelEdit()
+            ' The grid pushes its own cell edits first, so the pending binding-source edit
+            ' cancelled after it holds none of them. Then EndEdit closes the row and UpdateAll
+            ' writes inserts, then updates, then deletes.
             Me.Alumnos_NotasUltraGrid.UpdateData()
+            Me.Alumnos_NotasBindingSource.CancelEdit()
             Me.Validate()
             Me.Alumnos_NotasBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.ControlAcademicoDS)
@@ -111,7 +111,7 @@ Public Class frmNotas
             Me.Soporte_SeccionesTableAdapter.Fill(Me.SoporteDS.Soporte_Secciones)
             Me.Soporte_Observaciones_AcademicasTableAdapter.Fill(Me.SoporteDS.Soporte_Observaciones_Academicas)
             ' Setting the period raises ListaPeriodos_ValueChanged, which hides every period
-            ' column and sets AllowUpdate from the period status. This runs before CargarDatos, so
+            ' column and sets AllowUpdate from the period status and profile. This runs before CargarDatos, so
             ' the aspect is not chosen yet at that point and the non-conduct branch there shows N1
             ' to N10.
             ListaPeriodos.Value = g_periodo_activo
@@ -162,8 +162,8 @@ Public Class frmNotas
                     Me.Alumnos_NotasUltraGrid.Rows.Band.Columns(tCelda).Hidden = False
                 Next
             End If
-            ' This must run after the period is set, because ListaPeriodos_ValueChanged writes
-            ' AllowUpdate from the period status alone.
+            ' This runs after the period is set; ListaPeriodos_ValueChanged writes
+            ' AllowUpdate from the period status and this same profile check.
             If appUserPerfil = "COORDINADOR" Or appUserPerfil = "DIRECTOR ACADEMICO" Then
                 Me.Alumnos_NotasUltraGrid.DisplayLayout.Bands(0).Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.False
             End If
@@ -176,8 +176,8 @@ Public Class frmNotas
     End Sub
 
     ''' <summary>
-    ''' Each committed row is written to the database right away, using the same sequence as the
-    ''' save button.
+    ''' Each committed row is written to the database right away. The row is already committed when
+    ''' this runs, so the CancelEdit ahead of UpdateData drops none of its values.
     ''' </summary>
     Private Sub Alumnos_NotasUltraGrid_AfterRowUpdate(sender As Object, e As Infragistics.Win.UltraWinGrid.RowEventArgs) Handles Alumnos_NotasUltraGrid.AfterRowUpdate
         Try
@@ -251,7 +251,7 @@ Public Class frmNotas
             Me.Alumnos_NotasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.ExitEditMode, False, False)
             Me.Alumnos_NotasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.NextCellByTab)
 
-            If Me.Alumnos_NotasUltraGrid.Rows.Count = trow Then
+            If Me.Alumnos_NotasUltraGrid.Rows.Count - 1 = trow Then
                 ' tCeldan keeps counting across key presses. When it reaches the band's column
                 ' count (47), the active cell goes back to index 8 of the first row.
                 tCeldan += 1
@@ -359,13 +359,13 @@ errHand:
                                             "WHERE periodo_id = @periodo_id"
             cmd.Parameters.AddWithValue("@periodo_id", ListaPeriodos.Value)
             cmd.Connection = sqlConnection1
-            cmd.Connection.Open()
+            If cmd.Connection.State = ConnectionState.Closed Then cmd.Connection.Open()
             cmd.CommandType = CommandType.Text
             tEdo = IIf(IsDBNull(cmd.ExecuteScalar), Nothing, cmd.ExecuteScalar)
             cmd.Connection.Close()
-            ' A period with status IN is read-only. Any other status, including none found, makes
-            ' the grid editable.
-            If tEdo = "IN" Then
+            ' A period with status IN is read-only, as is the grid for a coordinator or academic
+            ' director. Otherwise any status, including none found, makes the grid editable.
+            If tEdo = "IN" Or appUserPerfil = "COORDINADOR" Or appUserPerfil = "DIRECTOR ACADEMICO" Then
                 Me.Alumnos_NotasUltraGrid.DisplayLayout.Bands(0).Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.False
             Else
                 Me.Alumnos_NotasUltraGrid.DisplayLayout.Bands(0).Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.True
