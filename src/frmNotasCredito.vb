@@ -48,9 +48,10 @@ Public Class frmNotasCredito
     Private Sub frmNotasCredito_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Me.Vw_Consulta_Notas_CreditoTableAdapter.Fill(Me.CobrosDS.Vw_Consulta_Notas_Credito)
-            ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ValidaSeguridad()
         End Try
     End Sub
 
@@ -80,6 +81,7 @@ Public Class frmNotasCredito
 
             objFicha.lblAccion.Text = "AGREGAR"
             objFicha.ShowDialog()
+            objFicha.Dispose()
             ' Reloads whatever the dialog result, so a newly added note shows up. ClearBeforeFill
             ' replaces rows rather than appending.
             Me.Vw_Consulta_Notas_CreditoTableAdapter.Fill(Me.CobrosDS.Vw_Consulta_Notas_Credito)
