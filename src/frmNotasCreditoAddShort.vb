@@ -165,6 +165,7 @@ Public Class frmNotasCreditoAddShort
             ' The invoice dialog reports its result through these shared values. When
             ' g_Numero_Documento is Nothing, no field is changed.
             If IsNothing(g_Numero_Documento) Then
+                Me.Cursor = Cursors.Default
                 Exit Sub
             End If
             txtSerieFactura.Text = g_Serie_Documento
@@ -180,5 +181,9 @@ Public Class frmNotasCreditoAddShort
             MsgBox(ex.Message)
         End Try
 
+    End Sub
+
+    Private Sub frmNotasCreditoAddShort_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        sqlConnection1.Close()
     End Sub
 End Class
