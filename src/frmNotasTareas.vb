@@ -4,7 +4,7 @@ Public Class frmNotasTareas
 
     ''' <summary>
     ''' One connection serves the form's whole lifetime. The buttons open it the first time it is
-    ''' needed, and it is not closed afterwards.
+    ''' needed, and it is closed when the form closes.
     ''' </summary>
     Private sqlConnection1 As New SqlConnection(My.Settings.garsazaCS)
 
@@ -66,6 +66,10 @@ Public Class frmNotasTareas
 
     End Sub
 
+    Private Sub frmNotasTareas_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        sqlConnection1.Close()
+    End Sub
+
     Private Sub Vw_Consulta_Alumnos_TareasUltraGrid_DoubleClickRow(sender As Object, e As Infragistics.Win.UltraWinGrid.DoubleClickRowEventArgs) Handles Vw_Consulta_Alumnos_TareasUltraGrid.DoubleClickRow
         Try
             ' The edit dialog loads the task named by lblId and saves it with ACTUALIZAR.
@@ -104,10 +108,14 @@ Public Class frmNotasTareas
     End Sub
 
     ''' <summary>
-    ''' Deletes the task in the active row, after the user confirms.
+    ''' Deletes the task in the first selected row, after the user confirms.
     ''' </summary>
     Private Sub btnEliminar_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
         Try
+            If g_Deja_Eliminar = False Then
+                MsgBox("No tiene permiso para eliminar", MsgBoxStyle.Information, "Verifique")
+                Exit Sub
+            End If
             Dim strID As String = Nothing
             If Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows.Count = 0 Then
                 MsgBox("Debe seleccionar un registro", MsgBoxStyle.Information, "Verifique")
@@ -121,8 +129,8 @@ Public Class frmNotasTareas
             ' untouched.
             If iResp = 6 Then
 
-                ' Only the active row is acted on, even when several rows are selected.
-                strID = Vw_Consulta_Alumnos_TareasUltraGrid.ActiveRow.Cells("tarea_id").Value
+                ' Only the first selected row is acted on, even when several rows are selected.
+                strID = Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows(0).Cells("tarea_id").Value
                 ' A blank or non-numeric ID never reaches the database.
                 If IsNumeric(strID) = True Then
                     If sqlConnection1.State = ConnectionState.Closed Then
@@ -149,11 +157,15 @@ Public Class frmNotasTareas
     End Sub
 
     ''' <summary>
-    ''' Sets the active row's task to status 'AC' after confirmation. btnDesactivar does the same
+    ''' Sets the first selected row's task to status 'AC' after confirmation. btnDesactivar does the same
     ''' with 'IN'.
     ''' </summary>
     Private Sub btnActivar_Click(sender As Object, e As EventArgs) Handles btnActivar.Click
         Try
+            If g_Deja_Modificar = False Then
+                MsgBox("No tiene permiso para modificar", MsgBoxStyle.Information, "Verifique")
+                Exit Sub
+            End If
             Dim strID As String = Nothing
 
 
@@ -167,7 +179,7 @@ Public Class frmNotasTareas
             iResp = MsgBox("Confirma la activación del registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
             If iResp = 6 Then
 
-                strID = Vw_Consulta_Alumnos_TareasUltraGrid.ActiveRow.Cells("tarea_id").Value
+                strID = Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows(0).Cells("tarea_id").Value
 
                 If IsNumeric(strID) = True Then
 
@@ -196,6 +208,10 @@ Public Class frmNotasTareas
 
     Private Sub btnDesactivar_Click(sender As Object, e As EventArgs) Handles btnDesactivar.Click
         Try
+            If g_Deja_Modificar = False Then
+                MsgBox("No tiene permiso para modificar", MsgBoxStyle.Information, "Verifique")
+                Exit Sub
+            End If
             Dim strID As String = Nothing
             If Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows.Count = 0 Then
                 MsgBox("Debe seleccionar un registro", MsgBoxStyle.Information, "Verifique")
@@ -207,7 +223,7 @@ Public Class frmNotasTareas
             iResp = MsgBox("Confirma la desactivación del registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
             If iResp = 6 Then
 
-                strID = Vw_Consulta_Alumnos_TareasUltraGrid.ActiveRow.Cells("tarea_id").Value
+                strID = Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows(0).Cells("tarea_id").Value
                 If IsNumeric(strID) = True Then
                     If sqlConnection1.State = ConnectionState.Closed Then
                         sqlConnection1.Open()
