@@ -70,7 +70,7 @@ Public Class frmNotasTareasAddShort
     Public Sub CargarDatos()
 
         Dim comando As SqlCommand
-        Dim reader As SqlDataReader
+        Dim reader As SqlDataReader = Nothing
 
         Try
             If sqlConnection1.State = ConnectionState.Closed Then
@@ -100,6 +100,9 @@ Public Class frmNotasTareasAddShort
             sqlConnection1.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            sqlConnection1.Close()
         End Try
 
     End Sub
@@ -118,12 +121,13 @@ Public Class frmNotasTareasAddShort
             ' Cancel leaves FileName empty, which keeps the earlier bytes and file name.
             If OpenFileDialog1.FileName <> "" Then
                 Dim BR As BinaryReader
-                Dim Stream As New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read)
+                Using Stream As New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read)
                 BR = New BinaryReader(Stream)
                 ' Files over Int32.MaxValue bytes (about 2 GB) make Convert.ToInt32 throw
                 ' OverflowException, which the Catch reports.
                 bytes = BR.ReadBytes(Convert.ToInt32(Stream.Length))
                 lblCargado.Text = System.IO.Path.GetFileName(OpenFileDialog1.FileName)
+                End Using
 
             End If
 
@@ -191,9 +195,10 @@ Public Class frmNotasTareasAddShort
             saveFile1.Title = "Descargar Archivo"
             saveFile1.FileName = lblCargado.Text
 
-            ' The dialog result is not checked. On Cancel, FileName keeps the suggested name from
-            ' lblCargado, or is empty when no file name is loaded.
-            saveFile1.ShowDialog()
+            ' On Cancel nothing is written.
+            If saveFile1.ShowDialog() <> DialogResult.OK Then
+                Exit Sub
+            End If
 
             Dim appPath = Application.StartupPath & "\" & lblCargado.Text
             ' Create a new file stream.
@@ -271,7 +276,7 @@ Public Class frmNotasTareasAddShort
                     Dim maxTareaId As Double = 0
                     ' This identity value is passed as @tarea_id to every section row below. It
                     ' has to be read after the task insert and before those rows.
-                    comando.CommandText = "SELECT IDENT_CURRENT('Alumnos_Tareas')"
+                    comando.CommandText = "SELECT @@IDENTITY"
                     comando.Connection = sqlConnection1
                     comando.CommandType = CommandType.Text
                     maxTareaId = CDbl(comando.ExecuteScalar())
@@ -435,6 +440,10 @@ Public Class frmNotasTareasAddShort
 
     Private Sub btnSalir_Click(sender As Object, e As EventArgs) Handles btnSalir.Click
         Me.Close()
+    End Sub
+
+    Private Sub frmNotasTareasAddShort_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        sqlConnection1.Close()
     End Sub
 
 
