@@ -23,7 +23,7 @@ Public Class frmNotasTareasAddShortRespuesta
                 f_valida_ingreso = False
                 Exit Function
             End If
-            If IsNothing(txtObservaciones.Text) Then
+            If String.IsNullOrEmpty(txtObservaciones.Text) Then
                 MsgBox("Debe ingresar una descripción", vbInformation, "Verifique")
                 f_valida_ingreso = False
                 Exit Function
@@ -36,7 +36,7 @@ Public Class frmNotasTareasAddShortRespuesta
     Public Sub CargarDatos()
 
         Dim comando1 As SqlCommand
-        Dim dr As SqlDataReader
+        Dim dr As SqlDataReader = Nothing
         Try
             ' The connection is a form-level field, so it is opened only when it is closed.
             If sqlConnection1.State = ConnectionState.Closed Then
@@ -68,6 +68,9 @@ Public Class frmNotasTareasAddShortRespuesta
             sqlConnection1.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            sqlConnection1.Close()
         End Try
     End Sub
 
@@ -110,6 +113,10 @@ Public Class frmNotasTareasAddShortRespuesta
     Private Sub btnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
         Try
             Dim b As Byte() = bytes
+            If b Is Nothing Then
+                MsgBox("No hay archivo para descargar", vbInformation, "Verifique")
+                Exit Sub
+            End If
 
             Dim dlg As New SaveFileDialog()
             dlg.Title = "Descargar Archivo"
