@@ -21,6 +21,7 @@ Public Class frmNotasTareasEntregadas
             Next
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
         End Try
     End Sub
