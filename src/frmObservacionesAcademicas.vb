@@ -55,15 +55,17 @@ Public Class frmObservacionesAcademicas
 
     Private Sub Soporte_Observaciones_AcademicasBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Soporte_Observaciones_AcademicasBindingNavigatorSaveItem.Click
         Try
-            If Not Me.SoporteDS.HasChanges Then
-                Exit Sub
-            End If
-            Me.Soporte_Observaciones_AcademicasBindingSource.CancelEdit()
             ' The grid's UpdateMode is OnUpdate, so cell edits stay in the grid until UpdateData
             ' pushes them into the dataset.
             Me.Soporte_Observaciones_AcademicasUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.Soporte_Observaciones_AcademicasBindingSource.CancelEdit()
             Me.Validate()
             Me.Soporte_Observaciones_AcademicasBindingSource.EndEdit()
+            If Not Me.SoporteDS.HasChanges Then
+                Exit Sub
+            End If
             Me.TableAdapterManager.UpdateAll(Me.SoporteDS)
         Catch ex As Exception
             ' Errors are classified by searching the upper-cased message text for "DUPLICATE" or
@@ -110,6 +112,7 @@ Public Class frmObservacionesAcademicas
             Try
                 Soporte_Observaciones_AcademicasBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Soporte_Observaciones_AcademicasBindingSource.CancelEdit()
 
             End Try
