@@ -38,6 +38,7 @@ Public Class frmPerfiles
                 exifPerfilOpciones.Tag = intPerfilID
                 ' ShowDialog blocks, so the reload below runs only after the dialog closes.
                 exifPerfilOpciones.ShowDialog()
+                exifPerfilOpciones.Dispose()
                 ' ClearBeforeFill is True, so this reload replaces rows rather than appending.
                 Me.Seguridad_PerfilesTableAdapter.Fill(Me.SeguridadDS.Seguridad_Perfiles)
             Else
