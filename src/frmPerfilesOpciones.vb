@@ -1,11 +1,12 @@
 Imports System.Data.SqlClient
 Imports Infragistics.Win.UltraWinGrid
+Imports System.Collections.Generic
 
 Public Class frmPerfilesOpciones
 
 
     ''' <summary>
-    ''' Used by the delete handler, opened on the first delete and reused while it stays open.
+    ''' Used by the delete handler, opened when a delete runs and closed once the handler finishes.
     ''' </summary>
     Dim sqlConnection1 As New SqlConnection(My.Settings.garsazaCS)
     ''' <summary>
@@ -49,32 +50,38 @@ Public Class frmPerfilesOpciones
                     If tool_option = 6 Then
 
 
-                        id = Me.Vw_Consulta_Perfiles_OpcionesUltraGrid.ActiveRow.Cells("perfil_opcion_id").Value
+                        Dim ids As New List(Of String)
+                        For Each selRow As UltraGridRow In Me.Vw_Consulta_Perfiles_OpcionesUltraGrid.Selected.Rows
+                            ids.Add(selRow.Cells("perfil_opcion_id").Value)
+                        Next
+                        For Each id In ids
 
-                        ' Only a numeric id reaches the DELETE, and it is sent as a parameter
-                        ' rather than joined into the SQL.
-                        If IsNumeric(id) Then
+                            ' Only a numeric id reaches the DELETE, and it is sent as a parameter
+                            ' rather than joined into the SQL.
+                            If IsNumeric(id) Then
 
-                            ' Open throws on a connection that is already open, so it is opened
-                            ' only when closed.
-                            If sqlConnection1.State = ConnectionState.Closed Then
-                                sqlConnection1.Open()
+                                ' Open throws on a connection that is already open, so it is opened
+                                ' only when closed.
+                                If sqlConnection1.State = ConnectionState.Closed Then
+                                    sqlConnection1.Open()
+                                End If
+
+                                Using command As New SqlCommand()
+                                    command.Connection = sqlConnection1
+                                    command.CommandText = "DELETE FROM Seguridad_Perfiles_Opciones " & _
+                                                    "WHERE perfil_opcion_id = @perfil_opcion_id"
+                                    command.Parameters.AddWithValue("@perfil_opcion_id", id)
+                                    command.CommandType = CommandType.Text
+                                    command.ExecuteNonQuery()
+                                End Using
+
+                                ' The adapter clears the table before filling, so the deleted row
+                                ' drops out of the grid.
+                                Me.Vw_Consulta_Perfiles_OpcionesTableAdapter.FillByPerfil(Me.SeguridadDS.Vw_Consulta_Perfiles_Opciones, CShort(Me.Tag))
+                            Else
+                                MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information)
                             End If
-
-                            Dim command As New SqlCommand()
-                            command.Connection = sqlConnection1
-                            command.CommandText = "DELETE FROM Seguridad_Perfiles_Opciones " & _
-                                            "WHERE perfil_opcion_id = @perfil_opcion_id"
-                            command.Parameters.AddWithValue("@perfil_opcion_id", id)
-                            command.CommandType = CommandType.Text
-                            command.ExecuteNonQuery()
-
-                            ' The adapter clears the table before filling, so the deleted row
-                            ' drops out of the grid.
-                            Me.Vw_Consulta_Perfiles_OpcionesTableAdapter.FillByPerfil(Me.SeguridadDS.Vw_Consulta_Perfiles_Opciones, CShort(Me.Tag))
-                        Else
-                            MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information)
-                        End If
+                        Next
 
                     End If
                 End If
@@ -83,6 +90,8 @@ Public Class frmPerfilesOpciones
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
 
     End Sub
@@ -91,12 +100,13 @@ Public Class frmPerfilesOpciones
 
         Try
 
-            Dim modif_dialog As New frmPerfilesOpcionesUpdShort()
-            modif_dialog.lblAccion.Text = "MODIFICAR"
-            modif_dialog.lblId.Text = e.Row.Cells("perfil_opcion_id").Value
-            ' ShowDialog blocks until the dialog closes, so the reload below runs after the edit
-            ' is saved or cancelled.
-            modif_dialog.ShowDialog()
+            Using modif_dialog As New frmPerfilesOpcionesUpdShort()
+                modif_dialog.lblAccion.Text = "MODIFICAR"
+                modif_dialog.lblId.Text = e.Row.Cells("perfil_opcion_id").Value
+                ' ShowDialog blocks until the dialog closes, so the reload below runs after the edit
+                ' is saved or cancelled.
+                modif_dialog.ShowDialog()
+            End Using
 
             Me.Vw_Consulta_Perfiles_OpcionesTableAdapter.FillByPerfil(Me.SeguridadDS.Vw_Consulta_Perfiles_Opciones, CShort(Me.Tag))
 
@@ -118,9 +128,10 @@ Public Class frmPerfilesOpciones
             If CShort(Me.Tag) = 1 Then
                 MsgBox("Al perfil de administrador no se le puede agregar opciones", MsgBoxStyle.Information, "Verifique")
             Else
-                Dim modif_dialog_add As New frmPerfilesOpcionesAddShort()
-                modif_dialog_add.lblAccion.Text = "AGREGAR"
-                modif_dialog_add.ShowDialog()
+                Using modif_dialog_add As New frmPerfilesOpcionesAddShort()
+                    modif_dialog_add.lblAccion.Text = "AGREGAR"
+                    modif_dialog_add.ShowDialog()
+                End Using
                 Me.Vw_Consulta_Perfiles_OpcionesTableAdapter.FillByPerfil(Me.SeguridadDS.Vw_Consulta_Perfiles_Opciones, CShort(Me.Tag))
             End If
 
