@@ -46,16 +46,17 @@ Public Class frmProfesiones
 
     Private Sub ProfesionesBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles ProfesionesBindingNavigatorSaveItem.Click
         Try
+            ' The grid's UpdateMode is OnUpdate, so pending cell and row edits reach the DataSet
+            ' only through this call. Without it they would be left out of the save.
+            Me.ProfesionesUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            Me.ProfesionesBindingSource.CancelEdit()
+            Me.Validate()
+            Me.ProfesionesBindingSource.EndEdit()
             ' With no pending changes, nothing is sent and no "saved" message is shown.
             If Not Me.ConfiguracionGeneralDS.HasChanges() Then
                 Return
             End If
-            Me.ProfesionesBindingSource.CancelEdit()
-            ' The grid's UpdateMode is OnUpdate, so pending cell and row edits reach the DataSet
-            ' only through this call. Without it they would be left out of the save.
-            Me.ProfesionesUltraGrid.UpdateData()
-            Me.Validate()
-            Me.ProfesionesBindingSource.EndEdit()
             ' Runs inserts, then updates, then deletes, as set by UpdateOrder on the manager.
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
             MsgBox("¡Datos Guardados!", MsgBoxStyle.Information, "Mensaje Sistema")
@@ -135,6 +136,7 @@ Public Class frmProfesiones
                 ' edit is discarded.
                 Me.ProfesionesBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.ProfesionesBindingSource.CancelEdit()
             End Try
         End If
