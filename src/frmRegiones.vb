@@ -35,19 +35,19 @@ Public Class frmRegiones
 
     Private Sub RegionesBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles RegionesBindingNavigatorSaveItem.Click
         Try
-            If Not Me.ConfiguracionGeneralDS.HasChanges Then
-                Exit Sub
-            End If
-
-            Me.RegionesBindingSource.CancelEdit()
-
             ' UpdateMode is OnUpdate, so grid edits reach the DataSet only when UpdateData is
             ' called; this must run before EndEdit and UpdateAll.
             Me.RegionesUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            Me.RegionesBindingSource.CancelEdit()
 
             Me.Validate()
 
             Me.RegionesBindingSource.EndEdit()
+
+            If Not Me.ConfiguracionGeneralDS.HasChanges Then
+                Exit Sub
+            End If
 
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
 
@@ -135,6 +135,7 @@ Public Class frmRegiones
                 ' commit fails, that row's edit is discarded.
                 Me.RegionesBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.RegionesBindingSource.CancelEdit()
             End Try
         End If
