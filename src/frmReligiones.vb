@@ -40,18 +40,19 @@ Public Class frmReligiones
     End Sub
 
     ''' <summary>
-    ''' Returns early when nothing changed. Otherwise the grid's pending cell edits are committed,
-    ''' then the binding source's, before UpdateAll writes them to the database.
+    ''' The grid's pending cell edits are committed, then the binding source's; it returns early
+    ''' when nothing changed, otherwise UpdateAll writes them to the database.
     ''' </summary>
     Private Sub ReligionesBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles ReligionesBindingNavigatorSaveItem.Click
         Try
+            Me.ReligionesUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            Me.ReligionesBindingSource.CancelEdit()
+            Me.Validate()
+            Me.ReligionesBindingSource.EndEdit()
             If Me.ConfiguracionGeneralDS.HasChanges = False Then
                 Exit Sub
             End If
-            Me.ReligionesBindingSource.CancelEdit()
-            Me.ReligionesUltraGrid.UpdateData()
-            Me.Validate()
-            Me.ReligionesBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
             MsgBox("¡Datos Guardados!", MsgBoxStyle.Information, "Mensaje Sistema")
         Catch ex As Exception
@@ -129,6 +130,7 @@ Public Class frmReligiones
             Try
                 Me.ReligionesBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.ReligionesBindingSource.CancelEdit()
             End Try
         End If
