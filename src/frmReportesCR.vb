@@ -167,6 +167,8 @@ Public Class frmReportesCR
         Catch ex As Exception
             MsgBox(ex.Message)
 
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 End Class
