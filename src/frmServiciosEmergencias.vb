@@ -45,19 +45,18 @@ Public Class frmServiciosEmergencias
 
     Private Sub Servicios_EmergenciasBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Servicios_EmergenciasBindingNavigatorSaveItem.Click
         Try
-            ' Only changes already in the DataSet count here. If there are none, nothing is saved
-            ' and no message is shown.
+            ' UpdateData pushes the grid's pending cell changes, which UpdateMode.OnUpdate holds
+            ' back until this call. If there are then no changes, nothing is saved and no message
+            ' is shown.
+            Me.Servicios_EmergenciasUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            Me.Servicios_EmergenciasBindingSource.CancelEdit()
+            Me.Validate()
+            Me.Servicios_EmergenciasBindingSource.EndEdit()
+
             If Not ConfiguracionGeneralDS.HasChanges Then
                 Exit Sub
             End If
-
-            ' Discards any uncommitted edit in the binding source first. UpdateData then pushes
-            ' the grid's pending cell changes, which UpdateMode.OnUpdate holds back until this
-            ' call.
-            Me.Servicios_EmergenciasBindingSource.CancelEdit()
-            Me.Servicios_EmergenciasUltraGrid.UpdateData()
-            Me.Validate()
-            Me.Servicios_EmergenciasBindingSource.EndEdit()
 
             ' The manager holds only the Servicios_Emergencias adapter, and it applies inserts,
             ' then updates, then deletes.
@@ -124,6 +123,7 @@ Public Class frmServiciosEmergencias
         Try
             ' With three rows selected, the prompt reads "Borrando 3 registro(s)". Answering No
             ' keeps every row.
+            e.DisplayPromptMsg = False
             Dim res As DialogResult = MessageBox.Show("Borrando " & e.Rows.Length.ToString & " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
             If DialogResult.No = res Then
@@ -146,6 +146,7 @@ Public Class frmServiciosEmergencias
             Try
                 Servicios_EmergenciasBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Servicios_EmergenciasBindingSource.CancelEdit()
             End Try
         End If
