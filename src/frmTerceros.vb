@@ -46,17 +46,19 @@ Public Class frmTerceros
     Private Sub Bancos_TercerosBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Bancos_TercerosBindingNavigatorSaveItem.Click
 
         Try
+            'Cerrando Todo
+            ' Pushes the grid's pending cell and row edits into the bound rows, so that UpdateAll
+            ' sees them.
+            Me.Bancos_TercerosUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.Bancos_TercerosBindingSource.CancelEdit()
+            Me.Validate()
+            Me.Bancos_TercerosBindingSource.EndEdit()
             ' With no pending changes, nothing is saved and no message is shown.
             If Not GastosDS.HasChanges Then
                 Return
             End If
-            'Cerrando Todo
-            Me.Bancos_TercerosBindingSource.CancelEdit()
-            ' Pushes the grid's pending cell and row edits into the bound rows, so that UpdateAll
-            ' sees them.
-            Me.Bancos_TercerosUltraGrid.UpdateData()
-            Me.Validate()
-            Me.Bancos_TercerosBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.GastosDS)
             MsgBox("¡Datos Guardados!", MsgBoxStyle.Information, "Mensaje Sistema")
         Catch ex As Exception
@@ -92,11 +94,12 @@ Public Class frmTerceros
             '_________________________________________________________________
             Me.Bancos_TercerosTableAdapter.Fill(Me.GastosDS.Bancos_Terceros)
             '_________________________________________________________________
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
             'Valida Seguridad
             ValidaSeguridad()
             '_________________________________________________________________
-        Catch ex As Exception
-            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -141,10 +144,11 @@ Public Class frmTerceros
             e.ClickedItem.Equals(Me.Bancos_TercerosBindingNavigator.MovePreviousItem) Or
             e.ClickedItem.Equals(Me.Bancos_TercerosBindingNavigator.AddNewItem) Then
             Try
-                ' Commits the current row before moving back or adding; if that fails, the edit is
-                ' discarded so the move can go ahead.
+                ' Commits the current row before moving back or adding; if that fails, the error is
+                ' shown and the edit is discarded so the move can go ahead.
                 Me.Bancos_TercerosBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.Bancos_TercerosBindingSource.CancelEdit()
             End Try
         End If
