@@ -39,13 +39,15 @@ Public Class frmTiposTransporte
 
     Private Sub Tipo_TransporteBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tipo_TransporteBindingNavigatorSaveItem.Click
         Try
-            If Not Me.ConfiguracionGeneralDS.HasChanges Then Return
-            Me.Tipo_TransporteBindingSource.CancelEdit()
             ' The grid's UpdateMode is OnUpdate, so cell and row edits reach the data source only
             ' when UpdateData is called.
             Me.Tipo_TransporteUltraGrid.UpdateData()
+            ' Cancelled only after the grid's edits are committed, so what it drops is the empty
+            ' row the navigator's add button opened.
+            Me.Tipo_TransporteBindingSource.CancelEdit()
             Me.Validate()
             Me.Tipo_TransporteBindingSource.EndEdit()
+            If Not Me.ConfiguracionGeneralDS.HasChanges Then Return
             ' Only the Tipo_Transporte adapter is set on the manager, and it applies inserts, then
             ' updates, then deletes.
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
@@ -81,10 +83,11 @@ Public Class frmTiposTransporte
     Private Sub frmTiposTransporte_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.Tipo_TransporteTableAdapter.Fill(Me.ConfiguracionGeneralDS.Tipo_Transporte)
-            ' Permissions are applied only if Fill succeeds.
-            ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            ' Permissions are applied whether or not Fill succeeds.
+            ValidaSeguridad()
         End Try
     End Sub
 
@@ -103,6 +106,7 @@ Public Class frmTiposTransporte
     End Sub
     Private Sub Tipo_TransporteUltraGrid_BeforeRowsDeleted(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles Tipo_TransporteUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             ' The count comes from the rows being deleted, so three selected rows show "Borrando 3
             ' registro(s)".
             Dim dsMsg As DialogResult = MessageBox.Show("Borrando " + e.Rows.Length.ToString() + " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -122,11 +126,12 @@ Public Class frmTiposTransporte
 
     Private Sub Tipo_TransporteBindingNavigator_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles Tipo_TransporteBindingNavigator.ItemClicked
         ' The current row is committed before moving back or adding a row. If EndEdit fails, the
-        ' row's pending edit is dropped.
+        ' error is shown and the row's pending edit is dropped.
         If e.ClickedItem.Equals(Me.Tipo_TransporteBindingNavigator.MoveFirstItem) Or e.ClickedItem.Equals(Me.Tipo_TransporteBindingNavigator.MovePreviousItem) Or e.ClickedItem.Equals(Me.Tipo_TransporteBindingNavigator.AddNewItem) Then
             Try
                 Me.Tipo_TransporteBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.Tipo_TransporteBindingSource.CancelEdit()
             End Try
         End If
