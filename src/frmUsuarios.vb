@@ -82,7 +82,7 @@ Public Class frmUsuarios
             Try
                 MaestrosBindingSource.EndEdit()
             Catch ex As Exception
-
+                MsgBox(ex.Message)
                 MaestrosBindingSource.CancelEdit()
             End Try
         End If
@@ -161,6 +161,8 @@ Public Class frmUsuarios
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
@@ -231,6 +233,8 @@ Public Class frmUsuarios
             Call MaestrosTableAdapter.Fill(Me.SeguridadDS.Maestros)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
@@ -261,8 +265,7 @@ Public Class frmUsuarios
                 maestro_id = MaestrosUltraGrid.ActiveRow.Cells("maestro_id").Value
                 If IsNumeric(maestro_id) Then
 
-                    ' A command that throws skips the Close below and leaves the shared connection
-                    ' open, so it is opened only when closed.
+                    ' The shared connection is opened only when closed.
                     If sqlConnection1.State = ConnectionState.Closed Then sqlConnection1.Open()
 
                     Dim comm As New SqlClient.SqlCommand
@@ -291,6 +294,8 @@ Public Class frmUsuarios
             Else
                 MsgBox(ex.Message)
             End If
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 End Class
