@@ -48,8 +48,8 @@ Public Class frmUsuariosMaterias
       Respuesta = MsgBox("Confirma la eliminación de registro(s)", CType(MsgBoxStyle.Question + MsgBoxStyle.YesNo, MsgBoxStyle), "Verifique")
 
       If Respuesta = MsgBoxResult.Yes Then
-        ' Only the active row's maestro_asignacion_id is deleted, one assignment per click.
-        ID = CStr(Me.Vw_Consulta_Grupos_Materias_MaestrosUltraGrid.ActiveRow.Cells("maestro_asignacion_id").Value)
+        ' Only the first selected row's maestro_asignacion_id is deleted, one assignment per click.
+        ID = CStr(Me.Vw_Consulta_Grupos_Materias_MaestrosUltraGrid.Selected.Rows(0).Cells("maestro_asignacion_id").Value)
 
         If IsNumeric(ID) Then
           ' The connection stays open after the first delete and is reused by later ones.
@@ -71,5 +71,9 @@ Public Class frmUsuariosMaterias
     Catch ex As Exception
       MsgBox(ex.Message)
     End Try
+  End Sub
+
+  Private Sub frmUsuariosMaterias_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+    sqlConnection1.Close()
   End Sub
 End Class
