@@ -93,6 +93,8 @@ Public Class frmUsuariosMateriasAddShort
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            sqlConnection1.Close()
         End Try
     End Sub
 
