@@ -730,6 +730,17 @@ Public Class AcademicTests
         Pick(grid, RowOf(grid, "solicitud_id", id))
         Press(f, "btnAutorizar")
         Assert.Equal("AU", CStr(Db("SELECT estatus_id FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)))
+
+        ' A row added and the authorized row changed before one save: only the new row is stamped.
+        Press(f, "BindingNavigatorAddNewItem")
+        Assert.True(TypeInto(grid, view.CurrentRow.Index, "material_id", "PAPEL " & tag))
+        Assert.True(TypeInto(grid, view.CurrentRow.Index, "maestro_id", "ADMINISTRADOR"))
+        Assert.True(TypeInto(grid, view.CurrentRow.Index, "cantidad", "4"))
+        Assert.True(TypeInto(grid, RowOf(grid, "solicitud_id", id), "cantidad", "16"))
+        Press(f, "Maestros_Solicitudes_MaterialBindingNavigatorSaveItem")
+        Assert.Equal(16D, CDec(Db("SELECT cantidad FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)))
+        Assert.Equal("AU", CStr(Db("SELECT estatus_id FROM Maestros_Solicitudes_Material WHERE solicitud_id = @p0", id)))
+        Assert.Equal(1, CInt(Db("SELECT count(*) FROM Maestros_Solicitudes_Material WHERE material_id = @p0 AND cantidad = 4 AND estatus_id = 'SO'", material)))
         Finish(main)
     End Sub
 
