@@ -133,6 +133,53 @@ Public Class BankTests
         Finish(main)
     End Sub
 
+    ''' <summary>Delete removes the selected movement, also when another row is the active one.</summary>
+    <Fact>
+    Public Sub DeleteRemovesTheSelectedMovementNotTheActiveOne()
+        Dim u = Unique()
+        Dim b = NewBankAccount(u)
+        Dim active = NewMovement(b, 140, 10)
+        Dim chosen = NewMovement(b, 141, 20)
+        Dim main = Begin()
+        Dim f = Tool(main, "grpGastosCheques")
+        Dim grid = GridOf(f, "Vw_Consulta_Movimientos_BancosUltraGrid")
+        SelectRows(grid, "banco_movimiento_id", active)
+        Dim view As DataGridView = grid
+        view.ClearSelection()
+        view.Rows(RowOf(grid, "banco_movimiento_id", chosen).Index).Selected = True
+        Dialogs.Answer(DialogResult.OK)
+        Press(f, "btnEliminar")
+        Said("Se ha eliminado el registro")
+        Assert.Equal(0, CInt(Scalar("SELECT count(*) FROM Bancos_Movimientos_Enc WHERE banco_movimiento_id = @p0", chosen)))
+        Assert.Equal(1, CInt(Scalar("SELECT count(*) FROM Bancos_Movimientos_Enc WHERE banco_movimiento_id = @p0", active)))
+        Finish(main)
+    End Sub
+
+    ''' <summary>Saving a cheque keeps the accounting lines another cheque entry has staged.</summary>
+    <Fact>
+    Public Sub SavingAChequeKeepsLinesStagedByAnotherEntry()
+        Dim u = Unique()
+        Dim b = NewBankAccount(u)
+        Scalar("INSERT INTO Bancos_Movimientos_Det_Temp (cuenta_contable_id, DEBE, HABER, transaccion) VALUES (@p0, 5, 0, @p1)", b.Gasto, "OTRO " & u)
+        Dim main = Begin()
+        Dim f = Tool(main, "grpGastosCheques")
+        Dialogs.Answer(Fill(Sub(d As Form)
+                                Find(Of UltraComboEditor)(d, "ListaBeneficiarios").Value = b.Tercero
+                                Choose(Find(Of UltraComboEditor)(d, "ListaCuentasBancarias"), b.Cuenta)
+                                Find(Of UltraNumericEditor)(d, "txtMonto").Value = 60
+                                Press(d, "btnCargarCuenta")
+                                TypeNewRow(GridOf(d, "gDatosCuentasContables"), "cuenta_contable_id", "GASTO " & u, "DEBE", "60")
+                                Press(d, "btnGuardar")
+                            End Sub),
+                       DialogResult.Yes, DialogResult.OK, DialogResult.No)
+        Press(f, "btnAgregar")
+        Said("Se ha realizado el proceso de actualización")
+        Assert.Equal(1, CInt(Scalar("SELECT count(*) FROM Bancos_Movimientos_Enc WHERE cuenta_id = @p0", b.Cuenta)))
+        Assert.Equal(1, CInt(Scalar("SELECT count(*) FROM Bancos_Movimientos_Det_Temp WHERE transaccion = @p0", "OTRO " & u)))
+        Scalar("DELETE FROM Bancos_Movimientos_Det_Temp WHERE transaccion = @p0", "OTRO " & u)
+        Finish(main)
+    End Sub
+
     <Fact>
     Public Sub MovementIsShownAnnulledAndExported()
         Dim u = Unique()
