@@ -311,6 +311,31 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub InvoiceNumberEnteredAfterAReceiptNumberFiltersTheDocuments()
+        Dim u = Unique()
+        Dim s = NewEnrolment(u)
+        Dim other = NewEnrolment(u & "X")
+        Dim concepto = NewConcept("COLEGIATURA " & u)
+        Dim mine = NewDocument(u, "FV", 100, s, NewCharge(s.Inscripcion, concepto, 100, Date.Today))
+        NewDocument(u & "X", "FV", 100, other, NewCharge(other.Inscripcion, concepto, 100, Date.Today))
+        Dim numero = CInt(Scalar("SELECT MAX(no_documento) + 1000 FROM Facturas_Recibos_Encabezado"))
+        Scalar("UPDATE Facturas_Recibos_Encabezado SET no_documento = @p0 WHERE transaccion_id = @p1", numero, mine)
+        Dim main = Begin()
+        Dim f = Tool(main, "grpPagosYCobrosFacturasYRecibos")
+        Dim grid = GridOf(f, "Vw_Consulta_Facturas_RecibosUltraGrid")
+        ' The clerk first types a receipt number, then the invoice number instead.
+        Dialogs.Answer(Fill(Sub(d As Form)
+                                Find(Of UltraNumericEditor)(d, "txtNoRecibo").Value = 7
+                                Find(Of UltraNumericEditor)(d, "txtNoFactura").Value = numero
+                                Press(d, "btnGuardar")
+                            End Sub))
+        Press(f, "btnFiltros")
+        Assert.Equal(1, grid.Rows.Count)
+        Assert.Equal(mine, CInt(grid.Rows(0).Cells("transaccion_id").Value))
+        Finish(main)
+    End Sub
+
+    <Fact>
     Public Sub ReceiptIsShownAgainAndItsCopyCannotBeMailed()
         Dim u = Unique()
         Dim s = NewEnrolment(u)
