@@ -101,6 +101,26 @@ Public Class StudentTests
     End Sub
 
     <Fact>
+    Public Sub DeleteRemovesTheSelectedFamilyNotTheActiveOne()
+        Dim main = Start()
+        Dim chosen = AddFamily(main, Unique("PADRE"))
+        Dim other = AddFamily(main, Unique("PADRE"))
+        Dim f = Tool(main, "grpControlAlumnosFamilias")
+        Dim grid = Find(Of UltraGrid)(f, "FamiliasUltraGrid")
+        ' The active row stays on one family while the user selects another by its row header.
+        Pick(grid, "familia_id", other)
+        Dim view As DataGridView = grid
+        view.ClearSelection()
+        view.Rows(Rows(grid).First(Function(r) CInt(r.Cells("familia_id").Value) = chosen).Index).Selected = True
+        Dialogs.Answer(DialogResult.OK)
+        ClickItem(f, "btnEliminar")
+        Assert.Equal("Se ha eliminado el registro", Dialogs.Last)
+        Assert.Equal(0, CInt(Sql("SELECT count(*) FROM Familias WHERE familia_id = @p0", chosen)))
+        Assert.Equal(1, CInt(Sql("SELECT count(*) FROM Familias WHERE familia_id = @p0", other)))
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub FamilySheetsAndAccountStatementsArePrinted()
         Dim main = Start()
         Dim name = Unique("PADRE")
