@@ -62,28 +62,33 @@ Public Module moduloGlobal
 
     ''' <summary>
     ''' Sets g_Deja_Agregar, g_Deja_Modificar and g_Deja_Eliminar from the option of the profile
-    ''' whose form is the one given. A form the profile has no option for gets no rights.
+    ''' whose form is the one given. A form the profile has no option for gets no rights, and so
+    ''' does a form whose rights cannot be read: the error is shown and the form stays restricted.
     ''' </summary>
     Public Sub g_valida_acceso(ByVal formulario As String, ByVal perfil As String)
         g_Deja_Agregar = False
         g_Deja_Modificar = False
         g_Deja_Eliminar = False
-        Using con As New SqlConnection(My.Settings.garsazaCS)
-            Dim cmd As New SqlCommand("SELECT a.agregar, a.actualizar, a.eliminar FROM Seguridad_Perfiles_Opciones a " & _
-                "INNER JOIN Soporte_Opciones b ON a.opcion_id = b.opcion_id " & _
-                "INNER JOIN Seguridad_Perfiles c ON a.perfil_id = c.perfil_id " & _
-                "WHERE b.formulario = @formulario AND c.perfil_dsc = @perfil", con)
-            cmd.Parameters.AddWithValue("@formulario", formulario)
-            cmd.Parameters.AddWithValue("@perfil", If(perfil, ""))
-            con.Open()
-            Using r As SqlDataReader = cmd.ExecuteReader()
-                While r.Read()
-                    g_Deja_Agregar = g_Deja_Agregar Or (Not IsDBNull(r(0)) AndAlso CBool(r(0)))
-                    g_Deja_Modificar = g_Deja_Modificar Or (Not IsDBNull(r(1)) AndAlso CBool(r(1)))
-                    g_Deja_Eliminar = g_Deja_Eliminar Or (Not IsDBNull(r(2)) AndAlso CBool(r(2)))
-                End While
+        Try
+            Using con As New SqlConnection(My.Settings.garsazaCS)
+                Dim cmd As New SqlCommand("SELECT a.agregar, a.actualizar, a.eliminar FROM Seguridad_Perfiles_Opciones a " & _
+                    "INNER JOIN Soporte_Opciones b ON a.opcion_id = b.opcion_id " & _
+                    "INNER JOIN Seguridad_Perfiles c ON a.perfil_id = c.perfil_id " & _
+                    "WHERE b.formulario = @formulario AND c.perfil_dsc = @perfil", con)
+                cmd.Parameters.AddWithValue("@formulario", formulario)
+                cmd.Parameters.AddWithValue("@perfil", If(perfil, ""))
+                con.Open()
+                Using r As SqlDataReader = cmd.ExecuteReader()
+                    While r.Read()
+                        g_Deja_Agregar = g_Deja_Agregar Or (Not IsDBNull(r(0)) AndAlso CBool(r(0)))
+                        g_Deja_Modificar = g_Deja_Modificar Or (Not IsDBNull(r(1)) AndAlso CBool(r(1)))
+                        g_Deja_Eliminar = g_Deja_Eliminar Or (Not IsDBNull(r(2)) AndAlso CBool(r(2)))
+                    End While
+                End Using
             End Using
-        End Using
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
 End Module
