@@ -53,7 +53,7 @@ Public Class frmConsultaNotasAvance
             saveFileDialog.ShowDialog()
             'exportando el excel
             If saveFileDialog.FileName <> "" Then
-                Me.UltraGridExcelExporter1.Export(Me.Vw_Grupos_Notas_AvanceUltraGrid, saveFileDialog.FileName, Infragistics.Documents.Excel.WorkbookFormat.Excel2007MacroEnabled)
+                Me.UltraGridExcelExporter1.Export(Me.Vw_Grupos_Notas_AvanceUltraGrid, saveFileDialog.FileName, Infragistics.Documents.Excel.WorkbookFormat.Excel2007)
             End If
             Me.Cursor = Cursors.Default
         Catch ex As Exception
