@@ -31,12 +31,13 @@ Public Class frmCentrosMedicos
     End Sub
     Private Sub Centros_MedicosBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Centros_MedicosBindingNavigatorSaveItem.Click
         Try
-            ' Exits before any commit, so nothing is written when the dataset holds no changes.
-            If Not ConfiguracionGeneralDS.HasChanges() Then Exit Sub
-            Me.Centros_MedicosBindingSource.CancelEdit()
             Me.Centros_MedicosUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            Me.Centros_MedicosBindingSource.CancelEdit()
             Me.Validate()
             Me.Centros_MedicosBindingSource.EndEdit()
+            ' Exits after the commits, so nothing is written when the dataset holds no changes.
+            If Not ConfiguracionGeneralDS.HasChanges() Then Exit Sub
             ' Only the Centros_Medicos adapter is set on the manager, and it applies inserts, then
             ' updates, then deletes.
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
@@ -80,6 +81,7 @@ Public Class frmCentrosMedicos
             Try
                 Me.Centros_MedicosBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message)
                 Me.Centros_MedicosBindingSource.CancelEdit()
             End Try
         End If
@@ -102,6 +104,7 @@ Public Class frmCentrosMedicos
     End Sub
     Private Sub Centros_MedicosUltraGrid_BeforeRowsDeleted(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles Centros_MedicosUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             Dim respuesta As DialogResult
             respuesta = MessageBox.Show("Borrando " & e.Rows.Length.ToString & " registro(s). Continuar ?", _
             "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
