@@ -51,17 +51,17 @@ Public Class frmDocumentosValidos
     End Sub
     Private Sub Documentos_ValidosBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Documentos_ValidosBindingNavigatorSaveItem.Click
         Try
-            ' Only changes already committed to the DataSet count here; the grid and binding
-            ' source are not flushed before this check.
-            If CobrosDS.HasChanges() = False Then
-                Exit Sub
-            End If
-            Documentos_ValidosBindingSource.CancelEdit()
             ' Grid cell edits are pushed to the source, then validated and ended, so that
             ' UpdateAll sees them as row changes.
             Documentos_ValidosUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            Documentos_ValidosBindingSource.CancelEdit()
             Me.Validate()
             Documentos_ValidosBindingSource.EndEdit()
+            ' The grid and binding source are flushed before this check.
+            If CobrosDS.HasChanges() = False Then
+                Exit Sub
+            End If
             ' Rows are sent inserts first, then updates, then deletes, per the TableAdapterManager
             ' order.
             Me.TableAdapterManager.UpdateAll(Me.CobrosDS)
@@ -110,6 +110,7 @@ Public Class frmDocumentosValidos
     End Sub
     Private Sub Documentos_ValidosUltraGrid_BeforeRowsDeleted(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles Documentos_ValidosUltraGrid.BeforeRowsDeleted
         Try
+            e.DisplayPromptMsg = False
             Dim msg As DialogResult = MessageBox.Show("Borrando " & e.Rows.Length.ToString() & " registro(s). Continuar ?", "Borrando Registros?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
             If DialogResult.No = msg Then
@@ -135,6 +136,7 @@ Public Class frmDocumentosValidos
                 ' open.
                 Documentos_ValidosBindingSource.EndEdit()
             Catch ex As Exception
+                MsgBox(ex.Message())
                 Documentos_ValidosBindingSource.CancelEdit()
             End Try
         End If
