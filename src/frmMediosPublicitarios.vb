@@ -52,12 +52,13 @@ Public Class frmMediosPublicitarios
     Private Sub Medios_PublicitariosBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Medios_PublicitariosBindingNavigatorSaveItem.Click
         Try
             ' With UpdateMode OnUpdate, grid edits reach the DataSet only when UpdateData runs, so
-            ' edits still held in the grid do not count here and the save exits without a message.
-            If Not Me.ConfiguracionGeneralDS.HasChanges() Then Exit Sub
-            Me.Medios_PublicitariosBindingSource.CancelEdit()
+            ' HasChanges is checked after it.
             Me.Medios_PublicitariosUltraGrid.UpdateData()
+            ' Drops only a row the navigator added that nobody typed into.
+            Me.Medios_PublicitariosBindingSource.CancelEdit()
             Me.Validate()
             Me.Medios_PublicitariosBindingSource.EndEdit()
+            If Not Me.ConfiguracionGeneralDS.HasChanges() Then Exit Sub
             Me.TableAdapterManager.UpdateAll(Me.ConfiguracionGeneralDS)
             MsgBox("¡Datos Guardados!", MsgBoxStyle.Information, "Mensaje Sistema")
         Catch ex As Exception
@@ -143,6 +144,7 @@ Public Class frmMediosPublicitarios
                 Me.Medios_PublicitariosBindingSource.EndEdit()
             Catch ex As Exception
                 ' si no puede entonces lo cancela
+                MsgBox(ex.Message)
                 Me.Medios_PublicitariosBindingSource.CancelEdit()
             End Try
         End If
