@@ -75,6 +75,22 @@ Public Class CatalogueTests
     End Sub
 
     ''' <summary>
+    ''' A row still being typed into the add row (the user has not left it) is saved by the
+    ''' navigator's save.
+    ''' </summary>
+    <Fact>
+    Public Sub RowStillBeingTypedIsSaved()
+        Dim main = Login()
+        Dim f = App.Tool(main, "grpEnfermeriaEnfermedades")
+        Dim view As DataGridView = GridOf(f)
+        TypeInto(view, view.NewRowIndex, "enfermedad_dsc", Fill("ENFERMEDAD P{0}"))
+        Save(f)
+        Assert.Equal("¡Datos Guardados!", Dialogs.Last)
+        Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM Enfermedades WHERE enfermedad_dsc = @p0", Fill("ENFERMEDAD P{0}"))))
+        main.Close()
+    End Sub
+
+    ''' <summary>
     ''' The grid's save goes through the form's TableAdapterManager: the insert reads the new key
     ''' back, an edit updates the row, and deleting asks first: No keeps the row, Yes deletes it.
     ''' </summary>
