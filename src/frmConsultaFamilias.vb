@@ -71,10 +71,10 @@ Public Class frmConsultaFamilias
     End Sub
 
     Private Sub Vw_Consulta_FamiliasUltraGrid_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Vw_Consulta_FamiliasUltraGrid.KeyDown
-        Dim snyKeycode As Integer = e.KeyValue
+        Dim codigoTecla As Integer = e.KeyValue
         ' Each arrow key first leaves edit mode in the filter cell, so it moves between rows or
         ' cells instead of moving the caret inside the typed text.
-        Select Case snyKeycode
+        Select Case codigoTecla
             Case 38 : 'arriba
                 Me.Vw_Consulta_FamiliasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.ExitEditMode, False, False)
                 Me.Vw_Consulta_FamiliasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.AboveRow, False, False)

@@ -137,13 +137,13 @@ Public Class frmNotasTareas
                         sqlConnection1.Open()
                     End If
 
-                    Dim oCmdddd As New SqlCommand
+                    Dim oCmd As New SqlCommand
 
-                    oCmdddd.Connection = sqlConnection1
-                    oCmdddd.CommandText = "DELETE FROM Alumnos_Tareas WHERE tarea_id = @tarea_id"
-                    oCmdddd.Parameters.AddWithValue("@tarea_id", strID)
-                    oCmdddd.CommandType = CommandType.Text
-                    oCmdddd.ExecuteNonQuery()
+                    oCmd.Connection = sqlConnection1
+                    oCmd.CommandText = "DELETE FROM Alumnos_Tareas WHERE tarea_id = @tarea_id"
+                    oCmd.Parameters.AddWithValue("@tarea_id", strID)
+                    oCmd.CommandType = CommandType.Text
+                    oCmd.ExecuteNonQuery()
                     ' Reloading makes the deleted row disappear from the grid.
                     Me.Vw_Consulta_Alumnos_TareasTableAdapter.FillByGrupoSeccion(Me.TareasAlumnosDS.Vw_Consulta_Alumnos_Tareas, Val(Me.Tag), g_seccion, g_grupo_dsc)
                 Else
@@ -187,15 +187,15 @@ Public Class frmNotasTareas
                         sqlConnection1.Open()
                     End If
 
-                    Dim oCmdddd As New SqlCommand
+                    Dim oCmd As New SqlCommand
 
-                    oCmdddd.Connection = sqlConnection1
+                    oCmd.Connection = sqlConnection1
                     ' The code is written to estatus_id. The grid shows estatus_dsc, which only
                     ' changes after the reload below.
-                    oCmdddd.CommandText = "UPDATE Alumnos_Tareas SET estatus_id = 'AC' WHERE tarea_id = @tarea_id"
-                    oCmdddd.Parameters.AddWithValue("@tarea_id", strID)
-                    oCmdddd.CommandType = CommandType.Text
-                    oCmdddd.ExecuteNonQuery()
+                    oCmd.CommandText = "UPDATE Alumnos_Tareas SET estatus_id = 'AC' WHERE tarea_id = @tarea_id"
+                    oCmd.Parameters.AddWithValue("@tarea_id", strID)
+                    oCmd.CommandType = CommandType.Text
+                    oCmd.ExecuteNonQuery()
                     Me.Vw_Consulta_Alumnos_TareasTableAdapter.FillByGrupoSeccion(Me.TareasAlumnosDS.Vw_Consulta_Alumnos_Tareas, Val(Me.Tag), g_seccion, g_grupo_dsc)
                 Else
                     MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information)
@@ -229,13 +229,13 @@ Public Class frmNotasTareas
                         sqlConnection1.Open()
                     End If
 
-                    Dim oCmdddd As New SqlCommand
+                    Dim oCmd As New SqlCommand
 
-                    oCmdddd.Connection = sqlConnection1
-                    oCmdddd.CommandText = "UPDATE Alumnos_Tareas SET estatus_id = 'IN' WHERE tarea_id = @tarea_id"
-                    oCmdddd.Parameters.AddWithValue("@tarea_id", strID)
-                    oCmdddd.CommandType = CommandType.Text
-                    oCmdddd.ExecuteNonQuery()
+                    oCmd.Connection = sqlConnection1
+                    oCmd.CommandText = "UPDATE Alumnos_Tareas SET estatus_id = 'IN' WHERE tarea_id = @tarea_id"
+                    oCmd.Parameters.AddWithValue("@tarea_id", strID)
+                    oCmd.CommandType = CommandType.Text
+                    oCmd.ExecuteNonQuery()
                     Me.Vw_Consulta_Alumnos_TareasTableAdapter.FillByGrupoSeccion(Me.TareasAlumnosDS.Vw_Consulta_Alumnos_Tareas, Val(Me.Tag), g_seccion, g_grupo_dsc)
                 Else
                     MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information)
