@@ -104,7 +104,7 @@ Public Class frmAdmisiones
             response = 0
             response = MsgBox("Confirma eliminación del registro", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "ELIMINACIÓN DE REGISTROS")
             ' MsgBoxResult.Ok is 1, so only OK deletes; Cancel leaves the record untouched.
-            If response = 1 Then
+            If response = MsgBoxResult.Ok Then
                 If Vw_Consulta_Alumnos_AdmisionesUltraGrid.Selected.Rows.Count = 0 Then
                     MsgBox("Debe seleccionar una registro", MsgBoxStyle.Information, "Verifique")
                     Me.Cursor = Cursors.Default

@@ -86,7 +86,7 @@ Public Class frmAlumnos
             Dim resp As Integer = 0
             resp = MsgBox("Confirma eliminación del registro", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "ELIMINACIÓN DE REGISTROS")
             ' OkCancel returns 1 for OK. Any other answer skips the delete.
-            If resp = 1 Then
+            If resp = MsgBoxResult.Ok Then
                 If Vw_Consulta_AlumnosUltraGrid.Selected.Rows.Count = 0 Then
                     MsgBox("Debe seleccionar una registro", MsgBoxStyle.Information, "Verifique")
                     Me.Cursor = Cursors.Default

@@ -87,7 +87,7 @@ Public Class frmAlumnosTransporte
             Dim DeseaEliminar As Integer = 0
             DeseaEliminar = MsgBox("Confirma la asignación del registro(s)", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Verifique")
             ' MsgBox returns 6 for Yes, so any other answer adds nothing.
-            If DeseaEliminar = 6 Then
+            If DeseaEliminar = MsgBoxResult.Yes Then
                 Dim xRow1 As UltraWinGrid.UltraGridRow
                 Dim x As frmAlumnosTransporteAddShort
                 ' Each selected row opens its own modal dialog in turn, and the grid is refilled
@@ -119,7 +119,7 @@ Public Class frmAlumnosTransporte
             Dim DeseaEliminar As Integer = 0
             DeseaEliminar = MsgBox("Confirma la eliminación de registro(s)", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Verifique")
             ' 6 is the Yes answer; No leaves every row untouched.
-            If DeseaEliminar = 6 Then
+            If DeseaEliminar = MsgBoxResult.Yes Then
                 ' The form keeps one connection for all deletes, so it is opened only when closed.
                 If sqlConnection1.State = ConnectionState.Closed Then
                     sqlConnection1.Open()

@@ -92,7 +92,7 @@ Public Class frmAspectosEvaluacion
             opcion = MsgBox("Desea salir sin grabar", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Verifique")
             ' MsgBox returns 1 (OK) when the user confirms leaving. Cancel keeps the form open
             ' with its changes.
-            If opcion = 1 Then
+            If opcion = MsgBoxResult.Ok Then
                 'PUEDE SALIR
             Else
                 e.Cancel = True

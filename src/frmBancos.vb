@@ -74,7 +74,7 @@ Public Class frmBancos
             SaveResponse = MsgBox("Desea salir sin grabar", vbQuestion + vbOKCancel, "Verifique")
             ' MsgBox returns 1 for OK, and the form closes; Cancel keeps it open with changes
             ' intact.
-            If SaveResponse = 1 Then
+            If SaveResponse = MsgBoxResult.Ok Then
 
             Else
                 e.Cancel = True

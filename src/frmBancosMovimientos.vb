@@ -86,7 +86,7 @@ Public Class frmBancosMovimientos
 
             resultado = MsgBox("Confirma eliminación del registro", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "ELIMINACIÓN DE REGISTROS")
             ' MsgBox returns 1 for OK. Cancel or closing the box skips the action.
-            If resultado = 1 Then
+            If resultado = MsgBoxResult.Ok Then
                 'Verificamos si tiene rows seleccionados
                 If Vw_Consulta_Movimientos_BancosUltraGrid.Selected.Rows.Count = 0 Then
                     MsgBox("Debe seleccionar una registro", MsgBoxStyle.Information, "Verifique")
@@ -185,7 +185,7 @@ Public Class frmBancosMovimientos
             resultado = MsgBox("Desea re-imprimir el documento", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "EMISIÓN DE DOCUMENTOS")
 
             ' MsgBox returns 6 for Yes.
-            If resultado = 6 Then
+            If resultado = MsgBoxResult.Yes Then
                 Cursor = Cursors.WaitCursor
 
                 If sqlConnection1.State = ConnectionState.Closed Then
@@ -220,7 +220,7 @@ Public Class frmBancosMovimientos
             Cursor = Cursors.WaitCursor
 
             resultado = MsgBox("Confirma la copia del registro", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "COPIA DE REGISTROS")
-            If resultado = 1 Then
+            If resultado = MsgBoxResult.Ok Then
                 'Verificamos si tiene rows seleccionados
                 If Vw_Consulta_Movimientos_BancosUltraGrid.Selected.Rows.Count = 0 Then
                     MsgBox("Debe seleccionar una registro", MsgBoxStyle.Information, "Verifique")
@@ -308,7 +308,7 @@ Public Class frmBancosMovimientos
             Cursor = Cursors.WaitCursor
 
             resultado = MsgBox("Confirma anulación del registro", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "ANULACIÓN DE REGISTROS")
-            If resultado = 1 Then
+            If resultado = MsgBoxResult.Ok Then
                 'Verificamos si tiene rows seleccionados
                 If Vw_Consulta_Movimientos_BancosUltraGrid.Selected.Rows.Count = 0 Then
                     MsgBox("Debe seleccionar una registro", MsgBoxStyle.Information, "Verifique")

@@ -430,7 +430,7 @@ Public Class frmBancosMovimientosAddShort
                 ' message with nothing saved.
                 intResp = MsgBox("Confirma la generación del documento", vbQuestion + vbYesNo, "Confirme")
                 ' 7 is the value MsgBox returns for No.
-                If intResp = 7 Then
+                If intResp = MsgBoxResult.No Then
                     Exit Sub
                 End If
 

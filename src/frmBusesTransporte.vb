@@ -75,7 +75,7 @@ Public Class frmBusesTransporte
             Dim msg As Integer = 0
             msg = MsgBox("Desea salir sin grabar", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "Verifique")
             ' MsgBox returns 1 for OK, which lets the form close. Cancel keeps it open.
-            If msg = 1 Then
+            If msg = MsgBoxResult.Ok Then
 
             Else
                 e.Cancel = True

@@ -70,7 +70,7 @@ Public Class frmCiclos
             opcion = MsgBox("Desea salir sin grabar", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Verifique")
             ' MsgBox returns 1 for OK. Any other answer cancels the close and keeps the unsaved
             ' changes.
-            If opcion = 1 Then
+            If opcion = MsgBoxResult.Ok Then
             Else
                 e.Cancel = True
             End If

@@ -169,7 +169,7 @@ Public Class frmColegiosAddShort
                 ' Me.Close. A failed validation exits and leaves the dialog open.
                 intI = MsgBox("Confirma la creación del registro", MsgBoxStyle.OkCancel, "ALTA DE REGISTROS")
 
-                If intI = 1 Then
+                If intI = MsgBoxResult.Ok Then
 
                     If f_valida_ingreso() = False Then
                         Exit Sub
@@ -216,7 +216,7 @@ Public Class frmColegiosAddShort
                 Dim intI As Integer = 0
                 intI = MsgBox("Confirma la actualización del registro", MsgBoxStyle.OkCancel, "ACTUALIZACIÓN DE REGISTROS")
 
-                If intI = 1 Then
+                If intI = MsgBoxResult.Ok Then
 
                     If f_valida_ingreso() = False Then
                         Exit Sub

@@ -47,7 +47,7 @@ Public Class frmConsultaCiclos
             Case 119
 
             ' Arriba
-            Case 38
+            Case Keys.Up
 
                 ' Leaving edit mode first makes the arrow move between cells instead of moving the
                 ' caret inside the filter cell. Handled stops the grid moving a second time.
@@ -56,28 +56,28 @@ Public Class frmConsultaCiclos
                 e.Handled = True
 
             ' Derecha
-            Case 39
+            Case Keys.Right
 
                 CiclosUltraGrid.PerformAction(UltraGridAction.ExitEditMode)
                 CiclosUltraGrid.PerformAction(UltraGridAction.NextCellByTab)
                 e.Handled = True
 
             ' Abajo
-            Case 40
+            Case Keys.Down
 
                 CiclosUltraGrid.PerformAction(UltraGridAction.ExitEditMode)
                 CiclosUltraGrid.PerformAction(UltraGridAction.BelowCell)
                 e.Handled = True
 
             ' Izquierda
-            Case 37
+            Case Keys.Left
 
                 CiclosUltraGrid.PerformAction(UltraGridAction.ExitEditMode)
                 CiclosUltraGrid.PerformAction(UltraGridAction.PrevCellByTab)
                 e.Handled = True
 
             ' Enter
-            Case 13
+            Case Keys.Enter
 
                 ' Tag and the flag must both be set before Close, because closing raises
                 ' Deactivate, which clears Tag while the flag is still False.
@@ -89,7 +89,7 @@ Public Class frmConsultaCiclos
                 End If
 
             ' Esc
-            Case 27
+            Case Keys.Escape
 
                 If tSeleccionoAlgo = False Then
                     Me.Tag = Nothing

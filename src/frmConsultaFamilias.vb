@@ -75,23 +75,23 @@ Public Class frmConsultaFamilias
         ' Each arrow key first leaves edit mode in the filter cell, so it moves between rows or
         ' cells instead of moving the caret inside the typed text.
         Select Case codigoTecla
-            Case 38 : 'arriba
+            Case Keys.Up : 'arriba
                 Me.Vw_Consulta_FamiliasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.ExitEditMode, False, False)
                 Me.Vw_Consulta_FamiliasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.AboveRow, False, False)
                 e.Handled = True
-            Case 40 : 'abajo
+            Case Keys.Down : 'abajo
                 Me.Vw_Consulta_FamiliasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.ExitEditMode, False, False)
                 Me.Vw_Consulta_FamiliasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.BelowRow, False, False)
                 e.Handled = True
-            Case 39 : 'derecha
+            Case Keys.Right : 'derecha
                 Me.Vw_Consulta_FamiliasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.ExitEditMode, False, False)
                 Me.Vw_Consulta_FamiliasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.NextCell, False, False)
                 e.Handled = True
-            Case 37 : 'dizquierad
+            Case Keys.Left : 'dizquierad
                 Me.Vw_Consulta_FamiliasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.ExitEditMode, False, False)
                 Me.Vw_Consulta_FamiliasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.PrevCell, False, False)
                 e.Handled = True
-            Case 13 : 'enter selecciona
+            Case Keys.Enter : 'enter selecciona
                 Dim xFila As Infragistics.Win.UltraWinGrid.UltraGridRow = Me.Vw_Consulta_FamiliasUltraGrid.ActiveRow
                 If xFila IsNot Nothing AndAlso Not xFila.IsFilterRow Then
                     Me.Tag = xFila.Cells("familia_id").Value
@@ -100,7 +100,7 @@ Public Class frmConsultaFamilias
                     Me.Close()
                     e.Handled = True
                 End If
-            Case 27 : 'escape
+            Case Keys.Escape : 'escape
                 If Not tSeleccionoAlgo Then
                     Me.Tag = Nothing
                 End If

@@ -345,7 +345,7 @@ Public Class frmConsultaFiltrosBoletas
             Dim nRespuesta As Integer = 0
             nRespuesta = MsgBox("Confirma la habilitación de las notas en el sistema Web", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirme")
             ' 6 is the value of MsgBoxResult.Yes.
-            If nRespuesta = 6 Then
+            If nRespuesta = MsgBoxResult.Yes Then
                 If sqlConnection2.State = ConnectionState.Closed Then
                     sqlConnection2.Open()
                 End If
@@ -369,7 +369,7 @@ Public Class frmConsultaFiltrosBoletas
         Try
             Dim nRespuesta As Integer = 0
             nRespuesta = MsgBox("Confirma la deshabilitación de las notas en el sistema Web", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ESTE PROCESO TARDARA")
-            If nRespuesta = 6 Then
+            If nRespuesta = MsgBoxResult.Yes Then
                 If sqlConnection2.State = ConnectionState.Closed Then
                     sqlConnection2.Open()
                 End If

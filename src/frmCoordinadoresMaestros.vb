@@ -81,7 +81,7 @@ Public Class frmCoordinadoresMaestros
                 x = MsgBox("Confirma la eliminación de registro(s)", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Verifique")
 
                 ' 6 is the value of MsgBoxResult.Yes; any other answer leaves the record in place.
-                If x = 6 Then
+                If x = MsgBoxResult.Yes Then
                     ' Only the first selected row is deleted, even when several rows are selected.
                     asignacion_maestro_id = Vw_Consulta_Maestros_CoordinadoresUltraGrid.Selected.Rows(0).Cells("coordinacion_asignacion_id").Value
                     If IsNumeric(asignacion_maestro_id) Then

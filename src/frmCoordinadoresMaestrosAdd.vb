@@ -53,7 +53,7 @@ Public Class frmCoordinadoresMaestrosAdd
                 respuesta = 0
                 respuesta = MsgBox("Confirma la asignación de maestros", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirme el proceso")
                 ' 6 is the Yes answer of a Yes/No box.
-                If respuesta = 6 Then
+                If respuesta = MsgBoxResult.Yes Then
 
                     If Not f_valida_ingreso() Then
                         Exit Sub

@@ -77,7 +77,7 @@ Public Class frmCuentasBancarias
             resp_usu = 0
             resp_usu = MsgBox("Desea salir sin grabar", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "Verifique")
             ' MsgBox returns 1 for OK. Any other answer cancels the close.
-            If resp_usu = 1 Then
+            If resp_usu = MsgBoxResult.Ok Then
 
             Else
                 e.Cancel = True

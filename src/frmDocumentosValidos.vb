@@ -86,7 +86,7 @@ Public Class frmDocumentosValidos
             Dim Respuesta As Integer = 0
             Respuesta = MsgBox("Desea salir sin grabar", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "Verifique")
             ' A value of 1 is OK; any other answer keeps the form open.
-            If Respuesta = 1 Then
+            If Respuesta = MsgBoxResult.Ok Then
 
             Else
                 e.Cancel = True

@@ -86,7 +86,7 @@ Public Class frmEnfermedades
             Dim Salir As Integer = 0
             Salir = MsgBox("Desea salir sin grabar", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "Verifique")
             ' 1 is the OK result; Cancel or closing the dialog keeps the form open.
-            If Salir = 1 Then
+            If Salir = MsgBoxResult.Ok Then
             Else
                 e.Cancel = True
             End If

@@ -30,7 +30,7 @@ Partial Public Class frmFacturasRecibosAddShort
 
                     ' 7 is MsgBoxResult.No. Answering No cancels before any validation or database
                     ' work.
-                    If retorno = 7 Then
+                    If retorno = MsgBoxResult.No Then
                         Exit Sub
                     End If
 
@@ -272,7 +272,7 @@ Partial Public Class frmFacturasRecibosAddShort
 
                     ' 6 is MsgBoxResult.Yes. Printing is optional and does not affect what was
                     ' saved.
-                    If retorno = 6 Then
+                    If retorno = MsgBoxResult.Yes Then
 
                         ' A single save can produce several headers, for example an invoice and a
                         ' receipt. Each matching row opens its own report.
@@ -427,7 +427,7 @@ Partial Public Class frmFacturasRecibosAddShort
             Dim retorno As Integer = 0
             retorno = MsgBox("Confirma quitar el(los) concepto(s)", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Verifique")
             ' Only Yes proceeds. No leaves both the grid and the table untouched.
-            If retorno = 6 Then
+            If retorno = MsgBoxResult.Yes Then
 
                 If sqlConnection1.State = ConnectionState.Closed Then
                     sqlConnection1.Open()

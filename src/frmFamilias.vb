@@ -96,7 +96,7 @@ Public Class frmFamilias
             iRespuesta = MsgBox("Confirma eliminación del registro", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "ELIMINACIÓN DE REGISTROS")
 
             ' MsgBox returns 1 for OK, so Cancel or closing the box leaves the record untouched.
-            If iRespuesta = 1 Then
+            If iRespuesta = MsgBoxResult.Ok Then
                 If Me.FamiliasUltraGrid.Selected.Rows.Count = 0 Then
                     MsgBox("Debe seleccionar una registro", MsgBoxStyle.Information, "Verifique")
                     Cursor = Cursors.Default
@@ -194,14 +194,14 @@ Public Class frmFamilias
 
             ' Yes (6) opens the filled sheet and No (7) the blank one. A YesNo box has no cancel,
             ' so one of them always opens.
-            If iRespuesta = 6 Then
+            If iRespuesta = MsgBoxResult.Yes Then
                 Dim frmAdd As New frmReportesShow
                 ' Tag and Text are set before Show, so they are already in place when the report
                 ' form loads.
                 frmAdd.Tag = sRespuesta
                 frmAdd.Text = "FICHA DE FAMILIAS LLENA"
                 frmAdd.Show()
-            ElseIf iRespuesta = 7 Then
+            ElseIf iRespuesta = MsgBoxResult.No Then
                 Dim frmAdd As New frmReportesShow
                 frmAdd.Tag = sRespuesta
                 frmAdd.Text = "FICHA DE FAMILIAS VACIA"
@@ -231,7 +231,7 @@ Public Class frmFamilias
             sRespuesta = Me.FamiliasUltraGrid.ActiveRow.Cells("familia_id").Value
             iRespuesta = MsgBox("Desea imprimir el estado de cuenta a la fecha", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ESTADO DE CUENTA FAMILIAS")
 
-            If iRespuesta = 6 Then
+            If iRespuesta = MsgBoxResult.Yes Then
                 Dim frmAdd As New frmReportesShow
                 frmAdd.Tag = sRespuesta
                 frmAdd.Text = "ESTADO DE CUENTA FAMILIA"
@@ -261,7 +261,7 @@ Public Class frmFamilias
 
             iRespuesta = MsgBox("Desea imprimir todas las fichas del ciclo activo", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "FICHA DE FAMILIAS")
 
-            If iRespuesta = 6 Then
+            If iRespuesta = MsgBoxResult.Yes Then
                 Dim frmAdd As New frmReportesShow
                 ' sRespuesta is never assigned here, so Tag stays Nothing for the all-sheets
                 ' report.
@@ -286,7 +286,7 @@ Public Class frmFamilias
 
             iRespuesta = MsgBox("Desea imprimir todos los estado de cuenta a la fecha", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ESTADO DE CUENTA FAMILIAS")
 
-            If iRespuesta = 6 Then
+            If iRespuesta = MsgBoxResult.Yes Then
                 Dim frmAdd As New frmReportesShow
                 frmAdd.Text = "ESTADO DE CUENTA TODOS"
                 g_fecha_vencimiento_reporte = Date.Now

@@ -83,7 +83,7 @@ Public Class frmGrupos
             resp = 0
             resp = MsgBox("Desea salir sin grabar", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Verifique")
             ' OK returns 1 and lets the form close; any other answer keeps it open.
-            If resp = 1 Then
+            If resp = MsgBoxResult.Ok Then
 
             Else
                 e.Cancel = True

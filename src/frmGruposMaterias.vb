@@ -106,7 +106,7 @@ Public Class frmGruposMaterias
                 opcion = 0
                 opcion = MsgBox("Confirma la eliminación de registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
                 ' 6 is the value MsgBox returns for Yes.
-                If opcion = 6 Then
+                If opcion = MsgBoxResult.Yes Then
                     ' Only the first selected row is deleted, even when several rows are selected.
                     ' It is the selection the count above checks.
                     Strval = Vw_Consulta_Grupos_MateriasUltraGrid.Selected.Rows(0).Cells("asignacion_id").Value

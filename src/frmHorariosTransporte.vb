@@ -83,7 +83,7 @@ Public Class frmHorariosTransporte
             intResp = 0
             intResp = MsgBox("Desea salir sin grabar", vbOKCancel + vbQuestion, "Verifique")
             ' MsgBox returns 1 for OK; Cancel or closing the box keeps the form open.
-            If intResp = 1 Then
+            If intResp = MsgBoxResult.Ok Then
             Else
                 e.Cancel = True
             End If

@@ -73,7 +73,7 @@ Public Class frmIdiomas
             msg = MsgBox("Desea salir sin grabar", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Verifique")
             ' A result of 1 is OK. Only OK lets the form close; Cancel keeps it open with its
             ' changes.
-            If msg = 1 Then
+            If msg = MsgBoxResult.Ok Then
             Else
                 e.Cancel = True
                 Exit Sub

@@ -81,7 +81,7 @@ Public Class frmInscripciones
             Dim posicion As Integer = 0
             res = MsgBox("Confirma eliminación del registro", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "ELIMINACIÓN DE REGISTROS")
             ' A result of 1 is OK. Cancel skips both the selection check and the refill.
-            If res = 1 Then
+            If res = MsgBoxResult.Ok Then
                 If Vw_Consulta_InscripcionesUltraGrid.Selected.Rows.Count = 0 Then
                     MsgBox("Debe seleccionar un registro", MsgBoxStyle.Information, "Verifique")
                     Me.Cursor = Cursors.Default

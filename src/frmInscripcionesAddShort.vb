@@ -226,7 +226,7 @@ Public Class frmInscripcionesAddShort
 
                 ' MsgBox returns 1 only for OK. Cancel, or closing the box, returns 2 and skips
                 ' the receivable, but the enrolment has already been saved either way.
-                If respuesta = 1 Then
+                If respuesta = MsgBoxResult.Ok Then
 
                     Dim myCommand4 As New SqlCommand
                     Dim Inscripcion_id As Double = 0

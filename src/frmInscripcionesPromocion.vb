@@ -328,7 +328,7 @@ Public Class frmInscripcionesPromocion
 
                     ' 6 is MsgBoxResult.Yes; any other answer leaves the form open and saves
                     ' nothing.
-                    If respuesta = 6 Then
+                    If respuesta = MsgBoxResult.Yes Then
                         'OPCIÓN SI
 
                         If sqlConnection1.State = ConnectionState.Closed Then

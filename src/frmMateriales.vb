@@ -62,7 +62,7 @@ Public Class frmMateriales
             resp = MsgBox("Desea salir sin grabar", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "Verifique")
             ' MsgBox returns 1 for OK, so OK lets the form close and lose the changes; Cancel or
             ' anything else keeps it open.
-            If resp = 1 Then
+            If resp = MsgBoxResult.Ok Then
             Else
                 e.Cancel = True
             End If

@@ -107,7 +107,7 @@ Public Class frmMaterialesSolicitudes
             strmensaje = MsgBox("Desea salir sin grabar", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "Verifique")
             ' MsgBox returns 1 for OK. Any other answer cancels the close and keeps the unsaved
             ' changes.
-            If strmensaje = 1 Then
+            If strmensaje = MsgBoxResult.Ok Then
             Else
                 e.Cancel = True
             End If

@@ -60,7 +60,7 @@ Public Class frmMaterias
             respuesta = MsgBox("Desea salir sin grabar", 1 + 32, "Verifique")
             ' Only OK lets the form close and drops the unsaved changes; any other answer keeps it
             ' open.
-            If respuesta = 1 Then
+            If respuesta = MsgBoxResult.Ok Then
             Else
                 e.Cancel = True
             End If

@@ -82,7 +82,7 @@ Public Class frmMediosPublicitarios
             Dim res As Integer = 0
             res = MsgBox("Desea salir sin grabar", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Verifique")
             ' 1 is the OK answer; any other answer cancels the closing.
-            If res = 1 Then
+            If res = MsgBoxResult.Ok Then
 
             Else
                 e.Cancel = True

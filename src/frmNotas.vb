@@ -246,7 +246,7 @@ Public Class frmNotas
     Private Sub Alumnos_NotasUltraGrid_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Alumnos_NotasUltraGrid.KeyPress
         On Error GoTo errHand
         ' Enter leaves edit mode, which commits the value, then moves on as Tab would.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             'Detecta que se oprime el Enter
             Me.Alumnos_NotasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.ExitEditMode, False, False)
             Me.Alumnos_NotasUltraGrid.PerformAction(Infragistics.Win.UltraWinGrid.UltraGridAction.NextCellByTab)

@@ -22,7 +22,7 @@ Public Class frmNotasCreditoAddShort
             Respuesta2 = MsgBox("Confirma la creación de la nota de crédito", vbQuestion + vbYesNo, "NOTAS DE CRÉDITO")
             ' 6 is the Yes answer. Declining skips all checks and saving, but the form still
             ' closes below.
-            If Respuesta2 = 6 Then
+            If Respuesta2 = MsgBoxResult.Yes Then
                 ' Only a note strictly larger than the invoice is rejected, so a note for the full
                 ' invoice amount passes.
                 If txtMontoFactura.Value < txtMontoNota.Value Then

@@ -127,7 +127,7 @@ Public Class frmNotasTareas
             iResp = MsgBox("Confirma la eliminación de registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
             ' 6 is the Yes answer of a YesNo message box. Any other answer leaves the data
             ' untouched.
-            If iResp = 6 Then
+            If iResp = MsgBoxResult.Yes Then
 
                 ' Only the first selected row is acted on, even when several rows are selected.
                 strID = Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows(0).Cells("tarea_id").Value
@@ -177,7 +177,7 @@ Public Class frmNotasTareas
 
             Dim iResp As Integer = 0
             iResp = MsgBox("Confirma la activación del registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
-            If iResp = 6 Then
+            If iResp = MsgBoxResult.Yes Then
 
                 strID = Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows(0).Cells("tarea_id").Value
 
@@ -221,7 +221,7 @@ Public Class frmNotasTareas
 
             Dim iResp As Integer = 0
             iResp = MsgBox("Confirma la desactivación del registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
-            If iResp = 6 Then
+            If iResp = MsgBoxResult.Yes Then
 
                 strID = Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows(0).Cells("tarea_id").Value
                 If IsNumeric(strID) = True Then

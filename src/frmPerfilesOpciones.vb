@@ -47,7 +47,7 @@ Public Class frmPerfilesOpciones
 
                     tool_option = MsgBox("Confirma la eliminación de registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
                     ' 6 is the Yes result of MsgBox.
-                    If tool_option = 6 Then
+                    If tool_option = MsgBoxResult.Yes Then
 
 
                         Dim ids As New List(Of String)

@@ -72,7 +72,7 @@ Public Class frmRegiones
             respuesta = 0
             respuesta = MsgBox("Desea salir sin grabar", MsgBoxStyle.Question + MsgBoxStyle.OkCancel, "Verifique")
             ' 1 is the OK result; Cancel keeps the form open with its unsaved changes.
-            If respuesta = 1 Then
+            If respuesta = MsgBoxResult.Ok Then
                 'Acepto salir
             Else
                 'Cancelo la salida

@@ -74,7 +74,7 @@ Public Class frmReligiones
             sMsg = MsgBox("Desea salir sin grabar", MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, "Verifique")
             ' A value of 1 is OK, so the form closes and the unsaved changes are dropped. Any
             ' other answer cancels the close.
-            If sMsg = 1 Then
+            If sMsg = MsgBoxResult.Ok Then
 
             Else
                 e.Cancel = True

@@ -81,7 +81,7 @@ Public Class frmTerceros
             Dim _resp As Integer = 0
             _resp = MsgBox("Desea salir sin grabar", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Verifique")
             ' OK returns 1 and lets the form close; Cancel keeps it open with the changes.
-            If _resp = 1 Then
+            If _resp = MsgBoxResult.Ok Then
             Else
                 e.Cancel = True
             End If

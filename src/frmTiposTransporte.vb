@@ -73,7 +73,7 @@ Public Class frmTiposTransporte
             vResultado = MsgBox("Desea salir sin grabar", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Verifique")
             ' MsgBox returns 1 for OK. Cancel or closing the dialog keeps the form open with its
             ' changes.
-            If vResultado = 1 Then
+            If vResultado = MsgBoxResult.Ok Then
             Else
                 e.Cancel = True
             End If
