@@ -15,6 +15,9 @@ fi
 cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/*.dll ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe "$out/"
 cp "$out/garsaza.Tests.dll.config" "$out/xunit.console.exe.config"
 mkdir -p tests/results; rm -f tests/results/results.xml
+# Mono's file dialog opens in the last folder it used (~/.mono/mwf_config) and stops with a
+# message when that folder is gone, e.g. an earlier clone's: each run starts without it.
+rm -f ~/.mono/mwf_config
 cd "$out"
 MONO_IOMAP=all timeout 3000 xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe garsaza.Tests.dll -parallel none -noappdomain -xml "$top/tests/results/results.xml" "$@"
 cd "$top"
