@@ -107,6 +107,7 @@ Public Class frmAspectosEvaluacion
             Call ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Call ValidaSeguridad()
         End Try
     End Sub
 

@@ -72,6 +72,7 @@ Public Class frmCentrosMedicos
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
     Private Sub Centros_MedicosBindingNavigator_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles Centros_MedicosBindingNavigator.ItemClicked

@@ -88,6 +88,7 @@ Public Class frmCiclos
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
 
     End Sub

@@ -97,6 +97,7 @@ Public Class frmColegios
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 

@@ -108,6 +108,8 @@ Public Class frmColegiosAddShort
             sqlConnection1.Close()
 
         Catch ex As Exception
+            ' Closing the connection closes the reader too, so a later save can use it.
+            sqlConnection1.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -282,6 +282,8 @@ Public Class frmConsultaFiltros
     ''' Choosing a concept clears the other filters.
     ''' </summary>
     Private Sub ListaConceptos_ValueChanged(sender As Object, e As EventArgs) Handles ListaConceptos.ValueChanged
+        ' Clearing the list, as the other list's handler does, clears nothing else.
+        If IsNothing(ListaConceptos.Value) Then Exit Sub
 
         txtAlumno.Text = Nothing
         txtAlumno.Tag = Nothing
@@ -299,6 +301,8 @@ Public Class frmConsultaFiltros
     ''' Choosing a cycle clears the other filters.
     ''' </summary>
     Private Sub ListaCiclos_ValueChanged(sender As Object, e As EventArgs) Handles ListaCiclos.ValueChanged
+        ' Clearing the list, as the other list's handler does, clears nothing else.
+        If IsNothing(ListaCiclos.Value) Then Exit Sub
 
         txtAlumno.Text = Nothing
         txtAlumno.Tag = Nothing

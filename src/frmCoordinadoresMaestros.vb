@@ -64,6 +64,7 @@ Public Class frmCoordinadoresMaestros
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
 
     End Sub
@@ -82,8 +83,9 @@ Public Class frmCoordinadoresMaestros
 
                 ' 6 is the value of MsgBoxResult.Yes; any other answer leaves the record in place.
                 If x = MsgBoxResult.Yes Then
-                    ' Only the first selected row is deleted, even when several rows are selected.
-                    asignacion_maestro_id = Vw_Consulta_Maestros_CoordinadoresUltraGrid.Selected.Rows(0).Cells("coordinacion_asignacion_id").Value
+                    ' Every selected row is deleted, one command each.
+                    For Each fila As Infragistics.Win.UltraWinGrid.UltraGridRow In Vw_Consulta_Maestros_CoordinadoresUltraGrid.Selected.Rows
+                    asignacion_maestro_id = fila.Cells("coordinacion_asignacion_id").Value
                     If IsNumeric(asignacion_maestro_id) Then
                         If sqlConnection1.State = ConnectionState.Closed Then : sqlConnection1.Open() : End If
                         Using comando As New SqlClient.SqlCommand
@@ -98,10 +100,11 @@ Public Class frmCoordinadoresMaestros
                                 sqlConnection1.Close()
                             End Try
                         End Using
-                        Me.Vw_Consulta_Maestros_CoordinadoresTableAdapter.FillByCoordinador(Me.SeguridadDS.Vw_Consulta_Maestros_Coordinadores, IIf(IsNothing(Me.Tag), appUserCod, CInt(Me.Tag)))
                     Else
                         MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information)
                     End If
+                    Next
+                    Me.Vw_Consulta_Maestros_CoordinadoresTableAdapter.FillByCoordinador(Me.SeguridadDS.Vw_Consulta_Maestros_Coordinadores, IIf(IsNothing(Me.Tag), appUserCod, CInt(Me.Tag)))
                 End If
             End If
         Catch ex As Exception

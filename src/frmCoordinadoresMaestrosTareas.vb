@@ -53,6 +53,7 @@ Public Class frmCoordinadoresMaestrosTareas
             Me.ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Me.ValidaSeguridad()
         End Try
     End Sub
 

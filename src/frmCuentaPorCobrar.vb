@@ -212,7 +212,11 @@ Public Class frmCuentaPorCobrar
             iResp = MsgBox("Confirma la actualización de(los) registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
             If iResp = vbYes Then
                 Dim frm As New frmCuentaPorCobrarCancelaCargo
+                g_fecha_pago_cargo = Nothing
                 frm.ShowDialog()
+                ' Only the dialog's Guardar sets the payment date; a dialog left without it pays
+                ' nothing.
+                If IsNothing(g_fecha_pago_cargo) Then Exit Sub
                 If sqlConnection1.State = ConnectionState.Closed Then sqlConnection1.Open()
                 ' Every selected row gets status PA with the same payment date and document, taken
                 ' from g_fecha_pago_cargo and g_documento_pago_cargo as they stand after the

@@ -106,6 +106,7 @@ Public Class frmDocumentosValidos
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message())
+            ValidaSeguridad()
         End Try
     End Sub
     Private Sub Documentos_ValidosUltraGrid_BeforeRowsDeleted(sender As Object, e As Infragistics.Win.UltraWinGrid.BeforeRowsDeletedEventArgs) Handles Documentos_ValidosUltraGrid.BeforeRowsDeleted

@@ -101,6 +101,7 @@ Public Class frmEnfermedades
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
 
     End Sub

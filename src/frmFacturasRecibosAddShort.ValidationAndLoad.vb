@@ -39,9 +39,9 @@ Partial Public Class frmFacturasRecibosAddShort
             End If
 
         Catch ex As Exception
-            ' An exception shows its message and the function returns flag as it stood, which is
-            ' True unless a check already failed.
+            ' An exception shows its message and fails the validation, so nothing is saved.
             MsgBox(ex.Message)
+            flag = False
         End Try
         Return flag
     End Function

@@ -107,6 +107,7 @@ Public Class frmGrupos
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
 
     End Sub

@@ -47,6 +47,7 @@ Public Class frmGruposMaterias
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 
@@ -107,9 +108,9 @@ Public Class frmGruposMaterias
                 opcion = MsgBox("Confirma la eliminación de registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
                 ' 6 is the value MsgBox returns for Yes.
                 If opcion = MsgBoxResult.Yes Then
-                    ' Only the first selected row is deleted, even when several rows are selected.
-                    ' It is the selection the count above checks.
-                    Strval = Vw_Consulta_Grupos_MateriasUltraGrid.Selected.Rows(0).Cells("asignacion_id").Value
+                    ' Every selected row is deleted, one command each.
+                    For Each fila As Infragistics.Win.UltraWinGrid.UltraGridRow In Vw_Consulta_Grupos_MateriasUltraGrid.Selected.Rows
+                    Strval = fila.Cells("asignacion_id").Value
                     ' Guards the conversion into the Int parameter. A non-numeric id shows a
                     ' message and deletes nothing.
                     If IsNumeric(Strval) = True Then
@@ -127,10 +128,11 @@ Public Class frmGruposMaterias
                         Finally
                         sqlConnection1.Close()
                         End Try
-                        Me.Vw_Consulta_Grupos_MateriasTableAdapter.Fill(Me.ConsultasDS.Vw_Consulta_Grupos_Materias)
                     Else
                         MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information, Nothing)
                     End If
+                    Next
+                    Me.Vw_Consulta_Grupos_MateriasTableAdapter.Fill(Me.ConsultasDS.Vw_Consulta_Grupos_Materias)
                 End If
             End If
         Catch ex As Exception

@@ -100,6 +100,7 @@ Public Class frmGruposMateriasAspectosMaestros
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
             ' The cursor is reset on both paths so an error does not leave the wait cursor
             ' showing.
             Me.Cursor = Cursors.Default

@@ -48,6 +48,7 @@ Public Class frmGruposMateriasAspectosMaestrosCoordinadores
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
             ' The cursor is reset here as well, so a failed fill does not leave the wait cursor
             ' showing.
             Me.Cursor = Cursors.Default

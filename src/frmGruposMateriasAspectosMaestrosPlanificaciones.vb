@@ -48,6 +48,7 @@ Public Class frmGruposMateriasAspectosMaestrosPlanificaciones
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 

@@ -88,6 +88,7 @@ Public Class frmIdiomas
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 #End Region

@@ -74,10 +74,11 @@ Public Class frmMateriales
     Private Sub frmMateriales_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Try
             Me.MaterialesTableAdapter.Fill(Me.MaterialesDS.Materiales)
-            ' If Fill throws, ValidaSeguridad is skipped too, because both are in the same Try.
+            ' If Fill throws, the Catch applies the permissions after the message.
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
 
     End Sub

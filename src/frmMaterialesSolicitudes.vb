@@ -135,6 +135,7 @@ Public Class frmMaterialesSolicitudes
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 

@@ -104,6 +104,7 @@ Public Class frmMedicamentos
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 

@@ -97,6 +97,7 @@ Public Class frmMediosPublicitarios
             Me.ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Me.ValidaSeguridad()
         End Try
     End Sub
 

@@ -91,6 +91,7 @@ Public Class frmMensajes
             Me.ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Me.ValidaSeguridad()
         End Try
 
     End Sub

@@ -88,6 +88,7 @@ Public Class frmNacionalidades
             Call ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Call ValidaSeguridad()
         End Try
     End Sub
 

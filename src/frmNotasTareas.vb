@@ -62,6 +62,7 @@ Public Class frmNotasTareas
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
 
     End Sub
@@ -108,7 +109,7 @@ Public Class frmNotasTareas
     End Sub
 
     ''' <summary>
-    ''' Deletes the task in the first selected row, after the user confirms.
+    ''' Deletes the task in each selected row, after the user confirms.
     ''' </summary>
     Private Sub btnEliminar_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
         Try
@@ -129,8 +130,9 @@ Public Class frmNotasTareas
             ' untouched.
             If iResp = MsgBoxResult.Yes Then
 
-                ' Only the first selected row is acted on, even when several rows are selected.
-                strID = Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows(0).Cells("tarea_id").Value
+                ' Every selected row is deleted, one command each.
+                For Each fila As Infragistics.Win.UltraWinGrid.UltraGridRow In Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows
+                strID = fila.Cells("tarea_id").Value
                 ' A blank or non-numeric ID never reaches the database.
                 If IsNumeric(strID) = True Then
                     If sqlConnection1.State = ConnectionState.Closed Then
@@ -144,11 +146,12 @@ Public Class frmNotasTareas
                     oCmd.Parameters.AddWithValue("@tarea_id", strID)
                     oCmd.CommandType = CommandType.Text
                     oCmd.ExecuteNonQuery()
-                    ' Reloading makes the deleted row disappear from the grid.
-                    Me.Vw_Consulta_Alumnos_TareasTableAdapter.FillByGrupoSeccion(Me.TareasAlumnosDS.Vw_Consulta_Alumnos_Tareas, Val(Me.Tag), g_seccion, g_grupo_dsc)
                 Else
                     MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information)
                 End If
+                Next
+                ' Reloading makes the deleted rows disappear from the grid.
+                Me.Vw_Consulta_Alumnos_TareasTableAdapter.FillByGrupoSeccion(Me.TareasAlumnosDS.Vw_Consulta_Alumnos_Tareas, Val(Me.Tag), g_seccion, g_grupo_dsc)
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -157,7 +160,7 @@ Public Class frmNotasTareas
     End Sub
 
     ''' <summary>
-    ''' Sets the first selected row's task to status 'AC' after confirmation. btnDesactivar does the same
+    ''' Sets each selected row's task to status 'AC' after confirmation. btnDesactivar does the same
     ''' with 'IN'.
     ''' </summary>
     Private Sub btnActivar_Click(sender As Object, e As EventArgs) Handles btnActivar.Click
@@ -179,7 +182,8 @@ Public Class frmNotasTareas
             iResp = MsgBox("Confirma la activación del registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
             If iResp = MsgBoxResult.Yes Then
 
-                strID = Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows(0).Cells("tarea_id").Value
+                For Each fila As Infragistics.Win.UltraWinGrid.UltraGridRow In Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows
+                strID = fila.Cells("tarea_id").Value
 
                 If IsNumeric(strID) = True Then
 
@@ -196,10 +200,11 @@ Public Class frmNotasTareas
                     oCmd.Parameters.AddWithValue("@tarea_id", strID)
                     oCmd.CommandType = CommandType.Text
                     oCmd.ExecuteNonQuery()
-                    Me.Vw_Consulta_Alumnos_TareasTableAdapter.FillByGrupoSeccion(Me.TareasAlumnosDS.Vw_Consulta_Alumnos_Tareas, Val(Me.Tag), g_seccion, g_grupo_dsc)
                 Else
                     MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information)
                 End If
+                Next
+                Me.Vw_Consulta_Alumnos_TareasTableAdapter.FillByGrupoSeccion(Me.TareasAlumnosDS.Vw_Consulta_Alumnos_Tareas, Val(Me.Tag), g_seccion, g_grupo_dsc)
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -223,7 +228,8 @@ Public Class frmNotasTareas
             iResp = MsgBox("Confirma la desactivación del registro(s)", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Verifique")
             If iResp = MsgBoxResult.Yes Then
 
-                strID = Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows(0).Cells("tarea_id").Value
+                For Each fila As Infragistics.Win.UltraWinGrid.UltraGridRow In Vw_Consulta_Alumnos_TareasUltraGrid.Selected.Rows
+                strID = fila.Cells("tarea_id").Value
                 If IsNumeric(strID) = True Then
                     If sqlConnection1.State = ConnectionState.Closed Then
                         sqlConnection1.Open()
@@ -236,10 +242,11 @@ Public Class frmNotasTareas
                     oCmd.Parameters.AddWithValue("@tarea_id", strID)
                     oCmd.CommandType = CommandType.Text
                     oCmd.ExecuteNonQuery()
-                    Me.Vw_Consulta_Alumnos_TareasTableAdapter.FillByGrupoSeccion(Me.TareasAlumnosDS.Vw_Consulta_Alumnos_Tareas, Val(Me.Tag), g_seccion, g_grupo_dsc)
                 Else
                     MsgBox("Al parecer esta ingresando un valor inválido", MsgBoxStyle.Information)
                 End If
+                Next
+                Me.Vw_Consulta_Alumnos_TareasTableAdapter.FillByGrupoSeccion(Me.TareasAlumnosDS.Vw_Consulta_Alumnos_Tareas, Val(Me.Tag), g_seccion, g_grupo_dsc)
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -101,6 +101,7 @@ Public Class frmObservacionesAcademicas
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 

@@ -92,6 +92,7 @@ Public Class frmProfesiones
             Me.ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Me.ValidaSeguridad()
         End Try
     End Sub
 

@@ -88,6 +88,7 @@ Public Class frmRegiones
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
 

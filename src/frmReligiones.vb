@@ -88,6 +88,7 @@ Public Class frmReligiones
             ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ValidaSeguridad()
         End Try
     End Sub
     Private Sub ReligionesUltraGrid_BeforeExitEditMode(sender As System.Object, e As Infragistics.Win.UltraWinGrid.BeforeExitEditModeEventArgs) Handles ReligionesUltraGrid.BeforeExitEditMode

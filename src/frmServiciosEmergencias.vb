@@ -101,6 +101,7 @@ Public Class frmServiciosEmergencias
             Call ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Call ValidaSeguridad()
         End Try
 
 

@@ -72,6 +72,7 @@ Public Class frmUsuarios
             Call ValidaSeguridad()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Call ValidaSeguridad()
         End Try
     End Sub
 
