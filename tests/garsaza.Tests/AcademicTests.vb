@@ -286,20 +286,23 @@ Public Class AcademicTests
     <Fact>
     Public Sub DeleteRemovesTheSelectedSubjectNotTheActiveOne()
         Dim k = NewClass()
+        Dim k2 = NewClass()
         Dim other = NewClass()
         Dim main = Login()
         Dim screen = Tool(main, "grpControlAcademicoGruposMaterias")
         AddSubject(screen, k, 25, 25, 25, 25)
+        AddSubject(screen, k2, 25, 25, 25, 25)
         AddSubject(screen, other, 25, 25, 25, 25)
         Dim kept = Assignment(other)
         Dim grid = GridOf(screen)
         grid.ActiveRow = grid.Rows(RowOf(grid, "grupo_dsc", other.Group))
         CType(grid, DataGridView).ClearSelection()
         CType(grid, DataGridView).Rows(RowOf(grid, "grupo_dsc", k.Group)).Selected = True
+        CType(grid, DataGridView).Rows(RowOf(grid, "grupo_dsc", k2.Group)).Selected = True
         Dialogs.Answer(DialogResult.Yes)
         Press(screen, "btnEliminar")
         Assert.Equal("Confirma la eliminación de registro(s)", Dialogs.Last)
-        Assert.Equal(0, CInt(Db("SELECT count(*) FROM Grupos_Materias WHERE grupo_id = @p0", k.GroupId)))
+        Assert.Equal(0, CInt(Db("SELECT count(*) FROM Grupos_Materias WHERE grupo_id IN (@p0, @p1)", k.GroupId, k2.GroupId)))
         Assert.Equal(1, CInt(Db("SELECT count(*) FROM Grupos_Materias WHERE asignacion_id = @p0", kept)))
         Finish(main)
     End Sub

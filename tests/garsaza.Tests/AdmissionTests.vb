@@ -40,6 +40,7 @@ Public Class AdmissionTests
             Sub(d)
                 Find(Of CheckBox)(d, "checkAceptado").Checked = True
                 Find(Of Control)(d, "txtPersonaAtendera").Text = "DIRECTORA"
+                Find(Of Control)(d, "txtNotasPaso4").Text = "NOTAS PASO 4"
             End Sub}
         For i = 0 To 3
             Dim stepNo = i
@@ -58,6 +59,7 @@ Public Class AdmissionTests
             Assert.Equal("PASO " & Math.Min(stepNo + 2, 4), Pick(grid, "admision_id", id).Cells("Paso_Admision").Value)
         Next
         Assert.Equal(True, Sql("SELECT paso_4_aceptado FROM Alumnos_Admisiones WHERE admision_id = @p0", id))
+        Assert.Equal("NOTAS PASO 4", Sql("SELECT paso_4_observaciones FROM Alumnos_Admisiones WHERE admision_id = @p0", id))
         Assert.Equal(grupo, CInt(Sql("SELECT paso_1_alumno_grado FROM Alumnos_Admisiones WHERE admision_id = @p0", id)))
         Assert.Equal(Date.Today.AddDays(7), CDate(Sql("SELECT paso_2_fecha_examen FROM Alumnos_Admisiones WHERE admision_id = @p0", id)).Date)
         Assert.Equal(0, CInt(Sql("SELECT count(*) FROM Alumnos_Admisiones WHERE admision_id = @p0 AND paso_2_cuotas IS NOT NULL", id)))
