@@ -182,12 +182,14 @@ Public Class TeacherTests
         Return AllControls(f).OfType(Of UltraGrid)().First()
     End Function
 
-    ''' <summary>Selects and activates the row, as a click on it does.</summary>
-    Private Shared Sub Pick(grid As UltraGrid, index As Integer)
+    ''' <summary>Selects and activates the rows, as clicks on them do.</summary>
+    Private Shared Sub Pick(grid As UltraGrid, ParamArray indexes() As Integer)
         Dim view As DataGridView = grid
         view.ClearSelection()
-        grid.ActiveRow = grid.Rows(index)
-        view.Rows(index).Selected = True
+        grid.ActiveRow = grid.Rows(indexes(0))
+        For Each i In indexes
+            view.Rows(i).Selected = True
+        Next
     End Sub
 
     Private Shared Sub DoubleClick(grid As UltraGrid, index As Integer)
@@ -451,26 +453,28 @@ Public Class TeacherTests
             Sub(tasks)
                 Dim grid = GridOf(tasks)
                 AddTask(tasks, "P1_N3", "EJERCICIOS")
+                AddTask(tasks, "P1_N2", "LECTURA")
                 Press(tasks, "btnDesactivar")
                 states.Add(Dialogs.Last)
-                Pick(grid, 0)
+                ' Every selected row is acted on, not only the first.
+                Pick(grid, 0, 1)
                 Dialogs.Answer(DialogResult.Yes)
                 Press(tasks, "btnDesactivar")
-                states.Add(Cell(grid, 0, "estatus_dsc"))
-                Pick(grid, 0)
+                states.AddRange({Cell(grid, 0, "estatus_dsc"), Cell(grid, 1, "estatus_dsc")})
+                Pick(grid, 0, 1)
                 Dialogs.Answer(DialogResult.Yes)
                 Press(tasks, "btnActivar")
-                states.Add(Cell(grid, 0, "estatus_dsc"))
+                states.AddRange({Cell(grid, 0, "estatus_dsc"), Cell(grid, 1, "estatus_dsc")})
                 Pick(grid, 0)
                 Dialogs.Answer(DialogResult.No)
                 Press(tasks, "btnEliminar")
                 states.Add(grid.Rows.Count)
-                Pick(grid, 0)
+                Pick(grid, 0, 1)
                 Dialogs.Answer(DialogResult.Yes)
                 Press(tasks, "btnEliminar")
                 states.Add(grid.Rows.Count)
             End Sub)
-        Assert.Equal(New Object() {"Debe seleccionar un registro", "INACTIVO(A)", "ACTIVO(A)", 1, 0}, states)
+        Assert.Equal(New Object() {"Debe seleccionar un registro", "INACTIVO(A)", "INACTIVO(A)", "ACTIVO(A)", "ACTIVO(A)", 2, 0}, states)
         Assert.Equal(0, CInt(Db("SELECT count(*) FROM Alumnos_Tareas WHERE aspecto_mat_id = @p0", k.AspectMatId)))
         main.Close()
     End Sub
