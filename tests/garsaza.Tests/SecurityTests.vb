@@ -320,10 +320,12 @@ Public Class SecurityTests
     Public Sub TeachersAreAssignedToACoordinator()
         Dim coordinator = NewName("k")
         Dim teacher = NewName("t")
+        Dim other = NewName("t")
         Dim main = Login()
         Dim f = Tool(main, "grpSeguridadUsuarios")
         AddUser(f, "COORDINA " & coordinator, coordinator, "clave", "COORDINADOR")
         AddUser(f, "ENSENA " & teacher, teacher, "clave", "MAESTRO")
+        AddUser(f, "ENSENA " & other, other, "clave", "MAESTRO")
         Dim users = Find(Of UltraGrid)(f, "MaestrosUltraGrid")
         SelectRow(users, RowWith(users, "usuario", coordinator))
         Dim listed As New List(Of String)
@@ -333,7 +335,7 @@ Public Class SecurityTests
                              Dialogs.Answer(New Action(Of Form)(
                                  Sub(a)
                                      Dim all = Find(Of UltraGrid)(a, "Vw_Consulta_MaestrosUltraGrid")
-                                     SelectRow(all, RowWith(all, "maestro_nombre", "ENSENA " & teacher))
+                                     PaymentTests.SelectRows(all, "maestro_nombre", "ENSENA " & teacher, "ENSENA " & other)
                                      Later(a, Sub() Find(Of Button)(a, "btnGuardar").PerformClick())
                                  End Sub))
                              ToolButton(c, "btnAgregar").PerformClick()
@@ -345,7 +347,7 @@ Public Class SecurityTests
             End Sub))
         ToolButton(f, "btnAsignarMaestros").PerformClick()
         Assert.Contains("Se ha realizado el proceso de asignación", Dialogs.Messages)
-        Assert.Equal({"ENSENA " & teacher}, listed)
+        Assert.Equal({"ENSENA " & teacher, "ENSENA " & other}.OrderBy(Function(n) n), listed.OrderBy(Function(n) n))
 
         ' Only a coordinator can get teachers; a teacher assigned to one is not deleted.
         SelectRow(users, RowWith(users, "usuario", teacher))
@@ -354,6 +356,25 @@ Public Class SecurityTests
         ToolButton(f, "btnEliminar").PerformClick()
         Assert.Equal("Ese registro tiene algúna restricción por referencia", Dialogs.Last)
         RowWith(users, "usuario", teacher)
+
+        ' Eliminar in the coordinator's list removes every selected teacher, not only the first.
+        SelectRow(users, RowWith(users, "usuario", coordinator))
+        Dim left = -1
+        Dialogs.Answer(New Action(Of Form)(
+            Sub(c)
+                Later(c, Sub()
+                             Dim mine = Find(Of UltraGrid)(c, "Vw_Consulta_Maestros_CoordinadoresUltraGrid")
+                             PaymentTests.SelectRows(mine, "maestro_nombre", "ENSENA " & teacher, "ENSENA " & other)
+                             Dialogs.Answer(DialogResult.Yes)
+                             ToolButton(c, "btnEliminar").PerformClick()
+                             left = mine.Rows.Count
+                             c.Close()
+                         End Sub)
+            End Sub))
+        ToolButton(f, "btnAsignarMaestros").PerformClick()
+        Assert.Equal("Confirma la eliminación de registro(s)", Dialogs.Last)
+        Assert.Equal(0, left)
+        Assert.Equal(0, CInt(PaymentTests.Scalar("SELECT COUNT(*) FROM Maestros_Coordinadores mc JOIN Maestros m ON m.maestro_id = mc.coordinador_id WHERE m.usuario = @p0", coordinator)))
         Done(main)
     End Sub
 
