@@ -261,6 +261,18 @@ Public Class PaymentTests
         Press(f, "btnFiltros")
         Assert.Equal(1, grid.Rows.Count)
         Assert.Equal(40D, CDec(grid.Rows(0).Cells("monto").Value))
+
+        ' A cycle chosen after a concept stays chosen: the grid shows the cycle's charges.
+        Dim ciclo = CInt(Scalar("SELECT ciclo_id FROM Grupos WHERE grupo_id = @p0", s.Grupo))
+        Dialogs.Answer(Fill(Sub(d As Form)
+                                Find(Of UltraComboEditor)(d, "ListaConceptos").Value = cuota
+                                Find(Of UltraComboEditor)(d, "ListaCiclos").Value = ciclo
+                                Press(d, "btnGuardar")
+                            End Sub))
+        Press(f, "btnFiltros")
+        For Each r In Charges(s.Inscripcion).Concat(Charges(sibling.Inscripcion))
+            RowOf(grid, "cuenta_por_cobrar_id", r("cuenta_por_cobrar_id"))
+        Next
         Finish(main)
     End Sub
 
@@ -312,6 +324,14 @@ Public Class PaymentTests
             Assert.Equal(#4/2/2031#, CDate(Scalar("SELECT fecha_pago FROM Alumnos_Plan_Pagos WHERE cuenta_por_cobrar_id = @p0", id)).Date)
         Next
         Assert.Equal("PP", Scalar("SELECT estatus_id FROM Alumnos_Plan_Pagos WHERE cuenta_por_cobrar_id = @p0", c))
+
+        ' The payment dialog left by Salir pays nothing.
+        SelectRows(GridOf(f, "Vw_Consulta_Cuenta_Por_CobrarUltraGrid"), "cuenta_por_cobrar_id", c)
+        Dialogs.Answer(DialogResult.Yes, Fill(Sub(d As Form) Press(d, "btnSalir")))
+        Press(f, "btnPagar")
+        Assert.Equal("PP", Scalar("SELECT estatus_id FROM Alumnos_Plan_Pagos WHERE cuenta_por_cobrar_id = @p0", c))
+        Assert.Null(Scalar("SELECT fecha_pago FROM Alumnos_Plan_Pagos WHERE cuenta_por_cobrar_id = @p0", c))
+        Assert.Null(Scalar("SELECT documento_pago FROM Alumnos_Plan_Pagos WHERE cuenta_por_cobrar_id = @p0", c))
         Finish(main)
     End Sub
 
