@@ -97,7 +97,7 @@ Public Class AcademicTests
     End Function
 
     ''' <summary>Selects and activates the rows, as clicks on them do.</summary>
-    Private Shared Sub Pick(grid As UltraGrid, ParamArray indexes() As Integer)
+    Friend Shared Sub Pick(grid As UltraGrid, ParamArray indexes() As Integer)
         Dim view As DataGridView = grid
         view.ClearSelection()
         grid.ActiveRow = grid.Rows(indexes(0))

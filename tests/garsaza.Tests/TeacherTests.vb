@@ -2,6 +2,7 @@ Imports System.Configuration
 Imports System.Data.SqlClient
 Imports System.Reflection
 Imports Infragistics.Win.UltraWinGrid
+Imports garsaza.Tests.AcademicTests
 
 ''' <summary>
 ''' The teacher's screen (a MAESTRO user's login), tasks, and the coordination consultations.
@@ -181,16 +182,6 @@ Public Class TeacherTests
     Private Shared Function GridOf(f As Form) As UltraGrid
         Return AllControls(f).OfType(Of UltraGrid)().First()
     End Function
-
-    ''' <summary>Selects and activates the rows, as clicks on them do.</summary>
-    Private Shared Sub Pick(grid As UltraGrid, ParamArray indexes() As Integer)
-        Dim view As DataGridView = grid
-        view.ClearSelection()
-        grid.ActiveRow = grid.Rows(indexes(0))
-        For Each i In indexes
-            view.Rows(i).Selected = True
-        Next
-    End Sub
 
     Private Shared Sub DoubleClick(grid As UltraGrid, index As Integer)
         Dim view As DataGridView = grid
